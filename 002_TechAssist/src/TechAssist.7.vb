@@ -1,0 +1,4 @@
+Partial Public Class TechAssist
+    Inherits System.Windows.Forms.Form
+
+End Class
