@@ -116,7 +116,7 @@ Public Class KeyboardAssit
 
     Private Sub KeyboardAssit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This throws if the image file is missing, and the form then fails to load.
-        BackGround.Image = Image.FromFile(Application.StartupPath & "\IMG\Back2.jpg")
+        BackGround.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\IMG\Back2.jpg"))
         ' Transparent labels show only their parent, so they must be children of the picture box.
         USER.Parent = BackGround
         VINL.Parent = BackGround

@@ -13,9 +13,9 @@ Public Class Loading
             MessageBox.Show("TechAssist est déjà un cours d'éxécution ! Cliquez sur l'icône à coté de l'heure en bas à droite.", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Application.Exit()
         Else
-            IMGLoading.Image = Image.FromFile(Application.StartupPath + "\System\IMG\Loading.ta")
-            IMGLogo.Image = Image.FromFile(Application.StartupPath + "\System\IMG\TAFull.ta")
-            IMGLoad.Image = Image.FromFile(Application.StartupPath + "\System\IMG\LoadingA.ta")
+            IMGLoading.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\System\IMG\Loading.ta"))
+            IMGLogo.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\System\IMG\TAFull.ta"))
+            IMGLoad.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\System\IMG\LoadingA.ta"))
             'Mise à zéros des variables changeante
             Temp = 0
             Temp2 = 0

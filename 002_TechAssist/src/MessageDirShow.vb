@@ -1,9 +1,9 @@
 Public Class MessageDirShow
     Private Sub MessageDirShow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Image.FromFile throws if the file is missing and keeps the file open while the image
+        ' Image.FromStream throws if the file is missing and keeps the file open while the image
         ' lives.
-        IMGImportant.Image = Image.FromFile(Application.StartupPath & "\" & "System\IMG\Imp.ta")
+        IMGImportant.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\" & "System\IMG\Imp.ta"))
         ' This must match the designer's "... 10 ..." text, because the countdown starts from it.
         MesDecompte = 10
     End Sub

@@ -1,0 +1,3 @@
+Public Class NewCar
+    Inherits System.Windows.Forms.Form
+End Class

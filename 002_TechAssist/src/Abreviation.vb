@@ -1,0 +1,3 @@
+Public Class Abreviation
+    Inherits System.Windows.Forms.Form
+End Class

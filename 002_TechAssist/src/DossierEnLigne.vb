@@ -1,0 +1,3 @@
+Public Class DossierEnLigne
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+Public Class DossierEnLigneMod
+    Inherits System.Windows.Forms.Form
+    Public WithEvents TextNote As New TextBox
+End Class

@@ -1,0 +1,3 @@
+Public Class GestionTSB
+    Inherits System.Windows.Forms.Form
+End Class
