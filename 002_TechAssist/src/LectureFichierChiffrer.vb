@@ -54,7 +54,7 @@ Public Class LectureFichierChiffrer
     End Sub
 
     Private Sub EnrégistrerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnrégistrerToolStripMenuItem.Click
-        Dim retour As Object = NewEncryption(TextInput.Text, FichierSource.FileName)
+        Dim retour As Object = NewEncryption(String.Join(vbCrLf, TextInput.Lines), FichierSource.FileName)
         EncryptionTexte()
         If retour = 0 Then
             MessageBox.Show("Impossible d'éffectuer l'enrégistrement !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -71,7 +71,7 @@ Public Class LectureFichierChiffrer
         FichierEnrégistrement.FileName = "Nouveau.ta"
         FichierEnrégistrement.Title = "Enrégistrer sous"
         If FichierEnrégistrement.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim retour As Object = NewEncryption(TextInput.Text, FichierEnrégistrement.FileName)
+            Dim retour As Object = NewEncryption(String.Join(vbCrLf, TextInput.Lines), FichierEnrégistrement.FileName)
             If retour = 0 Then
                 MessageBox.Show("Impossible d'éffectuer l'enrégistrement !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
@@ -89,7 +89,7 @@ Public Class LectureFichierChiffrer
         ''''''''''''''Boucle de codage des caractèrs''''''''''''
         bits = 0
         ligneText = ""
-        text = TextInput.Text
+        text = String.Join(vbCrLf, TextInput.Lines)
         For Each i As Char In text
             If Convert.ToString(Convert.ToInt32(i), 16) = "2019" Then
                 ligneText = ligneText + "27"

@@ -63,8 +63,8 @@ Public Class PassLogin
                     My.Computer.Registry.CurrentUser.CreateSubKey("Software\RenneVan Productions\TechAssist")
                     My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RenneVan Productions\TechAssist", "ResetApp", "1")
                     Dim myFileMessagerie As New System.IO.StreamWriter(Application.StartupPath & "\System\FILE\MESSAGERIE.ta")
-                    myFileMessagerie.WriteLine(DateTime.Now.ToString("False"))
-                    myFileMessagerie.WriteLine(DateTime.Now.ToString(""))
+                    myFileMessagerie.WriteLine("False")
+                    myFileMessagerie.WriteLine("0")
                     myFileMessagerie.Close()
                     If System.IO.File.Exists(Application.StartupPath & "\System\File\MESDIR.ta") Then
                         System.IO.File.Delete(Application.StartupPath & "\System\File\MESDIR.ta")

@@ -313,6 +313,45 @@ Partial Public Class TechAssist
         Me.Close()
     End Sub
 
+    Private Sub MenuConnection_Click(sender As Object, e As EventArgs) Handles MenuConnection.Click
+        If MenuConnection.Text = "Connection" Then
+            Me.Enabled = False
+            PassLogin.Show()
+        Else
+            'Fermeture de la session : on cache les menus que la connection a dévérouillé
+            For Each Menu As ToolStripMenuItem In {MenuMessageDesDirecteurs, ParamêtreTechAssistToolStripMenuItem, GestionDeLicenseToolStripMenuItem, MenuGestionBD, MenuExport, GestionDesComptesDeMessagerieToolStripMenuItem, GestionDeFichierCryptéToolStripMenuItem}
+                Menu.Enabled = False
+                Menu.Visible = False
+            Next
+            MenuConnection.Text = "Connection"
+            ADMIN = 0
+        End If
+    End Sub
+
+    Private Sub ParamêtreTechAssistToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParamêtreTechAssistToolStripMenuItem.Click
+        Me.Enabled = False
+        Paramêtre.Show()
+    End Sub
+
+    Private Sub MenuMessageTechAssit_Click(sender As Object, e As EventArgs) Handles MenuMessageTechAssit.Click
+        Me.Enabled = False
+        MessageTechAssist.Show()
+    End Sub
+
+    Private Sub EnrégistrerTechAssistToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnrégistrerTechAssistToolStripMenuItem.Click
+        Me.Enabled = False
+        LicenseEnr.Show()
+    End Sub
+
+    Private Sub LicenseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LicenseToolStripMenuItem.Click
+        Me.Enabled = False
+        LicenseInfo.Show()
+    End Sub
+
+    Private Sub ÀProposToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÀProposToolStripMenuItem.Click
+        MessageBox.Show("TechAssist" & vbNewLine & "Version : " & VersionTA & vbNewLine & "Base de données Version : " & VersionBD, "À propos", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
     Private Sub AbréviationsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AbréviationsToolStripMenuItem1.Click
         Abreviation.Show()
         Me.Close()
