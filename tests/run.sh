@@ -7,6 +7,8 @@ dotnet build TechAssist.slnx -nologo -v q || exit 1
 cd tests/TechAssist.Tests/bin/Debug/net48
 # Registre émulé de Mono et ~/.config propres à ce dossier.
 export HOME="$PWD/home"; mkdir -p "$HOME"
+# Sans méthode de saisie X (XIM) : sous une locale réelle, Mono plante parfois sur les touches Alt que SendKeys simule.
+export MONO_WINFORMS_XIM_STYLE=disabled
 MONO_IOMAP=all LANG=fr_CA.UTF-8 xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono xunit.console.exe TechAssist.Tests.dll -noappdomain "$@" 2>&1 | tee tests.log
 ligne=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" tests.log | tail -1)
