@@ -199,6 +199,15 @@ Partial Public Class TechAssist
         WebTIS.GoBack()
     End Sub
 
+    Private Sub BoutonTisActualiser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonTisActualiser.Click
+        WebTIS.Refresh()
+    End Sub
+
+    Private Sub BoutonTisLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonTisLink.Click
+        ' The page currently shown in WebTIS is opened in the default browser.
+        Process.Start(WebTIS.Url.ToString())
+    End Sub
+
     Private Sub WebTIS_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebTIS.ProgressChanged
         Dim _
         progress As Integer = CInt(e.CurrentProgress),
@@ -241,6 +250,62 @@ Partial Public Class TechAssist
             WebTIS.Navigate(Link1) 'Navigue sur la page enregistrée par rapport à la bases. Attention à changer la variable en cas de clic en dehors de la base de données.
             TabMenu.SelectedTab = TabMenuTIS 'Page d'actions diverses
         End If
+    End Sub
+
+    ''' <summary>
+    ''' ERA Anti-Logout: LinkActive runs only while the item is checked, and the interval items
+    ''' can be changed only then.
+    ''' </summary>
+    Private Sub ERAAntiLogoutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ERAAntiLogoutToolStripMenuItem.Click
+        LinkActive.Enabled = Not LinkActive.Enabled
+        ERAAntiLogoutToolStripMenuItem.Checked = LinkActive.Enabled
+        ÉxécutionAux5MintesToolStripMenuItem.Enabled = LinkActive.Enabled
+        ÉxécutionAux10MintesToolStripMenuItem.Enabled = LinkActive.Enabled
+        ÉxécutionAux15MintesToolStripMenuItem.Enabled = LinkActive.Enabled
+    End Sub
+
+    Private Sub ÉxécutionAux5MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux5MintesToolStripMenuItem.Click
+        LinkActive.Interval = 300000
+        ÉxécutionAux5MintesToolStripMenuItem.Checked = True
+        ÉxécutionAux10MintesToolStripMenuItem.Checked = False
+        ÉxécutionAux15MintesToolStripMenuItem.Checked = False
+    End Sub
+
+    Private Sub ÉxécutionAux10MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux10MintesToolStripMenuItem.Click
+        LinkActive.Interval = 600000
+        ÉxécutionAux5MintesToolStripMenuItem.Checked = False
+        ÉxécutionAux10MintesToolStripMenuItem.Checked = True
+        ÉxécutionAux15MintesToolStripMenuItem.Checked = False
+    End Sub
+
+    Private Sub ÉxécutionAux15MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux15MintesToolStripMenuItem.Click
+        LinkActive.Interval = 900000
+        ÉxécutionAux5MintesToolStripMenuItem.Checked = False
+        ÉxécutionAux10MintesToolStripMenuItem.Checked = False
+        ÉxécutionAux15MintesToolStripMenuItem.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the TIS session alive by loading the sheet's two TIS pages in turn; LinkG names the
+    ''' one to load next. Without a sheet page the current page is reloaded.
+    ''' </summary>
+    Private Sub LinkActive_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkActive.Tick
+        If Link1 = Nothing Then
+            WebTIS.Refresh()
+        ElseIf LinkG = 2 Then
+            WebTIS.Navigate(Link2)
+            LinkG = 1
+        Else
+            WebTIS.Navigate(Link1)
+            LinkG = 2
+        End If
+    End Sub
+
+    Private Sub AssistantDeCampagneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AssistantDeCampagneToolStripMenuItem.Click
+        ' KeyboardAssit.exe is laid out beside TechAssist.exe by the build. Path.Combine keeps the
+        ' system's separator: under Mono a "\" in the path hides KeyboardAssit.exe.config from the
+        ' runtime, and the assistant then fails to start.
+        Process.Start(IO.Path.Combine(Application.StartupPath, "KeyboardAssit.exe"))
     End Sub
 
 

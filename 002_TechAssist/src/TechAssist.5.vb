@@ -15,6 +15,26 @@ Partial Public Class TechAssist
         Process.Start("http://www.editeur.example/")
     End Sub
 
+    Private Sub MenuLienTIS_Click(sender As Object, e As EventArgs) Handles MenuLienTIS.Click
+        Process.Start("https://one.tis.toyota.com/t3Portal/")
+    End Sub
+
+    ' The code names no address of their own for these three sites: they open TIS in the TIS tab.
+    Private Sub MenuLienTC_Click(sender As Object, e As EventArgs) Handles MenuLienTC.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
+    Private Sub MenuLienInfostream_Click(sender As Object, e As EventArgs) Handles MenuLienInfostream.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
+    Private Sub MenuLienToyota_Click(sender As Object, e As EventArgs) Handles MenuLienToyota.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
 #End Region
 
 #Region " Évènement Panel Lexique"
@@ -320,6 +340,43 @@ Partial Public Class TechAssist
 
     Private Sub ButtonTTPHome_Click(sender As Object, e As EventArgs) Handles ButtonTTPHome.Click
         WebTTP.Navigate("http://editeur.example/TechAssist/SoutienWeb/")
+    End Sub
+
+    Private Sub ButtonTTPBack_Click(sender As Object, e As EventArgs) Handles ButtonTTPBack.Click
+        WebTTP.GoBack()
+    End Sub
+
+    Private Sub ButtonTTPNext_Click(sender As Object, e As EventArgs) Handles ButtonTTPNext.Click
+        WebTTP.GoForward()
+    End Sub
+
+    Private Sub ButtonTTPActualise_Click(sender As Object, e As EventArgs) Handles ButtonTTPActualise.Click
+        WebTTP.Refresh()
+    End Sub
+
+    Private Sub ButtonTTPPrint_Click(sender As Object, e As EventArgs) Handles ButtonTTPPrint.Click
+        WebTTP.ShowPrintDialog()
+    End Sub
+
+    Private Sub WebTTP_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebTTP.ProgressChanged
+        Dim _
+        progress As Integer = CInt(e.CurrentProgress),
+        maxProgress As Integer = CInt(e.MaximumProgress)
+
+        ' A maximum of 0 is taken as the end of loading, so the bar is emptied.
+        If maxProgress = 0 Then
+            TTPProgress.Value = 0
+        Else
+            On Error Resume Next
+            TTPProgress.Maximum = maxProgress
+            ' A progress above the maximum shows a full bar; negative values are never written.
+            If progress > maxProgress Then
+                progress = maxProgress
+            End If
+            If Not (progress < 0) Then
+                TTPProgress.Value = progress
+            End If
+        End If
     End Sub
 
     'Form overrides dispose to clean up the component list.
