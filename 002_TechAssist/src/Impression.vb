@@ -305,10 +305,10 @@ Public Class Impression
                         ImpPage = ImpPage + 1
                         Exit Sub
                     End If
-                Else
-                    If SectionTemp = 3 Then
-                        SectionTemp = 5
-                    End If
+                End If
+            Else
+                If SectionTemp = 3 Then
+                    SectionTemp = 5
                 End If
             End If
             If TechAssist.GridHuileTC3.Rows(0).Cells(1).Value <> "N / D" = True Then
@@ -340,10 +340,10 @@ Public Class Impression
                         ImpPage = ImpPage + 1
                         Exit Sub
                     End If
-                Else
-                    If SectionTemp = 5 Then
-                        SectionTemp = 7
-                    End If
+                End If
+            Else
+                If SectionTemp = 5 Then
+                    SectionTemp = 7
                 End If
             End If
             SectionTemp = 1

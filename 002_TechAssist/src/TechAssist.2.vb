@@ -149,6 +149,12 @@ Partial Public Class TechAssist
 
     End Sub
 
+    Private Sub ImprimerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimerToolStripMenuItem.Click
+        ' Impression enables this form again when it closes, whether it printed or not.
+        Me.Enabled = False
+        Impression.Show()
+    End Sub
+
     Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
         ' The balloon is shown only when at most two forms are open. It asks the system for a 30 s
         ' display time.
