@@ -61,7 +61,10 @@ Public Class LicenseCompagnie
                         ' ListLoading is enabled only after a new company, not after a change.
                         LicenseGes.ListLoading.Enabled = True
                     Else
-
+                        UnMoment.Close()
+                        Me.Enabled = True
+                        MessageBox.Show("Impossible de charger les données !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Me.Focus()
                     End If
                 ElseIf Temp = "MOD" Then
                     UpFichier(Application.StartupPath & "\System\Temp\Compagnie.ta", "ftp://serveur.example/License/" & Compagnie & "/Compagnie.ta")
@@ -99,7 +102,7 @@ Public Class LicenseCompagnie
     End Function
 
     Private Sub Compagnie_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If Temp = "New" Then
+        If Temp = "NEW" Then
             TextNom.ReadOnly = False
             TextCodePostale.ReadOnly = False
             TextVille.ReadOnly = False
@@ -132,6 +135,10 @@ Public Class LicenseCompagnie
             TextContactEmail.ReadOnly = False
             TextContactTel.ReadOnly = False
         End If
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     ''' <summary>

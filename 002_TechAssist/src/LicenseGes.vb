@@ -388,7 +388,7 @@ Public Class LicenseGes
                             Dim SIZE As String()
                             Dim LIMIT As String() = {"-"}
                             SIZE = TextDateActivation.Text.Split(LIMIT, StringSplitOptions.None)
-                            Dim ActiveExp As New DateTime(SIZE(0), SIZE(1), SIZE(2))
+                            Dim ActiveExp As New DateTime(SIZE(2), SIZE(1), SIZE(0))
                             GesLicDateExp = ActiveExp.AddDays(GesLicDure + 1)
                             'calcule du nombre de jours restant
                             GesLicExpiration = DateDiff(DateInterval.Day, Date.Now, GesLicDateExp)
@@ -701,7 +701,7 @@ Public Class LicenseGes
                         Dim SIZE As String()
                         Dim LIMIT As String() = {"-"}
                         SIZE = TextDateActivation.Text.Split(LIMIT, StringSplitOptions.None)
-                        Dim ActiveExp As New DateTime(SIZE(0), SIZE(1), SIZE(2))
+                        Dim ActiveExp As New DateTime(SIZE(2), SIZE(1), SIZE(0))
                         GesLicDateExp = ActiveExp.AddDays(GesLicDure + 1)
                         'calcule du nombre de jours restant
                         GesLicExpiration = DateDiff(DateInterval.Day, Date.Now, GesLicDateExp)

@@ -34,6 +34,7 @@ Public Class MessageDirCompte
                                 If Test(Ligne) = TextCompte.Text Then
 
                                     UnMoment.Close()
+                                    Me.Enabled = True
                                     MessageBox.Show("Le compte est déjà existant !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                                     'Supp Fichier
@@ -76,6 +77,8 @@ Public Class MessageDirCompte
 
                             UnMoment.Close()
                             MessageBox.Show("Le compte " & TextCompte.Text & " a été créé avec succes !", "TectAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            'Une fenêtre désactivée ne se ferme pas sous Mono
+                            Me.Enabled = True
                             Me.Close()
                             Paramêtre.Enabled = True
 

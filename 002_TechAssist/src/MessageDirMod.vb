@@ -41,6 +41,8 @@ Public Class MessageDirMod
                         End If
                         UnMoment.Close()
                         MessageBox.Show("Le compte " & TextCompte.Text & " a été modifié avec succes !", "TectAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        'Une fenêtre désactivée ne se ferme pas sous Mono
+                        Me.Enabled = True
                         Me.Close()
                         Paramêtre.Enabled = True
                         Paramêtre.Focus()
@@ -56,6 +58,11 @@ Public Class MessageDirMod
         Else
             MessageBox.Show("Remplissez toutes les cases !", "TectAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
+    End Sub
+
+    Private Sub MessageDirMod_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Paramêtre.Enabled = True
+        Paramêtre.Focus()
     End Sub
 
     Private Sub MessageDirMod_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -106,7 +106,7 @@ Public Class Paramêtre
                     If IO.File.Exists(Application.StartupPath & "\System\File\MESDIR.ta") Then
                         IO.File.Delete(Application.StartupPath & "\System\File\MESDIR.ta")
                     End If
-                Else
+                ElseIf Temp2 <> "" Then
                     MessageBox.Show("Le mot de passe est incorrecte. Vous devez avoir le bon mot de passe pour vous déconnecter.", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             End If

@@ -17,6 +17,47 @@ Partial Public Class TechAssist
 
 #End Region
 
+#Region " Évènement Messagerie des directeurs et License"
+
+    'Chargement du message des directeurs au démarrage (MESDIR.ta téléchargé par Loading)
+    Private Sub TimerLoadMesDir_Tick(sender As Object, e As EventArgs) Handles TimerLoadMesDir.Tick
+        TimerLoadMesDir.Enabled = False
+        IMGAccueilDirMes.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\System\IMG\Imp.ta"))
+        If MessageDirActivation = False Then
+            DirecteurToolStripMenuItem.Visible = False
+            TextAccueilMDDMessage.Text = "Le système de messagerie n'est pas activé. Veuillez communiquez avec la direction." & vbNewLine & vbNewLine & LicCompagnie
+        Else
+            DirecteurToolStripMenuItem.Visible = True
+            DirecteurToolStripMenuItem.Text = MessageDirNomContact
+            TechAssistTray.MessageDirAffiche(False)
+        End If
+    End Sub
+
+    'Fait clignoter l'icône d'un message important à l'accueil
+    Private Sub DirMessageFlash_Tick(sender As Object, e As EventArgs) Handles DirMessageFlash.Tick
+        If IMGAccueilDirMes.Visible Then
+            IMGAccueilDirMes.Visible = False
+        Else
+            IMGAccueilDirMes.Visible = True
+        End If
+    End Sub
+
+    Private Sub MenuMessageDesDirecteurs_Click(sender As Object, e As EventArgs) Handles MenuMessageDesDirecteurs.Click
+        TechAssistTray.MessageDirAffiche(True)
+    End Sub
+
+    Private Sub GestionDesComptesDeMessagerieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GestionDesComptesDeMessagerieToolStripMenuItem.Click
+        MessagerieGes.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub GestionDeLicenseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GestionDeLicenseToolStripMenuItem.Click
+        LicenseGes.Show()
+        Me.Hide()
+    End Sub
+
+#End Region
+
 #Region " Évènement Panel Lexique"
 
 

@@ -338,6 +338,8 @@ Partial Public Class TechAssist
         Me.Reinitialise.Interval = 1
         Me.LinkActive.Interval = 600000
         Me.DirMessageFlash.Interval = 1000
+        Me.TimerLoadMesDir.Enabled = True
+        Me.TimerLoadMesDir.Interval = 1000
         Me.IMGBack.Location = New System.Drawing.Point(0, 24)
         Me.IMGBack.Name = "IMGBack"
         Me.IMGBack.Size = New System.Drawing.Size(936, 688)

@@ -6,4 +6,76 @@ Public Class TechAssistTray
         TechAssist.Activate()
     End Sub
 
+    'Vérifie aux 5 minutes le message des directeurs du compte de messagerie
+    Private Sub TimerMessage_Tick(sender As Object, e As EventArgs) Handles TimerMessage.Tick
+        Down("http://serveur.example/TechAssist/Messagerie/" & MessageDirConnectCompte & "/MESDIR.ta", Application.StartupPath & "\System\File\MESDIR.ta")
+        MessageDirAffiche(False)
+    End Sub
+
+    'Affiche le message des directeurs (System\File\MESDIR.ta) à l'accueil; un nouveau message, ou Afficher, l'ouvre aussi dans MessageDirShow
+    Public Sub MessageDirAffiche(Afficher As Boolean)
+        Dim MESDIR As String() = Nothing
+        If IO.File.Exists(Application.StartupPath & "\System\File\MESDIR.ta") Then
+            MESDIR = IO.File.ReadAllLines(Application.StartupPath & "\System\File\MESDIR.ta")
+            'Message expiré
+            If MESDIR(3) = True Then
+                Dim date_expira As String() = MESDIR(4).Split("-"c)
+                If Date.Now >= New DateTime(date_expira(2), date_expira(1), date_expira(0), MESDIR(5), MESDIR(6), 0) Then
+                    MESDIR = Nothing
+                End If
+            End If
+        End If
+
+        If MESDIR Is Nothing Then
+            MessageDirShort = Nothing
+            TechAssist.LabelAccueilMDDDe.Text = ""
+            TechAssist.LabelAccueilMDDDate.Text = ""
+            TechAssist.LabelAccueilMDDObjet.Text = ""
+            TechAssist.TextAccueilMDDMessage.Clear()
+            TechAssist.TextAccueilMDDMessage.Text = "Vous n'avez aucun message de la part de la direction." & vbNewLine & vbNewLine & LicCompagnie
+            TechAssist.IMGAccueilDirMes.Visible = False
+            TechAssist.DirMessageFlash.Enabled = False
+            If Afficher = True Then
+                MessageBox.Show("Vous n'avez aucun message de la part de la direction.", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+            Return
+        End If
+
+        TechAssist.LabelAccueilMDDDe.Text = MESDIR(0)
+        TechAssist.LabelAccueilMDDDate.Text = MESDIR(1)
+        TechAssist.LabelAccueilMDDObjet.Text = MESDIR(2)
+        TechAssist.TextAccueilMDDMessage.Text = String.Join(Environment.NewLine, MESDIR, 9, CInt(MESDIR(8)))
+        MessageDirShort = "De :" & vbTab & MESDIR(0) & Environment.NewLine
+        MessageDirShort = MessageDirShort & "Date :" & vbTab & MESDIR(1) & Environment.NewLine
+        MessageDirShort = MessageDirShort & "Objet :" & vbTab & MESDIR(2) & Environment.NewLine & Environment.NewLine
+        If MESDIR(7) = True Then
+            TechAssist.IMGAccueilDirMes.Visible = True
+            TechAssist.DirMessageFlash.Enabled = True
+            MessageDirShort = MessageDirShort & "Message IMPORTANT !" & Environment.NewLine & Environment.NewLine
+        Else
+            TechAssist.IMGAccueilDirMes.Visible = False
+            TechAssist.DirMessageFlash.Enabled = False
+        End If
+        MessageDirShort = MessageDirShort & TechAssist.TextAccueilMDDMessage.Text
+
+        'Nouveau message : différent du dernier affiché (copie dans APPDATA)
+        Dim MESDIRAPPDATA As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\TechAssist\MESDIR.ta"
+        If Not IO.File.Exists(MESDIRAPPDATA) OrElse IO.File.ReadAllText(MESDIRAPPDATA) <> IO.File.ReadAllText(Application.StartupPath & "\System\File\MESDIR.ta") Then
+            My.Computer.FileSystem.CopyFile(Application.StartupPath & "\System\File\MESDIR.ta", MESDIRAPPDATA, True)
+            NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
+            TechAssist.TabMenu.SelectedTab = TechAssist.TabMenuAccueil
+            Afficher = True
+        End If
+
+        If Afficher = True Then
+            'Arrêté tant que MessageDirShow est ouvert (son bouton OK le relance)
+            TimerMessage.Stop()
+            MessageDirShow.Show()
+            MessageDirShow.TextMessage.Text = MessageDirShort
+            If MESDIR(7) = True Then
+                MessageDirShow.TimerImportant.Enabled = True
+            End If
+        End If
+    End Sub
+
 End Class
