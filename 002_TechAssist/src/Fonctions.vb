@@ -449,6 +449,8 @@ Module Fonctions
 
         ResultDePart = TextSource
         Try
+            ' Une liste vide (Nothing ou "") donne un fichier vide, que DecryptionFichier relit comme une liste vide
+            If ResultDePart = "" Then IO.File.WriteAllText(Fichier, "") : Return 1
             For Each caractere In ResultDePart
                 If Convert.ToString(Convert.ToInt32(caractere), 16) = "2019" Then
                     Resultat = Resultat & "27"

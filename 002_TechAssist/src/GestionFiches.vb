@@ -158,8 +158,8 @@ Public Class GestionFiches
     End Sub
     ''' <summary>
     ''' Deletes a brand. It leaves MARQUE.ta first. Its folder, with every model, year and version
-    ''' beneath it, is removed only when that write returned 1. Deleting the last brand writes Txt
-    ''' as Nothing.
+    ''' beneath it, is removed only when that write returned 1. Deleting the last brand leaves Txt
+    ''' as Nothing, which NewEncryption writes as an empty MARQUE.ta.
     ''' </summary>
     Private Sub BoutonMarqueSupp_Click(sender As Object, e As EventArgs) Handles BoutonMarqueSupp.Click
         If ListMarque.SelectedItem <> Nothing Then 'Vérifier si on a sélectionner un élément
@@ -519,6 +519,9 @@ Public Class GestionFiches
                             End If
                         Next
                         Retour = NewEncryption(Txt, Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\ANNEE.ta")
+                        Dim UpdateBD() As String = File.ReadAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta")
+                        UpdateBD(0) = "1"
+                        File.WriteAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta", UpdateBD)
                         TextAnneeDepart.Text = ""
                         TextAnneeFin.Text = ""
                     Else
@@ -677,7 +680,7 @@ Public Class GestionFiches
             Version = TextVersion.Text
             'Vérifier si le fichier "VERSION.ta" existe
             If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta") Then
-                Dim FilePossess() As String = File.ReadAllLines(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
+                Dim FilePossess As List(Of String) = DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
                 Dim Txt As String
                 For Ligne = 0 To FilePossess.Count - 1
                     If FilePossess(Ligne) = Version Then

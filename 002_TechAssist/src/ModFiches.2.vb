@@ -1,7 +1,7 @@
 Partial Public Class ModFiches
     Inherits System.Windows.Forms.Form
 
-    Private Sub ModFiches_Load(sender As Object, e As EventArgs)
+    Private Sub ModFiches_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' If MARQUE.ta is missing, every make list stays empty and nothing further can be chosen.
         If IO.File.Exists(Application.StartupPath & "\System\BD\SPEC\MARQUE.ta") Then
@@ -31,7 +31,7 @@ Partial Public Class ModFiches
         Me.Close()
     End Sub
 
-    Private Sub ModFiches_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub ModFiches_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The main form is shown again however this form closes, not only through the menu.
         TechAssist.Show()
     End Sub

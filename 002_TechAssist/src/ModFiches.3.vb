@@ -693,4 +693,28 @@ Partial Public Class ModFiches
 
     End Sub
 
+    ' Les listes des quatre onglets sont remplies de la même façon : un choix fait sur l'onglet A / C,
+    ' le choix d'une année sur l'onglet Pneu ou d'une version sur l'onglet Transmission passe par la
+    ' liste Huile, dont le gestionnaire met tous les onglets au même véhicule.
+
+    Private Sub ComboACMarque_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACMarque.SelectedIndexChanged
+        ComboHuileMarque.SelectedItem = ComboACMarque.Text
+    End Sub
+
+    Private Sub ComboACModele_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACModele.SelectedIndexChanged
+        ComboHuileModele.SelectedItem = ComboACModele.Text
+    End Sub
+
+    Private Sub ComboACAnnee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACAnnee.SelectedIndexChanged
+        ComboHuileAnnee.SelectedItem = ComboACAnnee.Text
+    End Sub
+
+    Private Sub ComboPneuAnnee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboPneuAnnee.SelectedIndexChanged
+        ComboHuileAnnee.SelectedItem = ComboPneuAnnee.Text
+    End Sub
+
+    Private Sub ComboTransVersion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboTransVersion.SelectedIndexChanged
+        ComboHuileVersion.SelectedItem = ComboTransVersion.Text
+    End Sub
+
 End Class

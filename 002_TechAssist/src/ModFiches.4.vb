@@ -9,7 +9,7 @@ Partial Public Class ModFiches
     '#######################################################################################################
     '#######################################################################################################
 
-    Private Sub TextPneuMenuImport_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextPneuMenuImport_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextPneuL.KeyPress, TextPneuF.KeyPress, TextPneuR.KeyPress
 
         'Vérification que le texte entrée est bien dans le ClavierNum ou Backspace (ASCII = 8)
         If Not ClavierNum.Contains(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
@@ -95,9 +95,8 @@ Partial Public Class ModFiches
     End Sub
 
     ''' <summary>
-    ''' This handles ControlBoutonHuile.Tick and never stops its own timer, so the four oil and
-    ''' transmission buttons follow FicheBoutonStat on every tick. ControlBoutonPneu is stopped in
-    ''' both branches.
+    ''' This handles ControlBoutonHuile.Tick: the four oil and transmission buttons follow
+    ''' FicheBoutonStat, then the timer stops itself until a selection starts it again.
     ''' </summary>
     Private Sub ControlBoutonHuTr_Tick(sender As Object, e As EventArgs) Handles ControlBoutonHuile.Tick
 
@@ -110,14 +109,14 @@ Partial Public Class ModFiches
             BoutonHuileEnr.Enabled = False
             BoutonTransImport.Enabled = False
             BoutonTransEnr.Enabled = False
-            ControlBoutonPneu.Enabled = False
+            ControlBoutonHuile.Enabled = False
         Else
             ' Sinon c'est autre chose
             BoutonHuileImport.Enabled = True
             BoutonHuileEnr.Enabled = True
             BoutonTransImport.Enabled = True
             BoutonTransEnr.Enabled = True
-            ControlBoutonPneu.Enabled = False
+            ControlBoutonHuile.Enabled = False
         End If
 
 
@@ -127,7 +126,7 @@ Partial Public Class ModFiches
     ''' Same filter as TextPneuMenuImport_KeyPress: only ClavierNum characters and backspace pass.
     ''' ClavierNum must be filled before the first key press, because Contains on Nothing throws.
     ''' </summary>
-    Private Sub TextHuileTransImport_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextHuileTransImport_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextPneuPressionAv.KeyPress, TextPneuPressionArr.KeyPress
 
         'Vérification que le texte entrée est bien dans le ClavierNum ou Backspace (ASCII = 8)
         If Not ClavierNum.Contains(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
@@ -140,7 +139,7 @@ Partial Public Class ModFiches
     ''' <summary>
     ''' Same ClavierNum and backspace filter as the other import text boxes.
     ''' </summary>
-    Private Sub TextHuileMenuImport_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextHuileMenuImport_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextACMin.KeyPress, TextACMax.KeyPress
 
         'Vérification que le texte entrée est bien dans le ClavierNum ou Backspace (ASCII = 8)
         If Not ClavierNum.Contains(e.KeyChar) And Not Asc(e.KeyChar) = 8 Then
@@ -506,4 +505,517 @@ Partial Public Class ModFiches
         End If
 
     End Sub
+
+    ' #####################################################################################################################################################
+    ' ###################################### TRANSMISSION : ENRÉGISTRER LA FICHE ##########################################################################
+    ' #####################################################################################################################################################
+
+    ''' <summary>
+    ''' Twin of BoutonHuileEnr_Click for the transmission tab: the manual, automatic, transfer case
+    ''' and differential sections of the version file take the fields' values, in the order
+    ''' ComboHuileVersion_SelectedIndexChanged reads them. The notes of the automatic section may
+    ''' change in number, so their count line and note lines are replaced together.
+    ''' </summary>
+    Private Sub BoutonTransEnr_Click(sender As Object, e As EventArgs) Handles BoutonTransEnr.Click
+
+        ' Si la version est vide alors erreur
+        If ComboTransVersion.Text = "Version" Then
+            MessageBox.Show("Aucune version n'est sélectionné !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\" + Version + ".ta") Then
+            Dim VersionList As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\" + Version + ".ta")
+            Ligne = 0
+            While Ligne <= VersionList.Count - 1
+
+                If VersionList(Ligne) = "HUILE TRANSMISSION MANUEL" Then
+                    VersionList(Ligne + 1) = TextBoxTransMTCode.Text
+                    VersionList(Ligne + 2) = TextBoxTransMTVit.Text
+                    VersionList(Ligne + 3) = TextBoxTransMTHuile.Text
+                    VersionList(Ligne + 4) = TextBoxTransMTHuileGrade.Text
+                    VersionList(Ligne + 5) = TextBoxTransMTLitre.Text
+                End If
+
+                If VersionList(Ligne) = "HUILE TRANSMISSION AUTOMATIQUE" Then
+                    VersionList(Ligne + 1) = TextTransATCode.Text
+                    VersionList(Ligne + 2) = TextTransATType.Text
+                    VersionList(Ligne + 3) = TextTransATVit.Text
+                    VersionList(Ligne + 4) = TextTransATTypeHuile.Text
+                    VersionList(Ligne + 5) = TextTransATRTL.Text
+                    VersionList(Ligne + 6) = TextTransATRTCL.Text
+                    VersionList(Ligne + 7) = TextTransATRPL.Text
+                    VersionList(Ligne + 8) = TextTransATRVL.Text
+                    VersionList(Ligne + 9) = TextTransATTempBas.Text
+                    VersionList(Ligne + 10) = TextTransATTempHaut.Text
+                    VersionList(Ligne + 11) = CheckBoxATLink.Checked.ToString
+                    VersionList(Ligne + 12) = TextTransATLink1.Text
+                    VersionList(Ligne + 13) = TextTransATLink2.Text
+                    ' Les anciennes notes sont retirées, puis les lignes de la case Note prennent leur place.
+                    VersionList.RemoveRange(Ligne + 15, CInt(VersionList(Ligne + 14)))
+                    VersionList(Ligne + 14) = TextTransATNote.Lines.Length
+                    VersionList.InsertRange(Ligne + 15, TextTransATNote.Lines)
+                End If
+
+                If VersionList(Ligne) = "HUILE BOITIER DE TRANSFERT" Then
+                    VersionList(Ligne + 1) = TextTransBT1Code.Text
+                    VersionList(Ligne + 2) = TextTransBT1Type.Text
+                    VersionList(Ligne + 3) = TextTransBT1Grade.Text
+                    VersionList(Ligne + 4) = TextTransBT1L.Text
+                    VersionList(Ligne + 5) = TextTransBT2Code.Text
+                    VersionList(Ligne + 6) = TextTransBT2Type.Text
+                    VersionList(Ligne + 7) = TextTransBT2Grade.Text
+                    VersionList(Ligne + 8) = TextTransBT2L.Text
+                    VersionList(Ligne + 9) = TextTransBT3Code.Text
+                    VersionList(Ligne + 10) = TextTransBT3Type.Text
+                    VersionList(Ligne + 11) = TextTransBT3Grade.Text
+                    VersionList(Ligne + 12) = TextTransBT3L.Text
+                End If
+
+                If VersionList(Ligne) = "HUILE DIFFERENTIEL AVANT" Then
+                    VersionList(Ligne + 1) = TextTransDiffAv1Code.Text
+                    VersionList(Ligne + 2) = TextTransDiffAv1Type.Text
+                    VersionList(Ligne + 3) = TextTransDiffAv1Grade.Text
+                    VersionList(Ligne + 4) = TextTransDiffAv1L.Text
+                    VersionList(Ligne + 5) = TextTransDiffAv2Code.Text
+                    VersionList(Ligne + 6) = TextTransDiffAv2Type.Text
+                    VersionList(Ligne + 7) = TextTransDiffAv2Grade.Text
+                    VersionList(Ligne + 8) = TextTransDiffAv2L.Text
+                    VersionList(Ligne + 9) = TextTransDiffAv3Code.Text
+                    VersionList(Ligne + 10) = TextTransDiffAv3Type.Text
+                    VersionList(Ligne + 11) = TextTransDiffAv3Grade.Text
+                    VersionList(Ligne + 12) = TextTransDiffAv3L.Text
+                End If
+
+                If VersionList(Ligne) = "HUILE DIFFERENTIEL ARRIERE" Then
+                    VersionList(Ligne + 1) = TextTransDiffArr1Code.Text
+                    VersionList(Ligne + 2) = TextTransDiffArr1Type.Text
+                    VersionList(Ligne + 3) = TextTransDiffArr1Grade.Text
+                    VersionList(Ligne + 4) = TextTransDiffArr1L.Text
+                    VersionList(Ligne + 5) = TextTransDiffArr2Code.Text
+                    VersionList(Ligne + 6) = TextTransDiffArr2Type.Text
+                    VersionList(Ligne + 7) = TextTransDiffArr2Grade.Text
+                    VersionList(Ligne + 8) = TextTransDiffArr2L.Text
+                    VersionList(Ligne + 9) = TextTransDiffArr3Code.Text
+                    VersionList(Ligne + 10) = TextTransDiffArr3Type.Text
+                    VersionList(Ligne + 11) = TextTransDiffArr3Grade.Text
+                    VersionList(Ligne + 12) = TextTransDiffArr3L.Text
+                End If
+
+                Ligne = Ligne + 1
+            End While
+
+            ' On enregistre le fichier (lignes jointes par CR LF, sans fin de ligne après la dernière)
+            Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), VersionList), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\" + Version + ".ta")
+
+            ' Message de confirmation
+            If SauvegardeStat = 0 Then
+                MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf SauvegardeStat = 1 Then
+                ' Modifie variable de mise à jour
+                Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                MiseAJour(0) = "1"
+                IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                MessageBox.Show("La fiche a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        Else
+            'Aucune Spec trouvé
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
+    ' #####################################################################################################################################################
+    ' ###################################### PNEUS : GRANDEURS ############################################################################################
+    ' #####################################################################################################################################################
+
+    ' PNEUSLIST.ta : 8 lignes par grandeur, soit la grandeur, largeur, série, diamètre, indice de
+    ' charge / vitesse, pression avant, pression arrière et complément.
+
+    Private Sub ComboPneuGrandeur_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboPneuGrandeur.SelectedIndexChanged
+
+        Pneu = ComboPneuGrandeur.Text
+
+        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta") Then
+            Dim PNEUSLIST As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
+            Ligne = 0
+            While Ligne <= PNEUSLIST.Count - 1
+                If PNEUSLIST(Ligne) = Pneu Then
+                    TextPneuL.Text = PNEUSLIST(Ligne + 1)
+                    TextPneuF.Text = PNEUSLIST(Ligne + 2)
+                    TextPneuR.Text = PNEUSLIST(Ligne + 3)
+                    TextPneuICV.Text = PNEUSLIST(Ligne + 4)
+                    TextPneuPressionAv.Text = PNEUSLIST(Ligne + 5)
+                    TextPneuPressionArr.Text = PNEUSLIST(Ligne + 6)
+                    ComboPneuO.Text = PNEUSLIST(Ligne + 7)
+                End If
+                Ligne = Ligne + 8
+            End While
+            PNEUSLIST = Nothing
+        Else
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Saves the size typed in the fields: its record replaces the record of the same size, or is
+    ''' added at the end of PNEUSLIST.ta when the size is new.
+    ''' </summary>
+    Private Sub BoutonPneuEnr_Click(sender As Object, e As EventArgs) Handles BoutonPneuEnr.Click
+
+        If TextPneuL.Text = "" Or TextPneuF.Text = "" Or TextPneuR.Text = "" Then
+            MessageBox.Show("Aucune grandeur n'est inscrite !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ' La grandeur : 225/65R17, suivie du complément s'il y en a un
+        Pneu = TextPneuL.Text + "/" + TextPneuF.Text + "R" + TextPneuR.Text
+        If Not ComboPneuO.Text = "" Then Pneu = Pneu + " " + ComboPneuO.Text
+
+        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta") Then
+            Dim PNEUSLIST As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
+            Dim Grandeur() As String = {Pneu, TextPneuL.Text, TextPneuF.Text, TextPneuR.Text, TextPneuICV.Text, TextPneuPressionAv.Text, TextPneuPressionArr.Text, ComboPneuO.Text}
+
+            ' Recherche de la grandeur : remplacée si elle existe, sinon ajoutée
+            Ligne = 0
+            While Ligne <= PNEUSLIST.Count - 1 AndAlso Not PNEUSLIST(Ligne) = Pneu
+                Ligne = Ligne + 8
+            End While
+            If Ligne <= PNEUSLIST.Count - 1 Then PNEUSLIST.RemoveRange(Ligne, 8)
+            PNEUSLIST.InsertRange(Ligne, Grandeur)
+
+            Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), PNEUSLIST), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
+
+            If SauvegardeStat = 0 Then
+                MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf SauvegardeStat = 1 Then
+                ' Modifie variable de mise à jour
+                Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                MiseAJour(0) = "1"
+                IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                If Not ComboPneuGrandeur.Items.Contains(Pneu) Then ComboPneuGrandeur.Items.Add(Pneu)
+                MessageBox.Show("La grandeur a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+            PNEUSLIST = Nothing
+        Else
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
+    Private Sub BoutonPneuSuppGrandeur_Click(sender As Object, e As EventArgs) Handles BoutonPneuSuppGrandeur.Click
+
+        If ComboPneuGrandeur.SelectedItem = Nothing Then
+            MessageBox.Show("Vous devez sélectionner une grandeur !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        Pneu = ComboPneuGrandeur.SelectedItem.ToString
+        Message = MessageBox.Show("Êtes-vous certain de vouloir supprimer la grandeur : " + Pneu + " ?", "Suppression", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If Message = vbYes Then
+            If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta") Then
+                Dim PNEUSLIST As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
+                Ligne = 0
+                While Ligne <= PNEUSLIST.Count - 1 AndAlso Not PNEUSLIST(Ligne) = Pneu
+                    Ligne = Ligne + 8
+                End While
+                If Ligne <= PNEUSLIST.Count - 1 Then PNEUSLIST.RemoveRange(Ligne, 8)
+
+                Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), PNEUSLIST), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
+
+                If SauvegardeStat = 0 Then
+                    MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ElseIf SauvegardeStat = 1 Then
+                    ' Modifie variable de mise à jour
+                    Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                    MiseAJour(0) = "1"
+                    IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                    ComboPneuGrandeur.Items.Remove(Pneu)
+                    ComboPneuGrandeur.Text = "Grandeur"
+                    BoutonPneuReset_Click(sender, e)
+                End If
+                PNEUSLIST = Nothing
+            Else
+                MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+
+    End Sub
+
+    ' #####################################################################################################################################################
+    ' ###################################### A / C : VERSIONS #############################################################################################
+    ' #####################################################################################################################################################
+
+    ' ACSPEC.ta : 6 lignes par version, soit le nom, le frigorigène, le type d'huile, les quantités
+    ' minimum et maximum en gramme et une ligne vide.
+
+    Private Sub ComboACVersion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACVersion.SelectedIndexChanged
+
+        ACVersion = ComboACVersion.Text
+
+        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta") Then
+            Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+            Ligne = 0
+            While Ligne <= ACSPEC.Count - 1
+                If ACSPEC(Ligne) = ACVersion Then
+                    TextACVersion.Text = ACSPEC(Ligne)
+                    ComboAcFrigo.Text = ACSPEC(Ligne + 1)
+                    ComboACHuile.Text = ACSPEC(Ligne + 2)
+                    TextACMin.Text = ACSPEC(Ligne + 3)
+                    TextACMax.Text = ACSPEC(Ligne + 4)
+                End If
+                Ligne = Ligne + 6
+            End While
+            ACSPEC = Nothing
+        Else
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Same as BoutonPneuEnr_Click for the A/C version named in TextACVersion.
+    ''' </summary>
+    Private Sub BoutonACEnr_Click(sender As Object, e As EventArgs) Handles BoutonACEnr.Click
+
+        If TextACVersion.Text = "" Then
+            MessageBox.Show("Aucune version n'est inscrite !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ACVersion = TextACVersion.Text
+
+        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta") Then
+            Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+            Dim VersionAC() As String = {ACVersion, ComboAcFrigo.Text, ComboACHuile.Text, TextACMin.Text, TextACMax.Text, ""}
+
+            ' Recherche de la version : remplacée si elle existe, sinon ajoutée
+            Ligne = 0
+            While Ligne <= ACSPEC.Count - 1 AndAlso Not ACSPEC(Ligne) = ACVersion
+                Ligne = Ligne + 6
+            End While
+            If Ligne <= ACSPEC.Count - 1 Then ACSPEC.RemoveRange(Ligne, 6)
+            ACSPEC.InsertRange(Ligne, VersionAC)
+
+            Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), ACSPEC), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+
+            If SauvegardeStat = 0 Then
+                MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf SauvegardeStat = 1 Then
+                ' Modifie variable de mise à jour
+                Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                MiseAJour(0) = "1"
+                IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                If Not ComboACVersion.Items.Contains(ACVersion) Then ComboACVersion.Items.Add(ACVersion)
+                MessageBox.Show("La version a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+            ACSPEC = Nothing
+        Else
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
+    End Sub
+
+    Private Sub BoutonACSuppGrandeur_Click(sender As Object, e As EventArgs) Handles BoutonACSuppGrandeur.Click
+
+        If ComboACVersion.SelectedItem = Nothing Then
+            MessageBox.Show("Vous devez sélectionner une version !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        ACVersion = ComboACVersion.SelectedItem.ToString
+        Message = MessageBox.Show("Êtes-vous certain de vouloir supprimer la version : " + ACVersion + " ?", "Suppression", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If Message = vbYes Then
+            If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta") Then
+                Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+                Ligne = 0
+                While Ligne <= ACSPEC.Count - 1 AndAlso Not ACSPEC(Ligne) = ACVersion
+                    Ligne = Ligne + 6
+                End While
+                If Ligne <= ACSPEC.Count - 1 Then ACSPEC.RemoveRange(Ligne, 6)
+
+                Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), ACSPEC), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+
+                If SauvegardeStat = 0 Then
+                    MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ElseIf SauvegardeStat = 1 Then
+                    ' Modifie variable de mise à jour
+                    Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                    MiseAJour(0) = "1"
+                    IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                    ComboACVersion.Items.Remove(ACVersion)
+                    ComboACVersion.Text = "Version"
+                    BoutonACReset_Click(sender, e)
+                End If
+                ACSPEC = Nothing
+            Else
+                MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Twin of BoutonPneuImport_Click: ACSPEC.ta of the source year replaces the current year's.
+    ''' </summary>
+    Private Sub BoutonACImport_Click(sender As Object, e As EventArgs) Handles BoutonACImport.Click
+
+        ' Source et cible de l'importation
+        AnneeSource = ComboACAnneeImport.Text.ToString
+        Annee = ComboACAnnee.SelectedItem.ToString
+
+        If AnneeSource = Annee Then
+            MessageBox.Show("L'année source de l'importation est la même que celle sélectionné !", "Importation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        ElseIf AnneeSource = "Année" Then
+            MessageBox.Show("Sélectionnez une année à importer !", "Importation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+            ' Message de confirmation
+            Message = MessageBox.Show("Êtes-vous certain de vouloir importer l'année : " + AnneeSource + " ? Cette action écrasera toutes les versions A/C enregistrées dans l'année courrante !", "Importation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If Message = vbYes Then
+                If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + AnneeSource + "\ACSPEC.ta") Then
+                    IO.File.Copy(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + AnneeSource + "\ACSPEC.ta", Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta", True)
+                    ComboACVersion.Items.Clear()
+                    ' Recherche des versions présentes + sélection de la première
+                    Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
+                    Ligne = 0
+                    While Ligne <= ACSPEC.Count - 1
+                        ComboACVersion.Items.Add(ACSPEC(Ligne))
+                        Ligne = Ligne + 6
+                    End While
+                    ACSPEC = Nothing
+
+                    If ComboACVersion.Items.Count > 0 Then
+                        ComboACVersion.SelectedIndex = 0
+                    Else
+                        ComboACVersion.Text = "Version"
+                    End If
+
+                    ' Modifie variable de mise à jour
+                    Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+                    MiseAJour(0) = "1"
+                    IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+
+                    MessageBox.Show("L'importation est complété !", "Importation", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    'Aucune Spec trouvé
+                    MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
+            End If
+        End If
+
+    End Sub
+
+    ' #####################################################################################################################################################
+    ' ###################################### CONTRÔLE DES BOUTONS ET RÉINITIALISATION #####################################################################
+    ' #####################################################################################################################################################
+
+    ''' <summary>
+    ''' Same as ControlBoutonHuTr_Tick for the tyre buttons, which follow PneuBoutonStat.
+    ''' </summary>
+    Private Sub ControlBoutonPneu_Tick(sender As Object, e As EventArgs) Handles ControlBoutonPneu.Tick
+        If PneuBoutonStat = 0 Then
+            BoutonPneuImport.Enabled = False
+            BoutonPneuEnr.Enabled = False
+            BoutonPneuSuppGrandeur.Enabled = False
+        Else
+            BoutonPneuImport.Enabled = True
+            BoutonPneuEnr.Enabled = True
+            BoutonPneuSuppGrandeur.Enabled = True
+        End If
+        ControlBoutonPneu.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Same as ControlBoutonHuTr_Tick for the A/C buttons, which follow ACBoutonStat.
+    ''' </summary>
+    Private Sub ControlBoutonAC_Tick(sender As Object, e As EventArgs) Handles ControlBoutonAC.Tick
+        If ACBoutonStat = 0 Then
+            BoutonACImport.Enabled = False
+            BoutonACEnr.Enabled = False
+            BoutonACSuppGrandeur.Enabled = False
+        Else
+            BoutonACImport.Enabled = True
+            BoutonACEnr.Enabled = True
+            BoutonACSuppGrandeur.Enabled = True
+        End If
+        ControlBoutonAC.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Like TechAssist's Reinitialise_Tick: once the make, model or year changed, or after an import,
+    ''' the values of the previous sheet are cleared from every tab, then the timer stops itself.
+    ''' </summary>
+    Private Sub Reinitialise_Tick(sender As Object, e As EventArgs) Handles Reinitialise.Tick
+        BoutonHuileReset_Click(sender, e)
+        BoutonTransReset_Click(sender, e)
+        BoutonPneuReset_Click(sender, e)
+        BoutonACReset_Click(sender, e)
+        Reinitialise.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Empties every text box, radio button and check box inside a tab, its group boxes included.
+    ''' </summary>
+    Private Sub ViderCases(Conteneur As Control)
+        For Each Controle As Control In Conteneur.Controls
+            If TypeOf Controle Is TextBox Then Controle.Text = ""
+            If TypeOf Controle Is RadioButton Then CType(Controle, RadioButton).Checked = False
+            If TypeOf Controle Is CheckBox Then CType(Controle, CheckBox).Checked = False
+            ViderCases(Controle)
+        Next
+    End Sub
+
+    Private Sub BoutonHuileReset_Click(sender As Object, e As EventArgs) Handles BoutonHuileReset.Click
+        ViderCases(TabGesFichesHuile)
+    End Sub
+
+    Private Sub BoutonTransReset_Click(sender As Object, e As EventArgs) Handles BoutonTransReset.Click
+        ViderCases(TabTrans)
+    End Sub
+
+    Private Sub BoutonPneuReset_Click(sender As Object, e As EventArgs) Handles BoutonPneuReset.Click
+        ViderCases(TabGesFichesPneus)
+        ComboPneuO.Text = ""
+    End Sub
+
+    Private Sub BoutonACReset_Click(sender As Object, e As EventArgs) Handles BoutonACReset.Click
+        ViderCases(TabGesFichesAC)
+        ComboAcFrigo.Text = ""
+        ComboACHuile.Text = ""
+    End Sub
+
+    ' Passage à la case suivante quand la case est pleine, comme pour la clé de LicenseEnr
+    Private Sub TextPneuL_TextChanged(sender As Object, e As EventArgs) Handles TextPneuL.TextChanged
+        If TextPneuL.TextLength = 3 Then TextPneuF.Focus()
+    End Sub
+    Private Sub TextPneuF_TextChanged(sender As Object, e As EventArgs) Handles TextPneuF.TextChanged
+        If TextPneuF.TextLength = 2 Then TextPneuR.Focus()
+    End Sub
+    Private Sub TextPneuR_TextChanged(sender As Object, e As EventArgs) Handles TextPneuR.TextChanged
+        If TextPneuR.TextLength = 2 Then ComboPneuO.Focus()
+    End Sub
+    Private Sub TextPneuICV_TextChanged(sender As Object, e As EventArgs) Handles TextPneuICV.TextChanged
+        If TextPneuICV.TextLength = 4 Then TextPneuPressionAv.Focus()
+    End Sub
+    Private Sub TextPneuPressionAv_TextChanged(sender As Object, e As EventArgs) Handles TextPneuPressionAv.TextChanged
+        If TextPneuPressionAv.TextLength = 2 Then TextPneuPressionArr.Focus()
+    End Sub
+
+#Region "ONGLETS MENUS"
+    ''' <summary>
+    ''' Opens GestionFiches as the main window's menu does: this form closes (which shows
+    ''' TechAssist again), GestionFiches opens and TechAssist closes.
+    ''' </summary>
+    Private Sub GestionModèleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GestionModèleToolStripMenuItem.Click
+        Me.Close()
+        GestionFiches.Show()
+        TechAssist.Close()
+    End Sub
+#End Region
 End Class

@@ -10,10 +10,9 @@ Partial Class ModFiches
 
     ''' <summary>
     ''' This is a plain Private array with no WithEvents, so it raises no events and is not a
-    ''' designer control. It stays Nothing until the form's own code assigns it, and any indexing or
-    ''' loop over it before that throws.
+    ''' designer control. It holds the digits the number boxes accept, as in GestionFiches.
     ''' </summary>
-    Private ClavierNum() As Char
+    Private ClavierNum() As Char = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "0"}
     Friend WithEvents ComboACAnneeImport As System.Windows.Forms.ComboBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ComboACVersion As System.Windows.Forms.ComboBox
