@@ -981,12 +981,15 @@ Partial Public Class ModFiches
 
     Private Sub BoutonPneuReset_Click(sender As Object, e As EventArgs) Handles BoutonPneuReset.Click
         ViderCases(TabGesFichesPneus)
+        ComboPneuO.SelectedIndex = -1
         ComboPneuO.Text = ""
     End Sub
 
     Private Sub BoutonACReset_Click(sender As Object, e As EventArgs) Handles BoutonACReset.Click
         ViderCases(TabGesFichesAC)
+        ComboAcFrigo.SelectedIndex = -1
         ComboAcFrigo.Text = ""
+        ComboACHuile.SelectedIndex = -1
         ComboACHuile.Text = ""
     End Sub
 
