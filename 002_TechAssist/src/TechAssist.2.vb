@@ -455,10 +455,10 @@ Partial Public Class TechAssist
     Private Sub ComboPneuAnnee_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboPneuAnnee.SelectedIndexChanged
         Annee = ComboPneuAnnee.Text
         If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "VERSION.ta") And File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "PNEUSLIST.ta") Then
-            ' This sync raises ComboACAnnee's handler, if it has one, before the lists below are
-            ' rebuilt.
+            ' This sync raises ComboACAnnee's and ComboHuileAnnee's handlers before the lists below
+            ' are rebuilt.
             ComboACAnnee.SelectedItem = Annee
-            ComboPneuAnnee.SelectedItem = Annee
+            ComboHuileAnnee.SelectedItem = Annee
             ComboHuileVersion.Items.Clear()
             ComboHuileVersion.Text = "Version"
             ComboPneuGrandeur.Items.Clear()
