@@ -72,6 +72,19 @@ Public Class FichesTests
                       End Function)
     End Function
 
+    ''' <summary>La fenêtre principale, montrée à la fermeture, sur ce véhicule (marque, modèle, année, version).</summary>
+    Private Shared Function Principale(ParamArray Choix() As String) As TA.TechAssist
+        Dim P = CType(Ui.Shown("TechAssist"), TA.TechAssist)
+        Assert.NotNull(P)
+        Dim Listes = {P.ComboHuileMarque, P.ComboHuileModele, P.ComboHuileAnnee, P.ComboHuileVersion}
+        For i = 0 To Choix.Length - 1
+            Dim L = Listes(i), C = Choix(i)
+            Fait(Sub() L.SelectedItem = C)
+            Assert.True(Ui.WaitFor(Function() Not P.Reinitialise.Enabled))
+        Next
+        Return P
+    End Function
+
     <Fact>
     Public Sub GestionFiches_AjouteRenommeSupprimeEtChargeUneAnnee()
         Dim F = Gestion()
@@ -117,6 +130,19 @@ Public Class FichesTests
         Assert.Equal({"GT"}, Lu("SPEC\Mazda\Mazda3\2019\VERSION.ta"))
         Assert.Equal({"GT"}, Ui.Run(Function() F.ListVersion.Items.Cast(Of String)().ToArray()))
         Assert.True(IO.File.Exists(Donnees.Chemin("System\BD\SPEC\Mazda\Mazda3\2019\GT.ta")))
+
+        ' Fermée, elle rouvre la fenêtre principale, qui montre les nouvelles entrées
+        Fait(Sub() F.Close())
+        Dim P = Principale("Mazda", "Mazda3", "2019")
+        Assert.Equal({"GT"}, Ui.Run(Function() P.ComboHuileVersion.Items.Cast(Of String)().ToArray()))
+        Ui.CloseAll()
+        F = Gestion()
+        Fait(Sub() F.ListMarque.SelectedItem = "Mazda")
+        Fait(Sub() F.BoutonMarqueSelect.PerformClick())
+        Fait(Sub() F.ListModele.SelectedItem = "Mazda3")
+        Fait(Sub() F.BoutonModeleSelect.PerformClick())
+        Choisir(F.ListAnnee, "2019")
+        Fait(Sub() F.BoutonAnneeSelect.PerformClick())
 
         ' Supprimer la seule version : VERSION.ta reste, vide
         Fait(Sub() F.ListVersion.SelectedItem = "GT")
@@ -211,6 +237,11 @@ Public Class FichesTests
         Fait(Sub() F.BoutonHuileReset.PerformClick())
         Assert.Equal("", Ui.Run(Function() F.TextHuileMot.Text & F.TextHuileGrade.Text))
         Assert.False(Ui.Run(Function() F.RadioHuileRemp2.Checked))
+        ' Fermée, elle rouvre la fenêtre principale, dont l'onglet Huiles montre les nouvelles valeurs
+        Fait(Sub() F.Close())
+        Dim P = Principale("Toyota", "Corolla", "2019", "LE 1.8L CVT")
+        Assert.Equal({"5W-30", "K314"}, Ui.Run(Function() {CStr(P.GridHuileMoteur.Rows(5).Cells(1).Value), CStr(P.GridHuileTransAuto.Rows(0).Cells(1).Value)}))
+        Assert.Equal("Note une" & Environment.NewLine & "Note deux" & Environment.NewLine & "Note trois", Ui.Run(Function() P.TextTransATNote.Text))
     End Sub
 
     <Fact>
