@@ -304,7 +304,7 @@ Public Class FichesTests
     End Sub
 
     <Fact>
-    Public Sub ModFiches_ChiffresSeulementBoutonsApresLAnneeEtRetourATechAssist()
+    Public Sub ModFiches_ChiffresSeulementBoutonsApresLAnneeEtSortie()
         Dim F = Modif()
         For Each Boite In Ui.Run(Function() {F.TextPneuL, F.TextPneuF, F.TextPneuR, F.TextPneuPressionAv, F.TextPneuPressionArr, F.TextACMin, F.TextACMax})
             Assert.True(Touche(Boite, "7"c))
@@ -328,5 +328,12 @@ Public Class FichesTests
         Fait(Sub() F.AnnulerToolStripMenuItem.PerformClick())
         Assert.Null(Ui.Shown("ModFiches"))
         Assert.NotNull(Ui.Shown("TechAssist"))
+        ' « Gestion des modèles » mène à GestionFiches, comme le menu de la fenêtre principale
+        Ui.CloseAll()
+        F = Modif()
+        Fait(Sub() F.GestionModèleToolStripMenuItem.PerformClick())
+        Assert.NotNull(Ui.Shown("GestionFiches"))
+        Assert.Null(Ui.Shown("ModFiches"))
+        Assert.Null(Ui.Shown("TechAssist"))
     End Sub
 End Class
