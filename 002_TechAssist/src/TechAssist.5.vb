@@ -19,6 +19,20 @@ Partial Public Class TechAssist
 
 #Region " Évènement Panel Lexique"
 
+    ''' <summary>
+    ''' Remplit GridAbreviation depuis System\BD\ABV\ABV.ta : trois lignes par abréviation (nom,
+    ''' description anglaise, description française).
+    ''' </summary>
+    Public Sub AbreviationActualise()
+        GridAbreviation.Rows.Clear()
+        If File.Exists(Application.StartupPath & "\System\BD\ABV\ABV.ta") Then
+            Dim Lexique As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\ABV\ABV.ta")
+            For i As Integer = 0 To Lexique.Count - 3 Step 3
+                GridAbreviation.Rows.Add(Lexique(i), Lexique(i + 1), Lexique(i + 2))
+            Next
+        End If
+    End Sub
+
 
     Private Sub ButtonLexiqueRecherche_Click(sender As Object, e As EventArgs) Handles ButtonLexiqueRecherche.Click
 
@@ -61,6 +75,56 @@ Partial Public Class TechAssist
 
 #End Region
 
+
+#Region " Évènement Onglet Bulletin de service "
+
+    ' Numéro du bulletin cliqué dans GridTSB
+    Dim TSBSelection As String
+
+    ''' <summary>
+    ''' Remplit GridTSB depuis System\BD\TSB : un numéro par ligne dans LIST.ta, et pour chacun
+    ''' &lt;numéro&gt;.ta (type, modèle, année, description, nom du document).
+    ''' </summary>
+    Public Sub TSBActualise()
+        GridTSB.Rows.Clear()
+        TSBSelection = Nothing
+        If File.Exists(Application.StartupPath & "\System\BD\TSB\LIST.ta") Then
+            For Each Numero As String In Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\LIST.ta")
+                If Numero <> "" AndAlso File.Exists(Application.StartupPath & "\System\BD\TSB\" & Numero & ".ta") Then
+                    Dim Fiche As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\" & Numero & ".ta")
+                    GridTSB.Rows.Add(Numero, Fiche(0), Fiche(1), Fiche(2), Fiche(3))
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub GridTSB_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridTSB.CellClick
+        ' On Click: on retient le bulletin de la ligne
+        If e.RowIndex >= 0 Then
+            GridTSB.Rows(e.RowIndex).Selected = True
+            TSBSelection = GridTSB.Item(0, e.RowIndex).Value
+        End If
+    End Sub
+
+    Private Sub BoutonTSBSelection_Click(sender As Object, e As EventArgs) Handles BoutonTSBSelection.Click
+        ' Le document est dans System\BD\TSB, sous le nom gardé à la dernière ligne de la fiche.
+        If TSBSelection <> Nothing AndAlso File.Exists(Application.StartupPath & "\System\BD\TSB\" & TSBSelection & ".ta") Then
+            Dim Fiche As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\" & TSBSelection & ".ta")
+            Link1 = Application.StartupPath & "\System\BD\TSB\" & Fiche(4)
+            WebTIS.Navigate(Link1)
+            TabMenu.SelectedTab = TabMenuTIS
+        Else
+            MessageBox.Show("Vous devez sélectionner un bulletin !", "Bulletin", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
+    End Sub
+
+    ' Point d'appel au chargement de la fenêtre (à joindre au Load de TechAssist).
+    Private Sub TechAssist_ChargementBD(sender As Object, e As EventArgs) Handles MyBase.Load
+        TSBActualise()
+        AbreviationActualise()
+    End Sub
+
+#End Region
 
 #Region " Évènement Onglet Dossier en Ligne "
 
