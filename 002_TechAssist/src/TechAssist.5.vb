@@ -118,12 +118,6 @@ Partial Public Class TechAssist
         End If
     End Sub
 
-    ' Point d'appel au chargement de la fenêtre (à joindre au Load de TechAssist).
-    Private Sub TechAssist_ChargementBD(sender As Object, e As EventArgs) Handles MyBase.Load
-        TSBActualise()
-        AbreviationActualise()
-    End Sub
-
 #End Region
 
 #Region " Évènement Onglet Dossier en Ligne "

@@ -67,6 +67,8 @@ Partial Public Class TechAssist
         ' Bulletins (GridTSB), abréviations (GridAbreviation) et dossiers en ligne (GridDEL) :
         ' leurs chargeurs se placent ici, après les tableaux ci-dessus.
         ' ---------------------------------------------------------------------------------------
+        TSBActualise()
+        AbreviationActualise()
 
     End Sub
 
