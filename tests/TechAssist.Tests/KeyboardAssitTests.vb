@@ -75,7 +75,7 @@ Public Class KeyboardAssitTests
         KA.Variables.UTIS = "tech1"
         KA.Variables.PTIS = "pass1"
         Dim Resultats As New List(Of String)
-        For Each Bouton In {"TISLOG", "RDINFO", "VINB", "TISPASS"}
+        For Each Nom In {"TISLOG", "RDINFO", "VINB", "TISPASS"}
             Dim Cible As Form = Nothing, T1 As TextBox = Nothing, T2 As TextBox = Nothing
             Dim Envois = 0
             Ui.Run(Sub()
@@ -95,9 +95,9 @@ Public Class KeyboardAssitTests
             XCloseDisplay(Affichage)
             Assert.True(Ui.WaitFor(Function() Form.ActiveForm Is Cible, 5))
 
-            Ui.Run(Sub() CType(Fenetre.Controls(Bouton), Button).PerformClick())
+            Ui.Run(Sub() CType(Fenetre.Controls(Nom), Button).PerformClick())
             Threading.Thread.Sleep(1000)
-            Resultats.Add(Ui.Run(Function() Bouton & ":" & T1.Text & "|" & T2.Text & "|" & Envois))
+            Resultats.Add(Ui.Run(Function() Nom & ":" & T1.Text & "|" & T2.Text & "|" & Envois))
             Ui.Run(Sub() Cible.Dispose())
         Next
         ' Connection TIS : utilisateur, Tab, mot de passe, Tab jusqu'au bouton, Entrée qui l'actionne.

@@ -34,6 +34,11 @@ Public Class WebTests
     Public Sub New()
         Donnees.Reset()
         Principale = Ui.Run(Function()
+                                ' La licence d'évaluation en mémoire, comme Loading la laisse.
+                                TA.Variables.LicNom = "Évaluation"
+                                TA.Variables.LicCompagnie = "Évaluation"
+                                TA.Variables.LicType = "0"
+                                TA.Variables.LicExpiration = "14"
                                 Dim F = TA.My.MyProject.Forms.TechAssist
                                 F.Show()
                                 Return F
