@@ -152,7 +152,7 @@ Partial Class NewCar
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(164, 247)
+        Me.ClientSize = New System.Drawing.Size(164, 260)
         Me.ControlBox = False
         Me.Controls.Add(Me.ANNULER)
         Me.Controls.Add(Me.OKB)
