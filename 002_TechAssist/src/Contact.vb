@@ -6,7 +6,7 @@ Public Class Contact
     ''' On failure the window stays open with its text, so the user can try again.
     ''' </summary>
     Private Sub BoutonEnvoyé_Click(sender As Object, e As EventArgs) Handles BoutonEnvoyé.Click
-        If TextNom.Text <> "" Or TextCompagnie.Text <> "" Or TextExpéditeur.Text <> "" Or TextMessage.Text <> "" Or ComboObjet.Text <> "" Then
+        If TextNom.Text <> "" And TextCompagnie.Text <> "" And TextExpéditeur.Text <> "" And TextMessage.Text <> "" And ComboObjet.Text <> "" Then
             ' Shown and refreshed before the blocking Send so it paints while the UI thread waits.
             UnMoment.Show()
             UnMoment.Focus()

@@ -17,6 +17,27 @@ Partial Public Class TechAssist
 
 #End Region
 
+#Region " Évènement Menu Contact "
+
+    ' Les formulaires de contact réactivent TechAssist en se fermant.
+
+    Private Sub RenneVanProductionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenneVanProductionsToolStripMenuItem.Click
+        Me.Enabled = False
+        Contact.Show()
+    End Sub
+
+    Private Sub MessageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MessageToolStripMenuItem.Click
+        Me.Enabled = False
+        ContactDir.Show()
+    End Sub
+
+    Private Sub BrisDeMatérielToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BrisDeMatérielToolStripMenuItem.Click
+        Me.Enabled = False
+        ContactDirBris.Show()
+    End Sub
+
+#End Region
+
 #Region " Évènement Panel Lexique"
 
 
