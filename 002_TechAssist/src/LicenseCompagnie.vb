@@ -50,7 +50,7 @@ Public Class LicenseCompagnie
                         ' This replaces the shared list on the server with the downloaded copy
                         ' plus the new name.
                         UpFichier(Application.StartupPath & "\System\Temp\CompagnieList.ta", "ftp://serveur.example/License/CompagnieList.ta")
-                        UpFichier(Application.StartupPath & "\System\Temp\List.ta", "ftp://serveur.example/DEL/" & Compagnie & "/List.ta")
+                        UpFichier(Application.StartupPath & "\System\Temp\List.ta", "ftp://serveur.example/DEL/" & Compagnie & "/Liste.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\Compagnie.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\LicenseList.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\CompagnieList.ta")
