@@ -15,9 +15,105 @@ Partial Public Class TechAssist
         Process.Start("http://www.editeur.example/")
     End Sub
 
+    Private Sub MenuLienTIS_Click(sender As Object, e As EventArgs) Handles MenuLienTIS.Click
+        Process.Start("https://one.tis.toyota.com/t3Portal/")
+    End Sub
+
+    ' The code names no address of their own for these three sites: they open TIS in the TIS tab.
+    Private Sub MenuLienTC_Click(sender As Object, e As EventArgs) Handles MenuLienTC.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
+    Private Sub MenuLienInfostream_Click(sender As Object, e As EventArgs) Handles MenuLienInfostream.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
+    Private Sub MenuLienToyota_Click(sender As Object, e As EventArgs) Handles MenuLienToyota.Click
+        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
+        TabMenu.SelectedTab = TabMenuTIS
+    End Sub
+
+#End Region
+
+#Region " Évènement Menu Contact "
+
+    ' Les formulaires de contact réactivent TechAssist en se fermant.
+
+    Private Sub RenneVanProductionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenneVanProductionsToolStripMenuItem.Click
+        Me.Enabled = False
+        Contact.Show()
+    End Sub
+
+    Private Sub MessageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MessageToolStripMenuItem.Click
+        Me.Enabled = False
+        ContactDir.Show()
+    End Sub
+
+    Private Sub BrisDeMatérielToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BrisDeMatérielToolStripMenuItem.Click
+        Me.Enabled = False
+        ContactDirBris.Show()
+    End Sub
+
+#End Region
+
+#Region " Évènement Messagerie des directeurs et License"
+
+    'Chargement du message des directeurs au démarrage (MESDIR.ta téléchargé par Loading)
+    Private Sub TimerLoadMesDir_Tick(sender As Object, e As EventArgs) Handles TimerLoadMesDir.Tick
+        TimerLoadMesDir.Enabled = False
+        IMGAccueilDirMes.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\System\IMG\Imp.ta"))
+        If MessageDirActivation = False Then
+            DirecteurToolStripMenuItem.Visible = False
+            TextAccueilMDDMessage.Text = "Le système de messagerie n'est pas activé. Veuillez communiquez avec la direction." & vbNewLine & vbNewLine & LicCompagnie
+        Else
+            DirecteurToolStripMenuItem.Visible = True
+            DirecteurToolStripMenuItem.Text = MessageDirNomContact
+            TechAssistTray.MessageDirAffiche(False)
+        End If
+    End Sub
+
+    'Fait clignoter l'icône d'un message important à l'accueil
+    Private Sub DirMessageFlash_Tick(sender As Object, e As EventArgs) Handles DirMessageFlash.Tick
+        If IMGAccueilDirMes.Visible Then
+            IMGAccueilDirMes.Visible = False
+        Else
+            IMGAccueilDirMes.Visible = True
+        End If
+    End Sub
+
+    Private Sub MenuMessageDesDirecteurs_Click(sender As Object, e As EventArgs) Handles MenuMessageDesDirecteurs.Click
+        TechAssistTray.MessageDirAffiche(True)
+    End Sub
+
+    Private Sub GestionDesComptesDeMessagerieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GestionDesComptesDeMessagerieToolStripMenuItem.Click
+        MessagerieGes.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub GestionDeLicenseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GestionDeLicenseToolStripMenuItem.Click
+        LicenseGes.Show()
+        Me.Hide()
+    End Sub
+
 #End Region
 
 #Region " Évènement Panel Lexique"
+
+    ''' <summary>
+    ''' Remplit GridAbreviation depuis System\BD\ABV\ABV.ta : trois lignes par abréviation (nom,
+    ''' description anglaise, description française).
+    ''' </summary>
+    Public Sub AbreviationActualise()
+        GridAbreviation.Rows.Clear()
+        If File.Exists(Application.StartupPath & "\System\BD\ABV\ABV.ta") Then
+            Dim Lexique As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\ABV\ABV.ta")
+            For i As Integer = 0 To Lexique.Count - 3 Step 3
+                GridAbreviation.Rows.Add(Lexique(i), Lexique(i + 1), Lexique(i + 2))
+            Next
+        End If
+    End Sub
 
 
     Private Sub ButtonLexiqueRecherche_Click(sender As Object, e As EventArgs) Handles ButtonLexiqueRecherche.Click
@@ -61,6 +157,50 @@ Partial Public Class TechAssist
 
 #End Region
 
+
+#Region " Évènement Onglet Bulletin de service "
+
+    ' Numéro du bulletin cliqué dans GridTSB
+    Dim TSBSelection As String
+
+    ''' <summary>
+    ''' Remplit GridTSB depuis System\BD\TSB : un numéro par ligne dans LIST.ta, et pour chacun
+    ''' &lt;numéro&gt;.ta (type, modèle, année, description, nom du document).
+    ''' </summary>
+    Public Sub TSBActualise()
+        GridTSB.Rows.Clear()
+        TSBSelection = Nothing
+        If File.Exists(Application.StartupPath & "\System\BD\TSB\LIST.ta") Then
+            For Each Numero As String In Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\LIST.ta")
+                If Numero <> "" AndAlso File.Exists(Application.StartupPath & "\System\BD\TSB\" & Numero & ".ta") Then
+                    Dim Fiche As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\" & Numero & ".ta")
+                    GridTSB.Rows.Add(Numero, Fiche(0), Fiche(1), Fiche(2), Fiche(3))
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub GridTSB_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridTSB.CellClick
+        ' On Click: on retient le bulletin de la ligne
+        If e.RowIndex >= 0 Then
+            GridTSB.Rows(e.RowIndex).Selected = True
+            TSBSelection = GridTSB.Item(0, e.RowIndex).Value
+        End If
+    End Sub
+
+    Private Sub BoutonTSBSelection_Click(sender As Object, e As EventArgs) Handles BoutonTSBSelection.Click
+        ' Le document est dans System\BD\TSB, sous le nom gardé à la dernière ligne de la fiche.
+        If TSBSelection <> Nothing AndAlso File.Exists(Application.StartupPath & "\System\BD\TSB\" & TSBSelection & ".ta") Then
+            Dim Fiche As List(Of String) = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\TSB\" & TSBSelection & ".ta")
+            Link1 = Application.StartupPath & "\System\BD\TSB\" & Fiche(4)
+            WebTIS.Navigate(Link1)
+            TabMenu.SelectedTab = TabMenuTIS
+        Else
+            MessageBox.Show("Vous devez sélectionner un bulletin !", "Bulletin", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
+    End Sub
+
+#End Region
 
 #Region " Évènement Onglet Dossier en Ligne "
 
@@ -359,6 +499,43 @@ Partial Public Class TechAssist
 
     Private Sub ButtonTTPHome_Click(sender As Object, e As EventArgs) Handles ButtonTTPHome.Click
         WebTTP.Navigate("http://editeur.example/TechAssist/SoutienWeb/")
+    End Sub
+
+    Private Sub ButtonTTPBack_Click(sender As Object, e As EventArgs) Handles ButtonTTPBack.Click
+        WebTTP.GoBack()
+    End Sub
+
+    Private Sub ButtonTTPNext_Click(sender As Object, e As EventArgs) Handles ButtonTTPNext.Click
+        WebTTP.GoForward()
+    End Sub
+
+    Private Sub ButtonTTPActualise_Click(sender As Object, e As EventArgs) Handles ButtonTTPActualise.Click
+        WebTTP.Refresh()
+    End Sub
+
+    Private Sub ButtonTTPPrint_Click(sender As Object, e As EventArgs) Handles ButtonTTPPrint.Click
+        WebTTP.ShowPrintDialog()
+    End Sub
+
+    Private Sub WebTTP_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebTTP.ProgressChanged
+        Dim _
+        progress As Integer = CInt(e.CurrentProgress),
+        maxProgress As Integer = CInt(e.MaximumProgress)
+
+        ' A maximum of 0 is taken as the end of loading, so the bar is emptied.
+        If maxProgress = 0 Then
+            TTPProgress.Value = 0
+        Else
+            On Error Resume Next
+            TTPProgress.Maximum = maxProgress
+            ' A progress above the maximum shows a full bar; negative values are never written.
+            If progress > maxProgress Then
+                progress = maxProgress
+            End If
+            If Not (progress < 0) Then
+                TTPProgress.Value = progress
+            End If
+        End If
     End Sub
 
     'Form overrides dispose to clean up the component list.
