@@ -94,7 +94,7 @@ Public Class AdminTests
         Dim Messagerie = File.ReadAllLines(Donnees.Chemin("System\FILE\MESSAGERIE.ta"))
         Ui.CloseAll()
 
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+        LicenceTests.Demarre()
         Dim Demarrage = Ui.Answer()
         Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing)
         Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())

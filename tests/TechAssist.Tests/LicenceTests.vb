@@ -10,9 +10,15 @@ Public Class LicenceTests
         Donnees.Reset()
     End Sub
 
+    ''' <summary>Lance le programme par Loading, avec la messagerie éteinte comme au lancement d'un programme neuf.</summary>
+    Public Shared Sub Demarre()
+        TA.MessageDirActivation = False
+        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+    End Sub
+
     ''' <summary>Démarre sans licence et prend l'évaluation par le bouton de LicenseEnr ; rend le message du bouton.</summary>
     Public Shared Function Evaluation() As String
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+        Demarre()
         Assert.Equal("Aucune licence n'est installé. Veuillez activer TechAssist.", Ui.Answer())
         Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
         Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
@@ -31,7 +37,7 @@ Public Class LicenceTests
         Assert.Equal("Évaluation", Registry.GetValue(Cle, "Utilisateur", Nothing))
         Ui.CloseAll()
 
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+        Demarre()
         Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing))
         Assert.Null(Ui.Shown("LicenseEnr"))
     End Sub
@@ -42,7 +48,7 @@ Public Class LicenceTests
         Ui.CloseAll()
         Registry.SetValue(Cle, "Activation", Date.Now.AddDays(-14).ToString("dd-MM-yyyy"))
 
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+        Demarre()
         Assert.StartsWith("Votre licence à expiré. Voulez-vous faire une demande de renouvellement ?", Ui.Answer(DialogResult.No))
         Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
         Assert.Null(Ui.Shown("TechAssist"))
