@@ -99,6 +99,7 @@ Public Class AdminTests
         Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing)
         Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
         Dim Refus = Ui.Answer()
+        ' Le registre émulé par Mono garde ses écritures en mémoire, par domaine : on les écrit avant de rendre la main.
         Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\RenneVan Productions\TechAssist").Flush()
         AppDomain.CurrentDomain.SetData("Resultat", {Question, CStr(Relance), String.Join("|", Messagerie), Demarrage, Refus, CStr(Ui.Shown("TechAssist") Is Nothing)})
     End Sub
@@ -206,7 +207,6 @@ Public Class AdminTests
     <Fact>
     Public Sub FichierChiffrer_OuvrirModifierEnregistrer_LeProgrammeRelitLeFichier()
         Dim Chemin = Donnees.Chemin("System\BD\SPEC\MARQUE.ta")
-        TA.NewEncryption("Toyota" & vbCrLf & "Honda", Chemin)
         Dim Fenetre = Ui.Run(Function()
                                  Dim F = TA.My.MyProject.Forms.LectureFichierChiffrer
                                  F.Show()
