@@ -74,7 +74,7 @@ Partial Class BDUpdate
         'ProgressBar
         '
         Me.ProgressBar.Location = New System.Drawing.Point(9, 44)
-        Me.ProgressBar.Maximum = 8
+        Me.ProgressBar.Maximum = 10
         Me.ProgressBar.Name = "ProgressBar"
         Me.ProgressBar.Size = New System.Drawing.Size(263, 15)
         Me.ProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Continuous
@@ -323,6 +323,7 @@ Partial Class BDUpdate
         'LabelVersionN
         '
         Me.LabelVersionN.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelVersionN.Cursor = System.Windows.Forms.Cursors.Hand
         Me.LabelVersionN.Location = New System.Drawing.Point(159, 23)
         Me.LabelVersionN.Name = "LabelVersionN"
         Me.LabelVersionN.Size = New System.Drawing.Size(100, 20)

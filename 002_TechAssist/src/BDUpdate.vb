@@ -49,7 +49,7 @@ Public Class BDUpdate
             MyStream = New StreamWriter(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
             MyStream.WriteLine(LicCompagnie)
             MyStream.WriteLine(LicNom)
-            MyStream.WriteLine(VersionBDExp)
+            MyStream.WriteLine(VersionBDNEW)
             MyStream.WriteLine(DateTime.Now.ToString("dd-MM-yyyy"))
             MyStream.WriteLine("")
 
@@ -113,10 +113,10 @@ Public Class BDUpdate
             LabelAvancement.Text = "Création d'une copie de sauvegarde"
             LabelAvancement.Refresh()
             If Not Directory.Exists(Application.StartupPath & "\System\File\BDSAUV") Then
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
+                CopieDossierIDE(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
             Else
                 SuppDossierIDE(Application.StartupPath & "\System\FILE\BDSAUV")
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
+                CopieDossierIDE(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
             End If
             Threading.Thread.Sleep(1000)
 
@@ -126,6 +126,7 @@ Public Class BDUpdate
             ProgressBar.Refresh()
             SuppDossierIDE(Application.StartupPath & "\System\BD\SPEC")
             SuppDossierIDE(Application.StartupPath & "\System\BD\TSB")
+            SuppDossierIDE(Application.StartupPath & "\System\BD\ABV")
             File.Delete(Application.StartupPath & "\System\BD\BDVER.ta")
             Threading.Thread.Sleep(1000)
             If PrepVersionErreur = 1 Then MyStream.Close() : GoTo Erreur
@@ -173,7 +174,7 @@ Public Class BDUpdate
             Exit Sub
 Erreur:
             SuppDossierIDE(Application.StartupPath & "\System\BD")
-            My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\FILE\BDSAUV", Application.StartupPath & "\System\BD")
+            CopieDossierIDE(Application.StartupPath & "\System\FILE\BDSAUV", Application.StartupPath & "\System\BD")
             LabelAvancement.Text = "Erreur"
             ProgressBar.Value = 0
             ProgressBar.Refresh()
@@ -184,6 +185,12 @@ Erreur:
             MessageBox.Show("Le serveur est présentement indisponible. Réessayer plus tard svp !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
+    End Sub
+
+    Private Sub LabelVersionN_Click(sender As Object, e As EventArgs) Handles LabelVersionN.Click
+        'Liste des modifications de la nouvelle version : BDUpdateMod réactive cette fenêtre en se fermant.
+        Me.Enabled = False
+        BDUpdateMod.Show()
     End Sub
 
     Private Sub BDUpdate_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

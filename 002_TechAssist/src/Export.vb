@@ -252,8 +252,9 @@ Public Class Export
     Private Sub ErreurUpload_Tick(sender As Object, e As EventArgs) Handles ErreurUpload.Tick
         LabelAvancement.Text = "Éffacement de la base de données du serveur ..."
         LabelAvancement.Refresh()
-        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\SPEC.ta")
-        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\TSB.ta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\SPEC.uta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\TSB.uta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\ABV.uta")
         For i As Integer = 1 To 3
             SuppDossier("ftp://updates.example/Update/BD/" & VersionBDExp)
             If ErreurUP = "OK" Then
@@ -262,10 +263,7 @@ Public Class Export
 
             If i = 3 Then
                 PrepVersionErreur = 1
-                ' The timer is left enabled, so the folder deletion is retried on the next tick
-                ' until it succeeds.
-                ErreurUpload.Enabled = True
-                Exit Sub
+                Exit For
             End If
         Next
         ProgressBar.Value = 0
@@ -273,7 +271,6 @@ Public Class Export
         LabelAvancement.Text = "Transfert cancellé !"
         LabelAvancement.Refresh()
         Process.Start(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
-        ' The timer is disabled only once the server folder is gone, which ends the retries.
         ErreurUpload.Enabled = False
     End Sub
 End Class

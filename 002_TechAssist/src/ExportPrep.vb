@@ -64,9 +64,9 @@ Public Class ExportPrep
             BoutonAnnulerPreparation.Enabled = False
             BoutonExporter.Enabled = False
 
-            ' "0.0.0" means no database version is installed yet. In that case the application
-            ' version is proposed as is, with no increment.
-            If VersionBD <> "0.0.0" Then
+            ' "0" means no database version is installed yet (Loading sets it). In that case the
+            ' application version is proposed as is, with no increment.
+            If VersionBD <> "0" Then
                 Dim S As String() = {"."}
                 Dim SS As String()
 
@@ -199,9 +199,8 @@ Public Class ExportPrep
 
                 Dim Temps As String() = IO.File.ReadAllLines(Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
 
-                ' BDLIST.ta is read two lines at a time, and only the even-indexed lines (0, 2,
-                ' 4…) are compared as version strings. The odd lines are skipped.
-                For L = 0 To Temps.Count - 1 Step 2
+                ' BDLIST.ta holds one version a line, as Export writes it: every line is compared.
+                For L = 0 To Temps.Count - 1
                     Temp = Temps(L)
                     ' The version is rebuilt as "a.b.c" so it has the same form as the server list
                     ' entries.

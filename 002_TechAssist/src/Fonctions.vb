@@ -117,7 +117,21 @@ Module Fonctions
 
     Sub CopieDossierIDE(source, dest)
         If Directory.Exists(source) Then
-            My.Computer.FileSystem.CopyDirectory(source, dest)
+            ' Hors Windows, BD\Update est un lien vers BD\UPDATE (un seul dossier, comme sous Windows) :
+            ' la copie refait le lien (vers le nom en majuscules) au lieu de copier le dossier deux fois.
+            Dim Liens = New DirectoryInfo(source).GetDirectories().Where(Function(d) (d.Attributes And FileAttributes.ReparsePoint) = FileAttributes.ReparsePoint).ToList()
+            If Liens.Count = 0 Then My.Computer.FileSystem.CopyDirectory(source, dest) : Exit Sub
+            CreeDossierIDE(dest)
+            For Each Fichier In Directory.GetFiles(source)
+                File.Copy(Fichier, Path.Combine(dest, Path.GetFileName(Fichier)))
+            Next
+            For Each Dossier In New DirectoryInfo(source).GetDirectories()
+                If Liens.Any(Function(l) l.Name = Dossier.Name) Then
+                    Process.Start(New ProcessStartInfo("ln", "-s """ & Dossier.Name.ToUpper() & """ """ & Path.Combine(dest, Dossier.Name).Replace("\", "/") & """") With {.UseShellExecute = False}).WaitForExit()
+                Else
+                    CopieDossierIDE(Dossier.FullName, Path.Combine(dest, Dossier.Name))
+                End If
+            Next
         End If
     End Sub
 

@@ -420,7 +420,7 @@ Public Class Loading
                 Dim WriterSup As New System.IO.StreamWriter(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                 WriterSup.WriteLine(LicCompagnie)
                 WriterSup.WriteLine(LicNom)
-                WriterSup.WriteLine(VersionBDExp)
+                WriterSup.WriteLine(VersionBDNEW)
                 WriterSup.WriteLine(Date.Now.ToString("dd-MM-yyyy"))
                 WriterSup.WriteLine("")
                 Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Téléchargement du fichier 1 / 4 ..."})
@@ -517,7 +517,7 @@ Public Class Loading
                         End If
                     Else
                         SuppDossierIDE(Application.StartupPath + "\System\BD")
-                        My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
+                        CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
                         Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Erreur"})
                         MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
@@ -533,7 +533,7 @@ Public Class Loading
                     Dim WriterSup As New System.IO.StreamWriter(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                     WriterSup.WriteLine(LicCompagnie)
                     WriterSup.WriteLine(LicNom)
-                    WriterSup.WriteLine(VersionBDExp)
+                    WriterSup.WriteLine(VersionBDNEW)
                     WriterSup.WriteLine(Date.Now.ToString("dd-MM-yyyy"))
                     WriterSup.WriteLine("")
                     Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Téléchargement du fichier 1 / 4 ..."})
@@ -586,10 +586,10 @@ Public Class Loading
                     Next
                     Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Création d'une copie de sauvegarde ..."})
                     If Not System.IO.Directory.Exists(Application.StartupPath + "\System\File\BDSAUV") Then
-                        My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
+                        CopieDossierIDE(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
                     Else
                         SuppDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV")
-                        My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
+                        CopieDossierIDE(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
                     End If
                     Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Préparation à l'installation ..."})
                     SuppDossierIDE(Application.StartupPath + "\System\BD\SPEC")
@@ -597,7 +597,6 @@ Public Class Loading
                     SuppDossierIDE(Application.StartupPath + "\System\BD\ABV")
                     System.IO.File.Delete(Application.StartupPath + "\System\BD\BDVER.ta")
                     'Chargement requit pour l'installation de la base de données.
-                    If PrepVersionErreur <> 1 Then
                         Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Installation de la base de données ..."})
                         If System.IO.File.Exists(Application.StartupPath + "\System\BD\UPDATE\TSB.uta") Then
                             IO.Compression.ZipFile.ExtractToDirectory((Application.StartupPath + "\System\BD\UPDATE\TSB.uta"), Application.StartupPath + "\System\BD\")
@@ -637,12 +636,11 @@ Public Class Loading
                             End If
                         Else
                             SuppDossierIDE(Application.StartupPath + "\System\BD")
-                            My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
+                            CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
                             Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Erreur"})
                             MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                         End If
-                    End If
                 End If
             End If
         End If
@@ -1049,7 +1047,7 @@ Public Class Loading
                         Dim WriterSup As New System.IO.StreamWriter(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                         WriterSup.WriteLine(LicCompagnie)
                         WriterSup.WriteLine(LicNom)
-                        WriterSup.WriteLine(VersionBDExp)
+                        WriterSup.WriteLine(VersionBDNEW)
                         WriterSup.WriteLine(Date.Now.ToString("dd-MM-yyyy"))
                         WriterSup.WriteLine("")
                         LabelChargement.Text = "Téléchargement du fichier 1 / 4 ..."
@@ -1146,7 +1144,7 @@ Public Class Loading
                                 End If
                             Else
                                 SuppDossierIDE(Application.StartupPath + "\System\BD")
-                                My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
+                                CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
                                 LabelChargement.Text = "Erreur"
                                 LabelChargement.Refresh()
                                 MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1166,7 +1164,7 @@ Public Class Loading
                             Dim WriterSup As New System.IO.StreamWriter(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                             WriterSup.WriteLine(LicCompagnie)
                             WriterSup.WriteLine(LicNom)
-                            WriterSup.WriteLine(VersionBDExp)
+                            WriterSup.WriteLine(VersionBDNEW)
                             WriterSup.WriteLine(Date.Now.ToString("dd-MM-yyyy"))
                             WriterSup.WriteLine("")
                             LabelChargement.Text = "Téléchargement du fichier 1 / 3 ..."
@@ -1211,10 +1209,10 @@ Public Class Loading
                             LabelChargement.Text = "Création d'une copie de sauvegarde ..."
                             LabelChargement.Refresh()
                             If Not System.IO.Directory.Exists(Application.StartupPath + "\System\File\BDSAUV") Then
-                                My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
+                                CopieDossierIDE(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
                             Else
                                 SuppDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV")
-                                My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
+                                CopieDossierIDE(Application.StartupPath + "\System\BD", Application.StartupPath + "\System\FILE\BDSAUV")
                             End If
                             LabelChargement.Text = "Préparation à l'installation ..."
                             LabelChargement.Refresh()
@@ -1258,7 +1256,7 @@ Public Class Loading
                                     End If
                                 Else
                                     SuppDossierIDE(Application.StartupPath + "\System\BD")
-                                    My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
+                                    CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
                                     LabelChargement.Text = "Erreur"
                                     LabelChargement.Refresh()
                                     MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -19,7 +19,7 @@ Partial Public Class TechAssist
                 Threading.Thread.Sleep(1000)
                 ' Paths are case-insensitive on Windows, so "File" and "FILE" name the same backup
                 ' folder.
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
+                CopieDossierIDE(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
                 UnMoment.Close()
                 Me.Enabled = True
                 Me.Focus()
@@ -34,7 +34,7 @@ Partial Public Class TechAssist
                 ' CopyDirectory does not overwrite existing files by default, so the old backup is
                 ' removed first.
                 SuppDossierIDE(Application.StartupPath & "\System\FILE\BDSAUV")
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
+                CopieDossierIDE(Application.StartupPath & "\System\BD", Application.StartupPath & "\System\FILE\BDSAUV")
                 UnMoment.Close()
                 Me.Enabled = True
                 Me.Focus()
@@ -58,11 +58,32 @@ Partial Public Class TechAssist
                 UnMoment.Refresh()
                 Threading.Thread.Sleep(1000)
                 SuppDossierIDE(Application.StartupPath & "\System\BD")
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\System\FILE\BDSAUV", Application.StartupPath & "\System\BD")
+                CopieDossierIDE(Application.StartupPath & "\System\FILE\BDSAUV", Application.StartupPath & "\System\BD")
                 UnMoment.Close()
                 Me.Enabled = True
                 Me.Focus()
             End If
+        End If
+    End Sub
+
+    Private Sub BaseDeDonnéesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BaseDeDonnéesToolStripMenuItem.Click
+        'BDUpdate remontre TechAssist (ou relance Loading après l'installation) en se fermant.
+        BDUpdate.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub LogicielToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogicielToolStripMenuItem.Click
+        'La vérification de la mise à jour du logiciel est celle du démarrage : Loading la refait.
+        Loading.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub InformationsSurLaBaseDeDonnéesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformationsSurLaBaseDeDonnéesToolStripMenuItem.Click
+        If File.Exists(Application.StartupPath & "\System\BD\BDVER.ta") Then
+            Dim Ligne() As String = File.ReadAllLines(Application.StartupPath & "\System\BD\BDVER.ta")
+            MessageBox.Show("Version de la B-D : " & Ligne(0) & vbNewLine & "Date de la B-D : " & Ligne(1) & vbNewLine & "Nombre de modèles : " & Ligne(2) & vbNewLine & "Nombre de TSB : " & Ligne(3) & vbNewLine & "Nombre de fichiers : " & Ligne(4), "Informations sur la base de données", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("Aucune base de données n'est installée.", "Informations sur la base de données", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
     End Sub
 End Class
