@@ -3,13 +3,11 @@
 ' saved beside TechAssist.exe as TechAssistUpdate.exe) with System\Temp\UPDATE.ta, starts it and exits.
 ' This stand-in waits until that TechAssist has exited, installs the new version's number (System\Temp\VER.ta,
 ' downloaded by TechAssist, becomes System\FILE\VER.ta; UPDATE.ta is not read) and starts TechAssist again.
-Imports System.Diagnostics
-Imports System.IO
-Imports System.Threading
 
 Module TechAssistUpdate
     Sub Main()
-        Dim Dossier As String = AppDomain.CurrentDomain.BaseDirectory
+        ' Le dossier de TechAssist, où il a mis ce programme (il le nomme avec \, que Mono garde tel quel).
+        Dim Dossier As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, "/"c))
         Dim Fin As Date = Date.Now.AddSeconds(60)
         Dim Parent As Integer = ProcessusParent()
         While Date.Now < Fin AndAlso EnCours(Parent)

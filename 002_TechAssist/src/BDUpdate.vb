@@ -173,14 +173,17 @@ Public Class BDUpdate
             End If
             Exit Sub
 Erreur:
+            'Le journal, écrit après la copie de sauvegarde, est gardé.
+            Dim Journal As String = File.ReadAllText(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
             SuppDossierIDE(Application.StartupPath & "\System\BD")
             CopieDossierIDE(Application.StartupPath & "\System\FILE\BDSAUV", Application.StartupPath & "\System\BD")
+            File.WriteAllText(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt", Journal)
             LabelAvancement.Text = "Erreur"
             ProgressBar.Value = 0
             ProgressBar.Refresh()
             LabelAvancement.Refresh()
             MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Process.Start(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
+            OuvreFichier(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
         Else
             MessageBox.Show("Le serveur est présentement indisponible. Réessayer plus tard svp !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

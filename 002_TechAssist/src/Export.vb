@@ -270,7 +270,7 @@ Public Class Export
         ProgressBar.Refresh()
         LabelAvancement.Text = "Transfert cancellé !"
         LabelAvancement.Refresh()
-        Process.Start(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
+        OuvreFichier(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
         ErreurUpload.Enabled = False
     End Sub
 End Class

@@ -435,7 +435,7 @@ Public Class ExportPrep
                 LabelPreparation.Refresh()
                 MessageBox.Show("La préparation a échoué. Le fichier LOG va ouvrir !", "Exportation", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Opens the log with whatever program Windows has set for .txt files.
-                Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+                OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
             End If
 
             UnMoment.Close()

@@ -135,6 +135,15 @@ Module Fonctions
         End If
     End Sub
 
+    'Ouvre un fichier (le journal) avec son programme. Hors Windows, Mono ne le sait pas : xdg-open le fait.
+    Sub OuvreFichier(Fichier As String)
+        Try
+            Process.Start(Fichier)
+        Catch ex As System.ComponentModel.Win32Exception
+            Process.Start("xdg-open", """" & Fichier.Replace("\", "/") & """")
+        End Try
+    End Sub
+
     Sub SuppDossierIDE(dossier)
         If Directory.Exists(dossier) Then
             My.Computer.FileSystem.DeleteDirectory(dossier, FileIO.DeleteDirectoryOption.DeleteAllContents)

@@ -361,6 +361,9 @@ Public Class Loading
             VersionBDDate = Date.Now.ToString("dd-MM-yyyy")
             VersionBDCheck = "0"
         End If
+        'Sans version sur le serveur pour ce programme, rien n'est comparé plus bas.
+        VersionTANEW = "Non vérifié"
+        VersionBDNEW = "Non vérifié"
         If ServeurStats = 2 Then
             Down("http://fenlarel.ca/TechAssist/Update/TA/" & VersionTA & "/VER.ta", Application.StartupPath + "\System\Temp\VER.ta")
             Down("http://fenlarel.ca/TechAssist/Update/BD/BDLIST.ta", Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
@@ -520,7 +523,7 @@ Public Class Loading
                         CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
                         Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Erreur"})
                         MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+                        OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                     End If
                 End If
             Else
@@ -635,11 +638,14 @@ Public Class Loading
                                 System.IO.File.Delete(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                             End If
                         Else
+                            'Le journal, écrit après la copie de sauvegarde, est gardé.
+                            Dim Journal As String = System.IO.File.ReadAllText(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                             SuppDossierIDE(Application.StartupPath + "\System\BD")
                             CopieDossierIDE(Application.StartupPath + "\System\FILE\BDSAUV", Application.StartupPath + "\System\BD")
+                            System.IO.File.WriteAllText(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt", Journal)
                             Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Erreur"})
                             MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+                            OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                         End If
                 End If
             End If
@@ -1148,7 +1154,7 @@ Public Class Loading
                                 LabelChargement.Text = "Erreur"
                                 LabelChargement.Refresh()
                                 MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+                                OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                             End If
                         End If
                         TimerLoading.Start()
@@ -1260,7 +1266,7 @@ Public Class Loading
                                     LabelChargement.Text = "Erreur"
                                     LabelChargement.Refresh()
                                     MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                    Process.Start(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+                                    OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                                 End If
                             End If
                             TimerLoading.Start()
