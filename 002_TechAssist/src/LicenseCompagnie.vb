@@ -50,7 +50,7 @@ Public Class LicenseCompagnie
                         ' This replaces the shared list on the server with the downloaded copy
                         ' plus the new name.
                         UpFichier(Application.StartupPath & "\System\Temp\CompagnieList.ta", "ftp://serveur.example/License/CompagnieList.ta")
-                        UpFichier(Application.StartupPath & "\System\Temp\List.ta", "ftp://serveur.example/DEL/" & Compagnie & "/List.ta")
+                        UpFichier(Application.StartupPath & "\System\Temp\List.ta", "ftp://serveur.example/DEL/" & Compagnie & "/Liste.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\Compagnie.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\LicenseList.ta")
                         File.Delete(Application.StartupPath & "\System\Temp\CompagnieList.ta")
@@ -61,7 +61,10 @@ Public Class LicenseCompagnie
                         ' ListLoading is enabled only after a new company, not after a change.
                         LicenseGes.ListLoading.Enabled = True
                     Else
-
+                        UnMoment.Close()
+                        Me.Enabled = True
+                        MessageBox.Show("Impossible de charger les données !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Me.Focus()
                     End If
                 ElseIf Temp = "MOD" Then
                     UpFichier(Application.StartupPath & "\System\Temp\Compagnie.ta", "ftp://serveur.example/License/" & Compagnie & "/Compagnie.ta")
@@ -99,7 +102,7 @@ Public Class LicenseCompagnie
     End Function
 
     Private Sub Compagnie_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If Temp = "New" Then
+        If Temp = "NEW" Then
             TextNom.ReadOnly = False
             TextCodePostale.ReadOnly = False
             TextVille.ReadOnly = False
@@ -132,6 +135,10 @@ Public Class LicenseCompagnie
             TextContactEmail.ReadOnly = False
             TextContactTel.ReadOnly = False
         End If
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     ''' <summary>
