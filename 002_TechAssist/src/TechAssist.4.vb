@@ -47,6 +47,13 @@ Partial Public Class TechAssist
         End If
     End Sub
 
+    Private Sub MenuBDRestauration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'La sauvegarde d'avant le démarrage (faite ici ou par une mise à jour) reste à restaurer.
+        If IO.File.Exists(Application.StartupPath & "\System\FILE\BDSAUV\BDVER.ta") Then
+            MenuBDRestauration.Text = "Restaurer la version " & File.ReadAllLines(Application.StartupPath & "\System\FILE\BDSAUV\BDVER.ta")(0) & " de la B-D"
+        End If
+    End Sub
+
     Private Sub RestaurerUnSauvegardeDeLaBDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuBDRestauration.Click
         ' A caption other than the default is set only after BDVER.ta was found in the backup.
         If MenuBDRestauration.Text <> "Restaurer un sauvegarde de la B-D" Then

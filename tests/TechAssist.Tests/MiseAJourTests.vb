@@ -62,8 +62,6 @@ Public Module MiseAJour
         Dim Ligne = File.ReadAllLines(Chemin("System\BD\BDVER.ta"))
         Ligne(0) = Serie & ".0"
         File.WriteAllLines(Chemin("System\BD\BDVER.ta"), Ligne)
-        ' ExportPrep demande une liste des TSB : vide tant que la B-D d'exemple n'en a pas.
-        If Not File.Exists(Chemin("System\BD\TSB\LIST.ta")) Then File.WriteAllText(Chemin("System\BD\TSB\LIST.ta"), "")
         TA.Fonctions.CreeDossier(Ftp & "Update/TA/", Serie & ".0")
         Envoie(Serie & ".0", "Update/TA/" & Serie & ".0/VER.ta")
         TA.Variables.VersionTA = Serie & ".0"
@@ -76,6 +74,7 @@ Public Module MiseAJour
         TA.Variables.LicCompagnie = "Évaluation"
         TA.Variables.LicType = "0"
         TA.Variables.LicExpiration = 14
+        TA.Variables.MessageDirActivation = False ' comme au lancement du programme (sans messagerie)
     End Sub
 
     ''' <summary>Ajoute une version à la fin de BDLIST.ta sur le serveur, comme Export.</summary>
@@ -253,6 +252,11 @@ Public Class MiseAJourTests
         Assert.Contains("Nouvelle" & Serie.Replace(".", ""), Marques())
         Assert.Equal(Serie & ".0", File.ReadAllLines(Chemin("System\FILE\BDSAUV\BDVER.ta"))(0))
         Assert.True(EstUnLien("System\BD\Update"))
+        ' La fenêtre principale relancée montre la nouvelle B-D, et offre de restaurer l'ancienne.
+        Dim Fenetre = Ui.Run(Function() TA.My.MyProject.Forms.TechAssist)
+        Assert.Equal("Base de données : " & Serie & ".1", Ui.Run(Function() Fenetre.StripStatusBDVER.Text))
+        Assert.Contains("Nouvelle" & Serie.Replace(".", ""), Ui.Run(Function() Fenetre.ComboHuileMarque.Items.Cast(Of String)().ToList()))
+        Assert.Equal("Restaurer la version " & Serie & ".0 de la B-D", Ui.Run(Function() Fenetre.MenuBDRestauration.Text))
     End Sub
 
     <Fact>
