@@ -3,6 +3,8 @@ Imports System.IO
 Imports System.IO.Compression
 
 Public Class Export
+    'Le journal de l'envoi, fermé aussi par ErreurUpload_Tick quand l'envoi échoue.
+    Dim Loge As StreamWriter
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         TechAssist.Show()
         Me.Close()
@@ -54,7 +56,7 @@ Public Class Export
             LabelAvancement.Refresh()
             ' The log starts with the exported version and is opened in the shell if the export is
             ' cancelled.
-            Dim Loge As New StreamWriter(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
+            Loge = New StreamWriter(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
             Loge.WriteLine(VersionBDExp)
 
             ' ZipFile.CreateFromDirectory throws IOException if the target archive exists, so
@@ -270,6 +272,7 @@ Public Class Export
         ProgressBar.Refresh()
         LabelAvancement.Text = "Transfert cancellé !"
         LabelAvancement.Refresh()
+        Loge.Close()
         OuvreFichier(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
         ErreurUpload.Enabled = False
     End Sub

@@ -175,6 +175,7 @@ Public Class ExportTests
         Assert.True(Ui.WaitFor(Function() Envoi.LabelAvancement.Text = "Transfert cancellé !", 60))
         Assert.False(Ui.Run(Function() Envoi.ErreurUpload.Enabled))
         Assert.True(Ouvert("System/BD/UPDATE/UpdateLog.txt"))
+        Assert.Equal(Serie & ".1", File.ReadAllLines(Chemin("System\BD\UPDATE\UpdateLog.txt"))(0))
         For Each Fichier In {"SPEC.uta", "TSB.uta", "ABV.uta"}
             Assert.False(File.Exists(Chemin("System\BD\UPDATE\" & Fichier)), Fichier)
         Next
