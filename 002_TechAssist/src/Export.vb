@@ -3,6 +3,8 @@ Imports System.IO
 Imports System.IO.Compression
 
 Public Class Export
+    'Le journal de l'envoi, fermé aussi par ErreurUpload_Tick quand l'envoi échoue.
+    Dim Loge As StreamWriter
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         TechAssist.Show()
         Me.Close()
@@ -54,7 +56,7 @@ Public Class Export
             LabelAvancement.Refresh()
             ' The log starts with the exported version and is opened in the shell if the export is
             ' cancelled.
-            Dim Loge As New StreamWriter(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
+            Loge = New StreamWriter(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
             Loge.WriteLine(VersionBDExp)
 
             ' ZipFile.CreateFromDirectory throws IOException if the target archive exists, so
@@ -252,8 +254,9 @@ Public Class Export
     Private Sub ErreurUpload_Tick(sender As Object, e As EventArgs) Handles ErreurUpload.Tick
         LabelAvancement.Text = "Éffacement de la base de données du serveur ..."
         LabelAvancement.Refresh()
-        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\SPEC.ta")
-        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\TSB.ta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\SPEC.uta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\TSB.uta")
+        IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\ABV.uta")
         For i As Integer = 1 To 3
             SuppDossier("ftp://updates.example/Update/BD/" & VersionBDExp)
             If ErreurUP = "OK" Then
@@ -262,18 +265,15 @@ Public Class Export
 
             If i = 3 Then
                 PrepVersionErreur = 1
-                ' The timer is left enabled, so the folder deletion is retried on the next tick
-                ' until it succeeds.
-                ErreurUpload.Enabled = True
-                Exit Sub
+                Exit For
             End If
         Next
         ProgressBar.Value = 0
         ProgressBar.Refresh()
         LabelAvancement.Text = "Transfert cancellé !"
         LabelAvancement.Refresh()
-        Process.Start(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
-        ' The timer is disabled only once the server folder is gone, which ends the retries.
+        Loge.Close()
+        OuvreFichier(Application.StartupPath & "\System\BD\UPDATE\UpdateLog.txt")
         ErreurUpload.Enabled = False
     End Sub
 End Class
