@@ -42,6 +42,7 @@ Public Class LicenseDem
                 Me.Focus()
 
                 MessageBox.Show("La demmande à été envoyé. Nous allons vous contacter par l'adresse de messagerie fournie dans les plus bref délais !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Me.Close()
             Catch ex As Exception
                 ' The wait form is closed on failure too, so it is never left open.
                 UnMoment.Close()

@@ -151,6 +151,7 @@ Public Class CourrielTests
         Assert.StartsWith("From: app@sample-studio.example" & vbLf & "To: support@sample-studio.example" & vbLf & "Subject: Demmande de license" & vbLf & "TLS: yes", Message(0))
         Assert.Contains("Demmande de license de : Jean Tremblay" & vbLf & "Pour la compagnie : Garage Essai" & vbLf & "Adresse de messagerie : jean@garage-essai.example" & vbLf & vbLf & Jeton & vbLf & vbLf & "Envoyé depuis TechAssist par Sample Studio", Message(0))
         Assert.Contains("Sample Studio", Message(1))
+        Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseDem") Is Nothing AndAlso Ui.Shown("LicenseEnr") IsNot Nothing))
     End Sub
 
     ''' <summary>
