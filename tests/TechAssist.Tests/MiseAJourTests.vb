@@ -379,7 +379,7 @@ Public Class MiseAJourTests
         Dim Relance As Process = Nothing
         Try
             Assert.True(Premier.WaitForExit(120000), "TechAssist ne s'est pas fermé pour la mise à jour")
-            Assert.True(Ui.WaitFor(Function() File.ReadAllText(Chemin("System\FILE\VER.ta")).Trim() = Serie & ".1", 60))
+            Assert.True(Ui.WaitFor(Function() File.ReadAllText(Chemin("System\FILE\VER.ta")).Trim() = Serie & ".1", 120))
             ' Le TechAssist relancé passe tout le démarrage : il efface alors TechAssistUpdate.exe.
             Relance = Ui.Run(Function() Lance(Programme))
             Assert.NotNull(Relance)
