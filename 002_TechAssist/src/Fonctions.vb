@@ -435,7 +435,7 @@ Module Fonctions
                 End If
             Next
 
-            Decryption = System.Text.Encoding.Default.GetString(ListePossibleAencrypter.ToArray)
+            Decryption = System.Text.Encoding.GetEncoding(1252).GetString(ListePossibleAencrypter.ToArray)
 
             Dim wLigne As String = Nothing
             For Each caractere In Decryption

@@ -167,7 +167,7 @@ Public Class LectureFichierChiffrer
             Next
             TextInput.Text = ""
             TextOutput.Text = ""
-            TextInput.Text = System.Text.Encoding.Default.GetString(BytesFichier.ToArray())
+            TextInput.Text = System.Text.Encoding.GetEncoding(1252).GetString(BytesFichier.ToArray())
             TextOutput.Text = Backup
         Catch ex As Exception
             MessageBox.Show("Fichier non compatible !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -336,4 +336,15 @@ Public Class FichesTests
         Assert.Null(Ui.Shown("ModFiches"))
         Assert.Null(Ui.Shown("TechAssist"))
     End Sub
+
+    ''' <summary>
+    ''' Le format .ta garde les lettres accentuées (0x10-0xFF) : écrites par NewEncryption, elles
+    ''' reviennent telles quelles, comme sous Windows.
+    ''' </summary>
+    <Fact>
+    Public Sub FormatTa_LesAccentsReviennentTelsQuels()
+        Dim Fichier = Donnees.Chemin("System\BD\SPEC\MARQUE.ta")
+        Assert.Equal(1, TA.Fonctions.NewEncryption("Citroën" & vbCrLf & "Modèle à l'été", Fichier))
+        Assert.Equal({"Citroën", "Modèle à l'été"}, Lu("SPEC\MARQUE.ta").ToArray())
+    End Sub
 End Class
