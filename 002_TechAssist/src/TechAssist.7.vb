@@ -215,116 +215,18 @@ Partial Public Class TechAssist
 
 #Region " A / C "
 
-    Private Sub ComboACMarque_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACMarque.SelectedIndexChanged
-        Reinitialise.Enabled = True
-        Marque = ComboACMarque.Text
-        Modele = Nothing
-        Annee = Nothing
-        Version = Nothing
-        If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & "LIST.ta") Then
-            ComboHuileMarque.SelectedItem = Marque
-            ComboPneuMarque.SelectedItem = Marque
-            ComboHuileModele.Items.Clear()
-            ComboHuileModele.Text = "Modèle"
-            ComboPneuModele.Items.Clear()
-            ComboPneuModele.Text = "Modèle"
-            ComboACModele.Items.Clear()
-            ComboACModele.Text = "Modèle"
-            ComboHuileAnnee.Items.Clear()
-            ComboHuileAnnee.Text = "Année"
-            ComboPneuAnnee.Items.Clear()
-            ComboPneuAnnee.Text = "Année"
-            ComboACAnnee.Items.Clear()
-            ComboACAnnee.Text = "Année"
-            ComboHuileVersion.Items.Clear()
-            ComboHuileVersion.Text = "Version"
-            ComboPneuGrandeur.Items.Clear()
-            ComboPneuGrandeur.Text = "Grandeur"
-            ComboACVersion.Items.Clear()
-            ComboACVersion.Text = "Version"
+    ' Le choix passe par la liste des huiles, dont le code remplit les listes et garde les onglets au pas.
 
-            Dim fl As Collections.Generic.List(Of String)
-            fl = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & "LIST.ta")
-            For Ligne = 0 To fl.Count - 1
-                ComboHuileModele.Items.Add(fl.Item(Ligne))
-                ComboPneuModele.Items.Add(fl.Item(Ligne))
-                ComboACModele.Items.Add(fl.Item(Ligne))
-            Next
-            fl = Nothing
-        Else
-            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+    Private Sub ComboACMarque_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACMarque.SelectedIndexChanged
+        ComboHuileMarque.SelectedItem = ComboACMarque.Text
     End Sub
 
     Private Sub ComboACModele_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACModele.SelectedIndexChanged
-        Modele = ComboACModele.Text
-        Reinitialise.Enabled = True
-        Annee = Nothing
-        Version = Nothing
-        If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & "ANNEE.ta") Then
-            ComboHuileModele.SelectedItem = Modele
-            ComboPneuModele.SelectedItem = Modele
-            ComboHuileAnnee.Items.Clear()
-            ComboHuileAnnee.Text = "Année"
-            ComboPneuAnnee.Items.Clear()
-            ComboPneuAnnee.Text = "Année"
-            ComboACAnnee.Items.Clear()
-            ComboACAnnee.Text = "Année"
-            ComboHuileVersion.Items.Clear()
-            ComboHuileVersion.Text = "Version"
-            ComboPneuGrandeur.Items.Clear()
-            ComboPneuGrandeur.Text = "Grandeur"
-            ComboACVersion.Items.Clear()
-            ComboACVersion.Text = "Version"
-
-            Dim fl As Collections.Generic.List(Of String)
-            fl = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & "ANNEE.ta")
-            For Ligne = 0 To fl.Count - 1
-                ComboHuileAnnee.Items.Insert(0, fl.Item(Ligne))
-                ComboPneuAnnee.Items.Insert(0, fl.Item(Ligne))
-                ComboACAnnee.Items.Insert(0, fl.Item(Ligne))
-            Next
-            fl = Nothing
-        Else
-            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+        ComboHuileModele.SelectedItem = ComboACModele.Text
     End Sub
 
     Private Sub ComboACAnnee_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACAnnee.SelectedIndexChanged
-        Annee = ComboACAnnee.Text
-        If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "VERSION.ta") And File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "PNEUSLIST.ta") Then
-            ComboHuileAnnee.SelectedItem = Annee
-            ComboPneuAnnee.SelectedItem = Annee
-            ComboHuileVersion.Items.Clear()
-            ComboHuileVersion.Text = "Version"
-            ComboPneuGrandeur.Items.Clear()
-            ComboPneuGrandeur.Text = "Grandeur"
-            ComboACVersion.Items.Clear()
-            ComboACVersion.Text = "Version"
-
-            Dim fl As Collections.Generic.List(Of String)
-            fl = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "VERSION.ta")
-            For Ligne = 0 To fl.Count - 1
-                ComboHuileVersion.Items.Add(fl.Item(Ligne))
-            Next
-            fl = Nothing
-
-            Dim fl1 As Collections.Generic.List(Of String)
-            fl1 = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "PNEUSLIST.ta")
-            For Ligne = 0 To fl1.Count - 1 Step 8 'Grandeurs par 8
-                ComboPneuGrandeur.Items.Add(fl1.Item(Ligne))
-            Next
-            fl1 = Nothing
-
-            Dim fl2 As Collections.Generic.List(Of String)
-            fl2 = Fonctions.DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & "ACSPEC.ta")
-            For Ligne = 0 To fl2.Count - 1 Step 6 'Grandeurs par 6
-                ComboACVersion.Items.Add(fl2.Item(Ligne))
-            Next
-            fl2 = Nothing
-        Else
-            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+        ComboHuileAnnee.SelectedItem = ComboACAnnee.Text
     End Sub
 
     Private Sub ComboACVersion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboACVersion.SelectedIndexChanged
