@@ -674,34 +674,9 @@ Partial Public Class ModFiches
         Pneu = TextPneuL.Text + "/" + TextPneuF.Text + "R" + TextPneuR.Text
         If Not ComboPneuO.Text = "" Then Pneu = Pneu + " " + ComboPneuO.Text
 
-        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta") Then
-            Dim PNEUSLIST As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
-            Dim Grandeur() As String = {Pneu, TextPneuL.Text, TextPneuF.Text, TextPneuR.Text, TextPneuICV.Text, TextPneuPressionAv.Text, TextPneuPressionArr.Text, ComboPneuO.Text}
-
-            ' Recherche de la grandeur : remplacée si elle existe, sinon ajoutée
-            Ligne = 0
-            While Ligne <= PNEUSLIST.Count - 1 AndAlso Not PNEUSLIST(Ligne) = Pneu
-                Ligne = Ligne + 8
-            End While
-            If Ligne <= PNEUSLIST.Count - 1 Then PNEUSLIST.RemoveRange(Ligne, 8)
-            PNEUSLIST.InsertRange(Ligne, Grandeur)
-
-            Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), PNEUSLIST), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
-
-            If SauvegardeStat = 0 Then
-                MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ElseIf SauvegardeStat = 1 Then
-                ' Modifie variable de mise à jour
-                Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
-                MiseAJour(0) = "1"
-                IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
-
-                If Not ComboPneuGrandeur.Items.Contains(Pneu) Then ComboPneuGrandeur.Items.Add(Pneu)
-                MessageBox.Show("La grandeur a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            End If
-            PNEUSLIST = Nothing
-        Else
-            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If ModifieEnregistrement("PNEUSLIST.ta", 8, Pneu, {Pneu, TextPneuL.Text, TextPneuF.Text, TextPneuR.Text, TextPneuICV.Text, TextPneuPressionAv.Text, TextPneuPressionArr.Text, ComboPneuO.Text}) = 1 Then
+            If Not ComboPneuGrandeur.Items.Contains(Pneu) Then ComboPneuGrandeur.Items.Add(Pneu)
+            MessageBox.Show("La grandeur a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
     End Sub
@@ -715,36 +690,46 @@ Partial Public Class ModFiches
 
         Pneu = ComboPneuGrandeur.SelectedItem.ToString
         Message = MessageBox.Show("Êtes-vous certain de vouloir supprimer la grandeur : " + Pneu + " ?", "Suppression", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If Message = vbYes Then
-            If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta") Then
-                Dim PNEUSLIST As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
-                Ligne = 0
-                While Ligne <= PNEUSLIST.Count - 1 AndAlso Not PNEUSLIST(Ligne) = Pneu
-                    Ligne = Ligne + 8
-                End While
-                If Ligne <= PNEUSLIST.Count - 1 Then PNEUSLIST.RemoveRange(Ligne, 8)
-
-                Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), PNEUSLIST), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\PNEUSLIST.ta")
-
-                If SauvegardeStat = 0 Then
-                    MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ElseIf SauvegardeStat = 1 Then
-                    ' Modifie variable de mise à jour
-                    Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
-                    MiseAJour(0) = "1"
-                    IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
-
-                    ComboPneuGrandeur.Items.Remove(Pneu)
-                    ComboPneuGrandeur.Text = "Grandeur"
-                    BoutonPneuReset_Click(sender, e)
-                End If
-                PNEUSLIST = Nothing
-            Else
-                MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
+        If Message = vbYes AndAlso ModifieEnregistrement("PNEUSLIST.ta", 8, Pneu, Nothing) = 1 Then
+            ComboPneuGrandeur.Items.Remove(Pneu)
+            ComboPneuGrandeur.Text = "Grandeur"
+            BoutonPneuReset_Click(sender, e)
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Rewrites a record file of the chosen year (PNEUSLIST.ta, ACSPEC.ta: records of Taille lines,
+    ''' each starting with its name). The record named Nom is replaced by Nouveau, which is added at
+    ''' the end when Nom is new, or removed when Nouveau is Nothing. Returns 1 once the file is written
+    ''' and the update flagged, 0 after telling the user why not.
+    ''' </summary>
+    Private Function ModifieEnregistrement(Fichier As String, Taille As Integer, Nom As String, Nouveau() As String) As Integer
+        Fichier = Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\" + Fichier
+        If Not IO.File.Exists(Fichier) Then
+            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return 0
+        End If
+
+        ' Recherche de l'enregistrement : remplacé ou retiré s'il existe, sinon ajouté
+        Dim Liste As List(Of String) = DecryptionFichier(Fichier)
+        Ligne = 0
+        While Ligne <= Liste.Count - 1 AndAlso Not Liste(Ligne) = Nom
+            Ligne = Ligne + Taille
+        End While
+        If Ligne <= Liste.Count - 1 Then Liste.RemoveRange(Ligne, Taille)
+        If Nouveau IsNot Nothing Then Liste.InsertRange(Ligne, Nouveau)
+
+        If NewEncryption(String.Join(Chr(13) + Chr(10), Liste), Fichier) = 0 Then
+            MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return 0
+        End If
+        ' Modifie variable de mise à jour
+        Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
+        MiseAJour(0) = "1"
+        IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
+        Return 1
+    End Function
 
     ' #####################################################################################################################################################
     ' ###################################### A / C : VERSIONS #############################################################################################
@@ -789,34 +774,9 @@ Partial Public Class ModFiches
 
         ACVersion = TextACVersion.Text
 
-        If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta") Then
-            Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
-            Dim VersionAC() As String = {ACVersion, ComboAcFrigo.Text, ComboACHuile.Text, TextACMin.Text, TextACMax.Text, ""}
-
-            ' Recherche de la version : remplacée si elle existe, sinon ajoutée
-            Ligne = 0
-            While Ligne <= ACSPEC.Count - 1 AndAlso Not ACSPEC(Ligne) = ACVersion
-                Ligne = Ligne + 6
-            End While
-            If Ligne <= ACSPEC.Count - 1 Then ACSPEC.RemoveRange(Ligne, 6)
-            ACSPEC.InsertRange(Ligne, VersionAC)
-
-            Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), ACSPEC), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
-
-            If SauvegardeStat = 0 Then
-                MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ElseIf SauvegardeStat = 1 Then
-                ' Modifie variable de mise à jour
-                Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
-                MiseAJour(0) = "1"
-                IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
-
-                If Not ComboACVersion.Items.Contains(ACVersion) Then ComboACVersion.Items.Add(ACVersion)
-                MessageBox.Show("La version a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            End If
-            ACSPEC = Nothing
-        Else
-            MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If ModifieEnregistrement("ACSPEC.ta", 6, ACVersion, {ACVersion, ComboAcFrigo.Text, ComboACHuile.Text, TextACMin.Text, TextACMax.Text, ""}) = 1 Then
+            If Not ComboACVersion.Items.Contains(ACVersion) Then ComboACVersion.Items.Add(ACVersion)
+            MessageBox.Show("La version a été sauvegardé !", "Sauvegarde", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
     End Sub
@@ -830,33 +790,10 @@ Partial Public Class ModFiches
 
         ACVersion = ComboACVersion.SelectedItem.ToString
         Message = MessageBox.Show("Êtes-vous certain de vouloir supprimer la version : " + ACVersion + " ?", "Suppression", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If Message = vbYes Then
-            If IO.File.Exists(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta") Then
-                Dim ACSPEC As List(Of String) = DecryptionFichier(Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
-                Ligne = 0
-                While Ligne <= ACSPEC.Count - 1 AndAlso Not ACSPEC(Ligne) = ACVersion
-                    Ligne = Ligne + 6
-                End While
-                If Ligne <= ACSPEC.Count - 1 Then ACSPEC.RemoveRange(Ligne, 6)
-
-                Dim SauvegardeStat As Integer = NewEncryption(String.Join(Chr(13) + Chr(10), ACSPEC), Application.StartupPath + "\System\BD\SPEC\" + Marque + "\" + Modele + "\" + Annee + "\ACSPEC.ta")
-
-                If SauvegardeStat = 0 Then
-                    MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ElseIf SauvegardeStat = 1 Then
-                    ' Modifie variable de mise à jour
-                    Dim MiseAJour() As String = System.IO.File.ReadAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta")
-                    MiseAJour(0) = "1"
-                    IO.File.WriteAllLines(Application.StartupPath + "\System\BD\Update\BDTypeMod.ta", MiseAJour)
-
-                    ComboACVersion.Items.Remove(ACVersion)
-                    ComboACVersion.Text = "Version"
-                    BoutonACReset_Click(sender, e)
-                End If
-                ACSPEC = Nothing
-            Else
-                MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
+        If Message = vbYes AndAlso ModifieEnregistrement("ACSPEC.ta", 6, ACVersion, Nothing) = 1 Then
+            ComboACVersion.Items.Remove(ACVersion)
+            ComboACVersion.Text = "Version"
+            BoutonACReset_Click(sender, e)
         End If
 
     End Sub
