@@ -15,11 +15,7 @@ Public Class AdminTests
         TA.LicCompagnie = "Garage h3"
         TA.LicType = "1"
         TA.MessageDirActivation = False
-        Return Ui.Run(Function()
-                          Dim F = TA.My.MyProject.Forms.TechAssist
-                          F.Show()
-                          Return F
-                      End Function)
+        Return Ui.FenetrePrincipale()
     End Function
 
     ''' <summary>Administrateur › Connection ouvre PassLogin et bloque TechAssist ; on tape le mot de passe et on clique.</summary>

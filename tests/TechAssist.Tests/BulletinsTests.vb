@@ -11,11 +11,7 @@ Public Class BulletinsTests
     End Sub
 
     Private Shared Function Ouvrir() As TA.TechAssist
-        Return Ui.Run(Function()
-                          Dim F = TA.My.MyProject.Forms.TechAssist
-                          F.Show()
-                          Return F
-                      End Function)
+        Return Ui.FenetrePrincipale()
     End Function
 
     ''' <summary>Administrateur › Gestion BD › Gestion TSB/TT, menu déverrouillé comme PassLogin le fait.</summary>

@@ -103,11 +103,7 @@ Public Class MessagerieTests
     End Function
 
     Private Shared Function Principale() As TA.TechAssist
-        Dim T = Ui.Run(Function()
-                           Dim F = TA.My.MyProject.Forms.TechAssist
-                           F.Show()
-                           Return F
-                       End Function)
+        Dim T = Ui.FenetrePrincipale()
         Assert.True(Ui.WaitFor(Function() Not T.TimerLoadMesDir.Enabled))
         Return T
     End Function

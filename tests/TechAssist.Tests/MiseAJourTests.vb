@@ -153,15 +153,6 @@ Public Module MiseAJour
         Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing, 90))
     End Sub
 
-    ''' <summary>Ouvre la fenêtre principale comme après le démarrage.</summary>
-    Public Function FenetrePrincipale() As TA.TechAssist
-        Return Ui.Run(Function()
-                          Dim F = TA.My.MyProject.Forms.TechAssist
-                          F.Show()
-                          Return F
-                      End Function)
-    End Function
-
     ''' <summary>Le serveur ne répond plus pour ce processus : ses requêtes HTTP passent par un mandataire absent.</summary>
     Public Function ServeurInjoignable() As IDisposable
         Dim Avant = WebRequest.DefaultWebProxy

@@ -82,6 +82,15 @@ Public Module Ui
         Return Run(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = Nom AndAlso f.Visible))
     End Function
 
+    ''' <summary>Montre la fenêtre principale, comme Loading une fois la licence vérifiée.</summary>
+    Public Function FenetrePrincipale() As Global.TechAssist.TechAssist
+        Return Run(Function()
+                       Dim F = Global.TechAssist.My.MyProject.Forms.TechAssist
+                       F.Show()
+                       Return F
+                   End Function)
+    End Function
+
     ''' <summary>Ferme toutes les fenêtres entre deux tests.</summary>
     Public Sub CloseAll()
         For Essai = 1 To 3
