@@ -192,6 +192,29 @@ Module Fonctions
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Newest database version on the server with the program's major.minor, as the start (Loading)
+    ''' looks for it: its BDVER.ta and ModList.ta are downloaded to System\Temp. Returns that version, or
+    ''' "Non vérifié" when the server lists none.
+    ''' </summary>
+    Function VersionBDServeur() As String
+        File.Delete(Application.StartupPath + "\System\Temp\BDVER.ta")
+        Down("http://fenlarel.ca/TechAssist/Update/BD/BDLIST.ta", Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
+        If Not File.Exists(Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta") Then Return "Non vérifié"
+        Dim VersionBDL As String() = File.ReadAllLines(Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
+        File.Delete(Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
+        For Ligne As Integer = VersionBDL.Count - 1 To 0 Step -1
+            Dim VersionSplit1 = VersionBDL(Ligne).Split(New String() {"."}, StringSplitOptions.None)
+            If VersionSplit1.Count = 3 AndAlso VersionSplit1(0) = VersionTASplit1 And VersionSplit1(1) = VersionTASplit2 Then
+                Down("http://fenlarel.ca/TechAssist/Update/BD/" & VersionBDL(Ligne) & "/BDVER.ta", Application.StartupPath + "\System\Temp\BDVER.ta")
+                Down("http://fenlarel.ca/TechAssist/Update/BD/" & VersionBDL(Ligne) & "/ModList.ta", Application.StartupPath + "\System\Temp\ModList.ta")
+                Exit For
+            End If
+        Next
+        If Not File.Exists(Application.StartupPath + "\System\Temp\BDVER.ta") Then Return "Non vérifié"
+        Return File.ReadAllLines(Application.StartupPath + "\System\Temp\BDVER.ta")(0)
+    End Function
+
 #End Region
 
 #Region "UPLOAD"

@@ -106,24 +106,9 @@ Partial Public Class TechAssist
         VersionBDNEW = "Non vérifié"
         If ServeurStats = 2 Then
             File.Delete(Application.StartupPath + "\System\Temp\VER.ta")
-            File.Delete(Application.StartupPath + "\System\Temp\BDVER.ta")
             Down("http://fenlarel.ca/TechAssist/Update/TA/" & VersionTA & "/VER.ta", Application.StartupPath + "\System\Temp\VER.ta")
-            Down("http://fenlarel.ca/TechAssist/Update/BD/BDLIST.ta", Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
-            If File.Exists(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta") Then
-                ' La plus récente version de la base de données de même majeure.mineure que le
-                ' programme, en partant de la fin de la liste
-                Dim VersionBDL As String() = File.ReadAllLines(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta")
-                For Ligne = VersionBDL.Count - 1 To 0 Step -1
-                    Dim VersionSplit1 = VersionBDL(Ligne).Split(New String() {"."}, StringSplitOptions.None)
-                    If VersionSplit1.Count = 3 AndAlso VersionSplit1(0) = VersionTASplit1 And VersionSplit1(1) = VersionTASplit2 Then
-                        Down("http://fenlarel.ca/TechAssist/Update/BD/" & VersionBDL(Ligne) & "/BDVER.ta", Application.StartupPath + "\System\Temp\BDVER.ta")
-                        Exit For
-                    End If
-                Next
-                File.Delete(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta")
-            End If
             If File.Exists(Application.StartupPath + "\System\Temp\VER.ta") Then VersionTANEW = File.ReadAllLines(Application.StartupPath + "\System\Temp\VER.ta")(0)
-            If File.Exists(Application.StartupPath + "\System\Temp\BDVER.ta") Then VersionBDNEW = File.ReadAllLines(Application.StartupPath + "\System\Temp\BDVER.ta")(0)
+            VersionBDNEW = VersionBDServeur()
         End If
         AccueilInfoAffiche()
         Me.Enabled = True
