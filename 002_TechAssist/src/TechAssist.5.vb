@@ -20,17 +20,7 @@ Partial Public Class TechAssist
     End Sub
 
     ' The code names no address of their own for these three sites: they open TIS in the TIS tab.
-    Private Sub MenuLienTC_Click(sender As Object, e As EventArgs) Handles MenuLienTC.Click
-        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
-        TabMenu.SelectedTab = TabMenuTIS
-    End Sub
-
-    Private Sub MenuLienInfostream_Click(sender As Object, e As EventArgs) Handles MenuLienInfostream.Click
-        WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
-        TabMenu.SelectedTab = TabMenuTIS
-    End Sub
-
-    Private Sub MenuLienToyota_Click(sender As Object, e As EventArgs) Handles MenuLienToyota.Click
+    Private Sub MenuLienTC_Click(sender As Object, e As EventArgs) Handles MenuLienTC.Click, MenuLienInfostream.Click, MenuLienToyota.Click
         WebTIS.Navigate("https://one.tis.toyota.com/t3Portal/")
         TabMenu.SelectedTab = TabMenuTIS
     End Sub
