@@ -60,8 +60,9 @@ Public Class PassLogin
                 Message = MessageBox.Show("Voulez-vous vraiment réinitialiser TechAssist ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
                     My.Computer.Registry.CurrentUser.DeleteSubKey("Software\RenneVan Productions\TechAssist")
-                    My.Computer.Registry.CurrentUser.CreateSubKey("Software\RenneVan Productions\TechAssist")
-                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RenneVan Productions\TechAssist", "ResetApp", "1")
+                    Dim CleReset = My.Computer.Registry.CurrentUser.CreateSubKey("Software\RenneVan Productions\TechAssist")
+                    CleReset.SetValue("ResetApp", "1")
+                    CleReset.Close()
                     Dim myFileMessagerie As New System.IO.StreamWriter(Application.StartupPath & "\System\FILE\MESSAGERIE.ta")
                     myFileMessagerie.WriteLine("False")
                     myFileMessagerie.WriteLine("0")
@@ -155,8 +156,9 @@ Public Class PassLogin
                 Message = MessageBox.Show("Voulez-vous vraiment réinitialiser TechAssist ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
                     My.Computer.Registry.CurrentUser.DeleteSubKey("Software\RenneVan Productions\TechAssist")
-                    My.Computer.Registry.CurrentUser.CreateSubKey("Software\RenneVan Productions\TechAssist")
-                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RenneVan Productions\TechAssist", "ResetApp", "1")
+                    Dim CleReset = My.Computer.Registry.CurrentUser.CreateSubKey("Software\RenneVan Productions\TechAssist")
+                    CleReset.SetValue("ResetApp", "1")
+                    CleReset.Close()
                     Application.Restart()
                 End If
             ElseIf TextPass.Text = "EXIT" Then

@@ -87,6 +87,9 @@ Public Class AdminTests
                 End Sub)
         Dim Question = Ui.Answer(DialogResult.Yes)
         Ui.WaitFor(Function() Relance, 10)
+        ' Ce que lirait le TechAssist relancé, un autre processus : le fichier du registre émulé, sans écriture du test.
+        Dim Cle = Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".mono/registry/CurrentUser/software/rennevan productions/techassist/values.xml")
+        Dim SurDisque = If(File.Exists(Cle), File.ReadAllText(Cle), "")
         Dim Messagerie = File.ReadAllLines(Donnees.Chemin("System\FILE\MESSAGERIE.ta"))
         Ui.CloseAll()
 
@@ -97,7 +100,7 @@ Public Class AdminTests
         Dim Refus = Ui.Answer()
         ' Le registre émulé par Mono garde ses écritures en mémoire, par domaine : on les écrit avant de rendre la main.
         Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\RenneVan Productions\TechAssist").Flush()
-        AppDomain.CurrentDomain.SetData("Resultat", {Question, CStr(Relance), String.Join("|", Messagerie), Demarrage, Refus, CStr(Ui.Shown("TechAssist") Is Nothing)})
+        AppDomain.CurrentDomain.SetData("Resultat", {Question, CStr(Relance), String.Join("|", Messagerie), Demarrage, Refus, CStr(Ui.Shown("TechAssist") Is Nothing), SurDisque})
     End Sub
 
     <Fact>
@@ -109,6 +112,7 @@ Public Class AdminTests
         Assert.StartsWith("Aucune licence n'est installé car TechAssist a été réinitialisé.", R(3))
         Assert.StartsWith("Licence évaluation indisponible lorsque TechAssist est réinitialisé !", R(4))
         Assert.Equal("True", R(5))
+        Assert.Matches("name=""ResetApp""[^>]*>1<", R(6))
     End Sub
 
     Private Shared Sub ScenarioQuitter()
