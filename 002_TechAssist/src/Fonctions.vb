@@ -135,7 +135,7 @@ Module Fonctions
         End If
     End Sub
 
-    'Ouvre un fichier (le journal) avec son programme. Hors Windows, Mono ne le sait pas : xdg-open le fait.
+    'Ouvre un fichier (le journal) avec son programme, ou une adresse dans le navigateur. Hors Windows, Mono ne le sait pas : xdg-open le fait.
     Sub OuvreFichier(Fichier As String)
         Try
             Process.Start(Fichier)

@@ -5,7 +5,7 @@ Imports System.Text
 
 Public Class LectureFichierChiffrer
     Dim FichierSource As New OpenFileDialog
-    Dim FichierEnrégistrement As New OpenFileDialog
+    Dim FichierEnrégistrement As New SaveFileDialog
     Private Sub OuvrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OuvrirToolStripMenuItem.Click
         Try
 

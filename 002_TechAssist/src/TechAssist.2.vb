@@ -156,12 +156,16 @@ Partial Public Class TechAssist
     End Sub
 
     Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
-        ' The balloon is shown only when at most two forms are open. It asks the system for a 30 s
+        Me.Close()
+    End Sub
+
+    Private Sub TechAssist_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The balloon is shown only when the user closes this window (Fichier › Quitter or its close box,
+        ' not Application.Exit or a restart) with at most two forms open. It asks the system for a 30 s
         ' display time.
-        If Application.OpenForms.Count < 2 Or Application.OpenForms.Count = 2 Then
+        If e.CloseReason = CloseReason.UserClosing AndAlso (Application.OpenForms.Count < 2 Or Application.OpenForms.Count = 2) Then
             TechAssistTray.NotifyIcon.ShowBalloonTip(30000, "TechAssist", "La messagerie TechAssist est toujours active. Pour réouvrir TechAssist, double cliquer ici !", ToolTipIcon.Info)
         End If
-        Me.Close()
     End Sub
 
     Private Sub GestionFichesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuGestionFiches.Click
@@ -191,9 +195,9 @@ Partial Public Class TechAssist
     End Sub
 
     Private Sub BoutonTisNavigateur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonTisNavigateur.Click
-        ' Process.Start with a URL opens it in the default browser, outside the embedded WebTIS
+        ' OuvreFichier opens the address in the default browser, outside the embedded WebTIS
         ' control.
-        Process.Start("https://one.tis.toyota.com/t3Portal/")
+        OuvreFichier("https://one.tis.toyota.com/t3Portal/")
     End Sub
 
     Private Sub BoutonTisImprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonTisImprimer.Click
@@ -210,8 +214,8 @@ Partial Public Class TechAssist
     End Sub
 
     Private Sub BoutonTisLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonTisLink.Click
-        ' The page currently shown in WebTIS is opened in the default browser.
-        Process.Start(WebTIS.Url.ToString())
+        ' The page currently shown in WebTIS is opened in the default browser; with no page, nothing.
+        If WebTIS.Url IsNot Nothing Then OuvreFichier(WebTIS.Url.ToString())
     End Sub
 
     Private Sub WebTIS_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebTIS.ProgressChanged

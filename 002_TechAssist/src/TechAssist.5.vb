@@ -12,11 +12,11 @@ Partial Public Class TechAssist
 #Region " Évènement Menu Liens"
 
     Private Sub MenuLienTTP_Click(sender As Object, e As EventArgs) Handles MenuLienTTP.Click
-        Process.Start("http://www.editeur.example/")
+        OuvreFichier("http://www.editeur.example/")
     End Sub
 
     Private Sub MenuLienTIS_Click(sender As Object, e As EventArgs) Handles MenuLienTIS.Click
-        Process.Start("https://one.tis.toyota.com/t3Portal/")
+        OuvreFichier("https://one.tis.toyota.com/t3Portal/")
     End Sub
 
     ' The code names no address of their own for these three sites: they open TIS in the TIS tab.

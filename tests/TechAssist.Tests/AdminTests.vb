@@ -194,14 +194,14 @@ Public Class AdminTests
         Assert.True(Ui.Run(Function() P.Enabled))
     End Sub
 
-    ''' <summary>L'utilisateur tape le chemin dans la boîte d'ouverture de fichier et clique sur Ouvrir.</summary>
+    ''' <summary>L'utilisateur tape le chemin dans la boîte de fichier et clique sur Ouvrir ou Enrégistrer.</summary>
     Private Shared Sub ChoisirFichier(Boite As FileDialog, Chemin As String)
         Dim Champ = Function(Nom As String) GetType(FileDialog).GetField(Nom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Boite)
         Assert.True(Ui.WaitFor(Function() CType(Champ("openSaveButton"), Button).Visible))
-        Ui.Run(Sub()
-                   CType(Champ("fileNameComboBox"), ComboBox).Text = Chemin
-                   CType(Champ("openSaveButton"), Button).PerformClick()
-               End Sub)
+        Ui.Post(Sub()
+                    CType(Champ("fileNameComboBox"), ComboBox).Text = Chemin
+                    CType(Champ("openSaveButton"), Button).PerformClick()
+                End Sub)
     End Sub
 
     <Fact>
@@ -223,6 +223,13 @@ Public Class AdminTests
                    Fenetre.EnrégistrerToolStripMenuItem.PerformClick()
                End Sub)
         Assert.Equal({"Toyota", "Honda", "Mazda"}, TA.DecryptionFichier(Chemin))
+
+        ' Enrégistrer sous : un fichier qui n'existe pas encore.
+        Dim Nouveau = Donnees.Chemin("System\BD\SPEC\Nouveau.ta")
+        Ui.Post(Sub() Fenetre.EnrégistrerSousToolStripMenuItem.PerformClick())
+        ChoisirFichier(GetType(TA.LectureFichierChiffrer).GetField("FichierEnrégistrement", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Fenetre), Nouveau)
+        Assert.True(Ui.WaitFor(Function() File.Exists(Nouveau), 5))
+        Assert.Equal({"Toyota", "Honda", "Mazda"}, Ui.Run(Function() TA.DecryptionFichier(Nouveau)))
     End Sub
 
     <Fact>

@@ -77,12 +77,16 @@ Public Class WebTests
     End Sub
 
     <Fact>
-    Public Sub LiensSansAdresse_OuvrentTISDansLOngletTIS()
+    Public Sub Liens_SansAdresseOuvrentTISDansLOngletTIS_LesAutresLeNavigateurSansArreterTechAssist()
         For Each Lien In Ui.Run(Function() {Principale.MenuLienTC, Principale.MenuLienInfostream, Principale.MenuLienToyota})
             Ui.Run(Sub() Principale.TabMenu.SelectedIndex = 0)
             Ui.Run(Sub() Lien.PerformClick())
             Assert.Equal("TabMenuTIS", Ui.Run(Function() Principale.TabMenu.SelectedTab.Name))
         Next
+        ' ? › TIS passe par xdg-open ; sans page dans WebTIS (pas de moteur sous Mono), "Ouvrir la page" n'ouvre rien.
+        Ui.Run(Sub() Principale.MenuLienTIS.PerformClick())
+        Ui.Run(Sub() Principale.BoutonTisLink.PerformClick())
+        Assert.True(Ui.Run(Function() Principale.Visible))
     End Sub
 
     <Fact>
