@@ -372,8 +372,8 @@ Public Class MiseAJourTests
             Assert.True(Premier.WaitForExit(120000), "TechAssist ne s'est pas fermé pour la mise à jour")
             Assert.True(Ui.WaitFor(Function() File.ReadAllText(Chemin("System\FILE\VER.ta")).Trim() = Serie & ".1", 120))
             ' Le TechAssist relancé passe tout le démarrage : il efface alors TechAssistUpdate.exe.
-            Relance = Ui.Run(Function() Lance(Programme))
-            Assert.NotNull(Relance)
+            Assert.True(Ui.WaitFor(Function() Lance(Programme) IsNot Nothing, 60), "TechAssist n'a pas été relancé")
+            Relance = Lance(Programme)
             Assert.True(Ui.WaitFor(Function() Not File.Exists(Chemin("TechAssistUpdate.exe")), 120))
         Finally
             If Not Premier.HasExited Then Premier.Kill()
