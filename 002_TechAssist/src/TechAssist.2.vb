@@ -274,25 +274,13 @@ Partial Public Class TechAssist
         ÉxécutionAux15MintesToolStripMenuItem.Enabled = LinkActive.Enabled
     End Sub
 
-    Private Sub ÉxécutionAux5MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux5MintesToolStripMenuItem.Click
-        LinkActive.Interval = 300000
-        ÉxécutionAux5MintesToolStripMenuItem.Checked = True
-        ÉxécutionAux10MintesToolStripMenuItem.Checked = False
-        ÉxécutionAux15MintesToolStripMenuItem.Checked = False
-    End Sub
-
-    Private Sub ÉxécutionAux10MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux10MintesToolStripMenuItem.Click
-        LinkActive.Interval = 600000
-        ÉxécutionAux5MintesToolStripMenuItem.Checked = False
-        ÉxécutionAux10MintesToolStripMenuItem.Checked = True
-        ÉxécutionAux15MintesToolStripMenuItem.Checked = False
-    End Sub
-
-    Private Sub ÉxécutionAux15MintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux15MintesToolStripMenuItem.Click
-        LinkActive.Interval = 900000
-        ÉxécutionAux5MintesToolStripMenuItem.Checked = False
-        ÉxécutionAux10MintesToolStripMenuItem.Checked = False
-        ÉxécutionAux15MintesToolStripMenuItem.Checked = True
+    ''' <summary>Chooses the anti-logout interval: 5, 10 or 15 minutes, the chosen item alone checked.</summary>
+    Private Sub ÉxécutionAuxMintesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉxécutionAux5MintesToolStripMenuItem.Click, ÉxécutionAux10MintesToolStripMenuItem.Click, ÉxécutionAux15MintesToolStripMenuItem.Click
+        Dim Choix = {ÉxécutionAux5MintesToolStripMenuItem, ÉxécutionAux10MintesToolStripMenuItem, ÉxécutionAux15MintesToolStripMenuItem}
+        LinkActive.Interval = 300000 * (Array.IndexOf(Choix, sender) + 1)
+        For Each Item In Choix
+            Item.Checked = Item Is sender
+        Next
     End Sub
 
     ''' <summary>
