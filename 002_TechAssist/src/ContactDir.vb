@@ -15,9 +15,9 @@ Public Class ContactDir
             ' server answers or fails.
             UnMoment.Refresh()
 
+            Dim mailServer As SmtpClient = New SmtpClient("mail.contact.example")
+            Dim mailMessage As MailMessage = New MailMessage
             Try
-                Dim mailServer As SmtpClient = New SmtpClient("mail.contact.example")
-                Dim mailMessage As MailMessage = New MailMessage
                 mailServer.UseDefaultCredentials = False
                 mailServer.Credentials = New System.Net.NetworkCredential("support@contact.example", "YOUR_SMTP_PASSWORD")
                 mailServer.Port = 26
@@ -43,6 +43,9 @@ Public Class ContactDir
                 UnMoment.Close()
                 Me.Focus()
                 MessageBox.Show("L'envoie de la demmande a échoué !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                mailMessage.Dispose()
+                mailServer.Dispose()
             End Try
         Else
             MessageBox.Show("Remplissez toutes les cases s'il vous plais !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Warning)
