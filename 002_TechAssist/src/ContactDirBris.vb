@@ -9,9 +9,9 @@ Public Class ContactDirBris
             ' Refresh paints UnMoment now, since Send below blocks the UI thread and no paint
             ' messages run until it returns.
             UnMoment.Refresh()
+            Dim Client As New Net.Mail.SmtpClient("smtp.tools.example")
+            Dim Message As Net.Mail.MailMessage = Nothing
             Try
-                Dim Client As New Net.Mail.SmtpClient("smtp.tools.example")
-                Dim Message As New Net.Mail.MailMessage
                 Client.UseDefaultCredentials = False
                 Client.Credentials = New System.Net.NetworkCredential("envoi@tools.example", "YOUR_SMTP_PASSWORD")
                 Client.Port = 26
@@ -42,6 +42,9 @@ Public Class ContactDirBris
                 UnMoment.Close()
                 Me.Focus()
                 MessageBox.Show("L'envoie de la demmande a échoué !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                If Message IsNot Nothing Then Message.Dispose()
+                Client.Dispose()
             End Try
         Else
             MessageBox.Show("Remplissez toutes les cases s'il vous plais !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Warning)
