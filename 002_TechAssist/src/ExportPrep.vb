@@ -160,6 +160,7 @@ Public Class ExportPrep
             ' The log is overwritten on every run, and its first line is the requested version.
             ' Each exit path below closes this writer.
             Live = New IO.StreamWriter(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
+            Try
             Live.WriteLine(TextNVersion1.Text + "." + TextNVersion2.Text + "." + TextNVersion3.Text)
 
             ' The server is checked before anything is locked. Any result other than 2 aborts
@@ -441,6 +442,13 @@ Public Class ExportPrep
             UnMoment.Close()
             Enabled = True
             Focus()
+            Catch
+                Live.Close()
+                UnMoment.Close()
+                Enabled = True
+                Focus()
+                Throw
+            End Try
         End If
     End Sub
 
@@ -477,6 +485,7 @@ Public Class ExportPrep
             LabelServeur.Text = "État du serveur : N / D"
             LabelServeur.BackColor = Color.White
 
+            TextNVersion2.Enabled = True
             TextNVersion3.Enabled = True
 
             BoutonPreparer.Enabled = True
@@ -484,11 +493,20 @@ Public Class ExportPrep
             BoutonExporter.Enabled = False
 
             ' VersionBD must have three dot-separated parts. For example, 2.3.4 gives 2.3.5.
-            Temp = VersionBD.Split(New [String]() {"."}, StringSplitOptions.None)
+            ' "0" (no database version installed) proposes the application version as is, like Load.
+            If VersionBD <> "0" Then
+                Temp = VersionBD.Split(New [String]() {"."}, StringSplitOptions.None)
 
-            TextNVersion1.Text = Temp(0)
-            TextNVersion2.Text = Temp(1)
-            TextNVersion3.Text = Temp(2) + 1
+                TextNVersion1.Text = Temp(0)
+                TextNVersion2.Text = Temp(1)
+                TextNVersion3.Text = Temp(2) + 1
+            Else
+                Temp = VersionTA.Split(New [String]() {"."}, StringSplitOptions.None)
+
+                TextNVersion1.Text = Temp(0)
+                TextNVersion2.Text = Temp(1)
+                TextNVersion3.Text = Temp(2)
+            End If
 
             MessageBox.Show("Annulation de la préparation pour l'exportation effectué !", "Exportation", MessageBoxButtons.OK, MessageBoxIcon.Information)
             UnMoment.Close()

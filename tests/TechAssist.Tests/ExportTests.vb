@@ -97,6 +97,13 @@ Public Class ExportTests
         AjouteUneMarque("Premiere")
         Dim Prep = Preparation()
         Assert.Equal(Serie & ".0", Ui.Run(Function() Prep.TextNVersion1.Text & "." & Prep.TextNVersion2.Text & "." & Prep.TextNVersion3.Text))
+        ' Annuler la préparation propose de nouveau la version du programme.
+        Prepare(Prep)
+        Assert.StartsWith("La préparation pour l'exportation est terminé !", Ui.Answer(Secondes:=60))
+        Ui.Post(Sub() Prep.BoutonAnnulerPreparation.PerformClick())
+        Assert.Equal("Voulez-vous annuler la préparation et éditer la version en cours ?", Ui.Answer(DialogResult.Yes))
+        Assert.Equal("Annulation de la préparation pour l'exportation effectué !", Ui.Answer())
+        Assert.Equal(Serie & ".0", Ui.Run(Function() Prep.TextNVersion1.Text & "." & Prep.TextNVersion2.Text & "." & Prep.TextNVersion3.Text))
     End Sub
 
     ''' <summary>
