@@ -158,7 +158,7 @@ Module Fonctions
     Sub Down(Url, destination)
         ErreurDown = "OK"
         Url = Replace(Url, " ", "%20")
-        Dim ftpresponse As Net.WebResponse 'objet reponse du serveur
+        Dim ftpresponse As Net.WebResponse = Nothing 'objet reponse du serveur
         Dim webRequest As System.Net.WebRequest
         'step 1 - connect To URI.
         Dim siteUri = New Uri(Url)
@@ -186,6 +186,7 @@ Module Fonctions
                 End If
             End If
         Catch ex As Exception
+            If ftpresponse IsNot Nothing Then ftpresponse.Close()
             ErreurDown = "RETRY"
             File.Delete(destination)
             webRequest = Nothing
@@ -266,7 +267,7 @@ Module Fonctions
         Dim byteRead As Integer
         Dim bufferSize As Integer
         Dim buffer As Byte()
-        Dim requestStream As System.IO.Stream
+        Dim requestStream As System.IO.Stream = Nothing
         'Call aux info lié au fichier source
         ErreurUP = "OK"
         fileInfo = New FileInfo(source)
@@ -295,6 +296,8 @@ Module Fonctions
             requestStream.Dispose()
             inputStream.Dispose()
         Catch ex As Exception
+            inputStream.Dispose()
+            If requestStream IsNot Nothing Then requestStream.Dispose()
             ErreurUP = "RETRY"
         End Try
     End Sub
