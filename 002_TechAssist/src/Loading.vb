@@ -367,8 +367,10 @@ Public Class Loading
         If ServeurStats = 2 Then
             Down("http://fenlarel.ca/TechAssist/Update/TA/" & VersionTA & "/VER.ta", Application.StartupPath + "\System\Temp\VER.ta")
             Down("http://fenlarel.ca/TechAssist/Update/BD/BDLIST.ta", Application.StartupPath + "\System\BD\UPDATE\BDLIST.ta")
-            Dim VersionBDL As String()
-            VersionBDL = System.IO.File.ReadAllLines(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta")
+            Dim VersionBDL As String() = New String() {}
+            If System.IO.File.Exists(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta") Then
+                VersionBDL = System.IO.File.ReadAllLines(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta")
+            End If
             Dim Size As Integer = VersionBDL.Count - 1
             Ligne = 0
             While Ligne <= Size
@@ -475,12 +477,12 @@ Public Class Loading
                     End If
                 Next
                 Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Préparation à l'installation ..."})
-                SuppDossierIDE(Application.StartupPath + "\System\BD\SPEC")
-                SuppDossierIDE(Application.StartupPath + "\System\BD\TSB")
-                SuppDossierIDE(Application.StartupPath + "\System\BD\ABV")
-                System.IO.File.Delete(Application.StartupPath + "\System\BD\BDVER.ta")
                 'Installation'
                 If PrepVersionErreur <> 1 Then
+                    SuppDossierIDE(Application.StartupPath + "\System\BD\SPEC")
+                    SuppDossierIDE(Application.StartupPath + "\System\BD\TSB")
+                    SuppDossierIDE(Application.StartupPath + "\System\BD\ABV")
+                    System.IO.File.Delete(Application.StartupPath + "\System\BD\BDVER.ta")
                     Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Installation de la base de données ..."})
                     If System.IO.File.Exists(Application.StartupPath + "\System\BD\UPDATE\TSB.uta") Then
                         IO.Compression.ZipFile.ExtractToDirectory((Application.StartupPath + "\System\BD\UPDATE\TSB.uta"), Application.StartupPath + "\System\BD\")
@@ -525,6 +527,11 @@ Public Class Loading
                         MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                     End If
+                Else
+                    WriterSup.Close()
+                    Me.Invoke(New LEcrit(AddressOf Ecrit), New Object() {"Erreur"})
+                    MessageBox.Show("La mise à jour a échoué. Le fichier LOG va ouvrir !", "Mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    OuvreFichier(Application.StartupPath + "\System\BD\UPDATE\UpdateLog.txt")
                 End If
             Else
                 Dim v1 As New Version(VersionBD)

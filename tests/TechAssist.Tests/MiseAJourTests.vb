@@ -320,6 +320,38 @@ Public Class MiseAJourTests
     End Sub
 
     <Fact>
+    Public Sub Demarrage_SansBaseLocale_TelechargementEchoue_GardeLesFichiersEtOuvreLeJournal()
+        Dim Serie = NouvelleSerie()
+        Installe(Serie)
+        Dim Avant = Marques()
+        PublieVersion(Serie & ".1", "Absente", Archives:=False)
+        File.Delete(Chemin("System\BD\BDVER.ta"))
+        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
+        Ui.Answer(Secondes:=60)
+        Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
+        Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
+        Ui.Answer()
+        Assert.Equal("La mise à jour a échoué. Le fichier LOG va ouvrir !", Ui.Answer(Secondes:=120))
+        Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing, 60))
+        Assert.Equal(Avant, Marques())
+        Assert.True(File.Exists(Chemin("System\BD\ABV\ABV.ta")))
+        Assert.Contains("Impossible de télécharger le fichier TSB.uta! ", File.ReadAllLines(Chemin("System\BD\UPDATE\UpdateLog.txt")))
+        Assert.True(Ouvert("System/BD/UPDATE/UpdateLog.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub Demarrage_SansListeDesVersionsSurLeServeur_OuvreLaFenetrePrincipale()
+        Installe(NouvelleSerie())
+        Dim Liste = Lit("Update/BD/BDLIST.ta")
+        TA.Fonctions.SuppFichier(Ftp & "Update/BD/BDLIST.ta")
+        Try
+            DemarreAvecEvaluation()
+        Finally
+            Envoie(Liste, "Update/BD/BDLIST.ta")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MinuterieMiseAJour_ProposeLaNouvelleVersion()
         Dim Serie = NouvelleSerie()
         Installe(Serie)
