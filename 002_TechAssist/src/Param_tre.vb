@@ -75,6 +75,11 @@ Public Class Paramêtre
             Message = CStr(MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question))
             If Message = vbYes Then
                 Down("http://serveur.example/TechAssist/Messagerie/" & TextCompte.Text & "/COMPTEINFO.ta", Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
+                If Not IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
+                    UnMoment.Close()
+                    MessageBox.Show("Impossible de récupérer les informations du compte de messagerie.", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
+                End If
                 Dim COMPTEINFO As String() = IO.File.ReadAllLines(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
                 Temp = COMPTEINFO(1)
                 If IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
@@ -125,6 +130,11 @@ Public Class Paramêtre
                     Message = CStr(MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question))
                     If Message = vbYes Then
                         Down("http://serveur.example/TechAssist/Messagerie/" & TextCompte.Text & "/COMPTEINFO.ta", Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
+                        If Not IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
+                            MessageBox.Show("Impossible de récupérer les informations du compte de messagerie.", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            CheckMessagerie.Checked = True
+                            Return
+                        End If
                         Dim COMPTEINFO As String() = IO.File.ReadAllLines(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
                         Temp = COMPTEINFO(1)
                         If IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
@@ -186,6 +196,10 @@ Public Class Paramêtre
             MessageDirCompte.Focus()
         ElseIf BoutonNouveau.Text = "Modifier le compte" Then
             Down("http://serveur.example/TechAssist/Messagerie/" & TextCompte.Text & "/COMPTEINFO.ta", Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
+            If Not IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
+                MessageBox.Show("Impossible de récupérer les informations du compte de messagerie.", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End If
             Dim COMPTEINFO As String() = IO.File.ReadAllLines(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
             Temp = COMPTEINFO(1)
             MotDePasse = ""

@@ -199,6 +199,14 @@ Public Class MessagerieTests
         Assert.True(Ui.Run(Function() P.CheckMessagerie.Checked))
         Assert.Equal("True", Messagerie()(0))
 
+        ' Sans serveur, le mot de passe du compte ne peut être lu : la déconnexion est refusée.
+        Using ServeurInjoignable()
+            Ui.Post(Sub() P.BoutonConnection.PerformClick())
+            Assert.Equal("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", Ui.Answer(DialogResult.Yes))
+            Assert.Equal("Impossible de récupérer les informations du compte de messagerie.", Ui.Answer())
+        End Using
+        Assert.Equal("True", Messagerie()(0))
+
         Ui.Post(Sub() P.BoutonConnection.PerformClick())
         Assert.Equal("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", Ui.Answer(DialogResult.Yes))
         MotDePasse("secret")
