@@ -269,7 +269,7 @@ Partial Class TechAssist
         IDC70.Name = "IDC70"
         IDC70.Size = New System.Drawing.Size(100, 25)
         IDC70.TabIndex = 48
-        IDC70.Text = "70 = 345 Kg"
+        IDC70.Text = "70 = 335 Kg"
         IDC70.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'IDC69
@@ -399,7 +399,7 @@ Partial Class TechAssist
         IDC114.Name = "IDC114"
         IDC114.Size = New System.Drawing.Size(100, 25)
         IDC114.TabIndex = 35
-        IDC114.Text = "114 = 1080 Kg"
+        IDC114.Text = "114 = 1180 Kg"
         IDC114.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'IDC113
