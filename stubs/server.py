@@ -1,5 +1,5 @@
 #!/usr/bin/python3
-# Stands in for the maker's server that TechAssist talks to (issue 4): one file tree,
+# Stands in for the maker's server that TechAssist talks to: one file tree,
 # read over HTTP on port 80 under /TechAssist/, written over FTP on port 21 with the
 # account of Fonctions.vb, and SMTP on port 26 (STARTTLS offered) that records each
 # message. Loopback only. Started and stopped by start-server.sh / stop-server.sh.

@@ -1,5 +1,5 @@
 #!/bin/bash
-# Starts the stand-in for the maker's server (issue 4): HTTP :80, FTP :21, SMTP :26 on
+# Starts the stand-in for the maker's server: HTTP :80, FTP :21, SMTP :26 on
 # 127.0.0.1, with every host name the code names pointed at 127.0.0.1 in /etc/hosts.
 # Run as root. Needs Debian's python3-pyftpdlib, python3-aiosmtpd, openssl, ca-certificates-mono.
 #

@@ -1,5 +1,5 @@
 #!/bin/bash
-# Stops the stand-in for the maker's server started by start-server.sh (issue 4).
+# Stops the stand-in for the maker's server started by start-server.sh.
 # The /etc/hosts lines stay, so the maker's host names keep pointing at this machine
 # (nothing answers there once stopped: the program goes on offline).
 set -uo pipefail

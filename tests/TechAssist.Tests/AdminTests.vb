@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Threading
 Imports TA = TechAssist
 
-''' <summary>Sessions, paramètres et outils d'administration de la fenêtre principale (issue 12).</summary>
+''' <summary>Sessions, paramètres et outils d'administration de la fenêtre principale.</summary>
 Public Class AdminTests
     Public Sub New()
         Donnees.Reset()

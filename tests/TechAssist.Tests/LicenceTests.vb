@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Microsoft.Win32
 Imports TA = TechAssist
 
-''' <summary>Démarrage, écrans de licence et icône de la zone de notification (issue 3).</summary>
+''' <summary>Démarrage, écrans de licence et icône de la zone de notification.</summary>
 Public Class LicenceTests
     Private Const Cle As String = "HKEY_CURRENT_USER\Software\RenneVan Productions\TechAssist"
 
