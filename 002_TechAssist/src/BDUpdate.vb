@@ -40,7 +40,7 @@ Public Class BDUpdate
 
     Private Sub BoutonUpdate_Click(sender As Object, e As EventArgs) Handles BoutonUpdate.Click
         Message = MessageBox.Show("La mise à jour prendera plusieurs minutes. Voulez-vous la lancer ?", "Mise à jour", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
-        If Message <> 1 Then Exit Sub
+        If Message <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         ServeurStats = VerServeur("http://updates.example") 'VERIFICATION SERVEUR
         If ServeurStats = 2 Then

@@ -49,9 +49,8 @@ Public Class Export
     Private Sub BoutonExporter_Click(sender As Object, e As EventArgs) Handles BoutonExporter.Click
         Message = MessageBox.Show("L'exportation prendera plusieurs minutes. Voulez-vous poursuivre le transfert ?", "Transfert", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
 
-        ' 1 is the value of DialogResult.OK, so Cancel or closing the box leaves the export
-        ' unstarted.
-        If Message = 1 Then
+        ' Cancel or closing the box leaves the export unstarted.
+        If Message = Windows.Forms.DialogResult.OK Then
             LabelAvancement.Text = "Préparation"
             LabelAvancement.Refresh()
             ' The log starts with the exported version and is opened in the shell if the export is

@@ -154,8 +154,7 @@ Public Class ExportPrep
 
         Message = MessageBox.Show("Voulez-vous démarrer la préparation de la base de données pour son exportation ?", "Exportation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
 
-        ' 1 is DialogResult.OK.
-        If Message = 1 Then
+        If Message = Windows.Forms.DialogResult.OK Then
 
             ' The log is overwritten on every run, and its first line is the requested version.
             ' Each exit path below closes this writer.

@@ -861,8 +861,7 @@ Public Class GestionFiches
         If ListVersion.SelectedItem <> Nothing Then 'Vérifier si on a sélectionner un élément
             Version = ListVersion.SelectedItem.ToString
             Message = MessageBox.Show("Êtes-vous certain de vouloir supprimer : " & Version & " ? Toutes les fichiers de spécification seront supprimer !", "Suppression", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' 6 is the value of DialogResult.Yes and of vbYes.
-            If Message = 6 Then
+            If Message = vbYes Then
                 ListVersion.Items.Remove(ListVersion.SelectedItem)
                 Dim Txt As String = Nothing
                 For i As Integer = 0 To ListVersion.Items.Count - 1 'Recréer le fichier
