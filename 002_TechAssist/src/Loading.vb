@@ -52,7 +52,7 @@ Public Class Loading
             TechAssistTray.Show()
             TechAssistTray.Hide()
             If LicNom <> "Évaluation" And LicExpiration <= 0 Then
-                TechAssistTray.NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "La messagerie TechAssist a démarrer !", ToolTipIcon.Info)
+                TechAssistTray.NotifyIcon.ShowBalloonTip(30000, "TechAssist", "La messagerie TechAssist a démarrer !", ToolTipIcon.Info)
             End If
         End If
         If MessageDirActivation = True Then
@@ -1331,7 +1331,7 @@ Public Class Loading
                 TechAssistTray.Show()
                 TechAssistTray.Hide()
                 If LicNom <> "Évaluation" And LicExpiration <= 0 Then
-                    TechAssistTray.NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "La messagerie TechAssist a démarrer !", ToolTipIcon.Info)
+                    TechAssistTray.NotifyIcon.ShowBalloonTip(30000, "TechAssist", "La messagerie TechAssist a démarrer !", ToolTipIcon.Info)
                 End If
                 TimerLoading.Start()
             ElseIf Temp = 6 Then

@@ -16,7 +16,7 @@ Public Class Paramêtre
                 BoutonConnection.Text = "Déconnection"
             End If
         End If
-        Temp = CStr(MessageDirActivation)
+        Temp = MessageDirActivation
     End Sub
 
     Private Sub BoutonConnection_Click(sender As Object, e As EventArgs) Handles BoutonConnection.Click
@@ -72,7 +72,7 @@ Public Class Paramêtre
                 End If
             End If
         Else
-            Message = CStr(MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question))
+            Message = MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If Message = vbYes Then
                 Down("http://serveur.example/TechAssist/Messagerie/" & TextCompte.Text & "/COMPTEINFO.ta", Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
                 If Not IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
@@ -121,13 +121,13 @@ Public Class Paramêtre
 
     Private Sub CheckMessagerie_CheckedChanged(sender As Object, e As EventArgs) Handles CheckMessagerie.CheckedChanged
         If LicNom = "Évaluation" Then
-            Message = CStr(MessageBox.Show("La messagerie est disponible seulement pour les TechAssist utilisé sous une license officiel !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Information))
+            Message = MessageBox.Show("La messagerie est disponible seulement pour les TechAssist utilisé sous une license officiel !", "TechAssist", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             If CheckMessagerie.Checked = True Then
                 GroupConnect.Enabled = True
             Else
                 If BoutonConnection.Text = "Déconnection" Then
-                    Message = CStr(MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question))
+                    Message = MessageBox.Show("Voulez vous vraiment vous déconnecter du groupe de messagerie actuel ?", "TechAssist", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     If Message = vbYes Then
                         Down("http://serveur.example/TechAssist/Messagerie/" & TextCompte.Text & "/COMPTEINFO.ta", Application.StartupPath & "\System\TEMP\COMPTEINFO.ta")
                         If Not IO.File.Exists(Application.StartupPath & "\System\TEMP\COMPTEINFO.ta") Then
@@ -359,7 +359,7 @@ Public Class Paramêtre
                                         End If
                                     Next
                                     My.Computer.FileSystem.CopyFile(Application.StartupPath & "\System\File\MESDIR.ta", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\TechAssist\MESDIR.ta", True)
-                                    TechAssistTray.NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
+                                    TechAssistTray.NotifyIcon.ShowBalloonTip(30000, "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
                                     MessageDirShow.Show()
                                     MessageDirShow.TextMessage.Text = MessageDirShort
                                     If MESDIR(7) = True Then
@@ -387,7 +387,7 @@ Public Class Paramêtre
                                 End If
                             Next
                             My.Computer.FileSystem.CopyFile(Application.StartupPath & "\System\File\MESDIR.ta", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\TechAssist\MESDIR.ta", True)
-                            TechAssistTray.NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
+                            TechAssistTray.NotifyIcon.ShowBalloonTip(30000, "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
                             MessageDirShow.Show()
                             MessageDirShow.TextMessage.Text = MessageDirShort
                             If MESDIRFICHIER(7) = True Then

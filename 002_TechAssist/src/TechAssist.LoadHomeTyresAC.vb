@@ -172,9 +172,9 @@ Partial Public Class TechAssist
                 Ecart = Ecart + 4
             End If
             Pression = Math.Round(CDbl(GridPneuInfo.Rows(2).Cells(1).Value) + Ecart, 0, MidpointRounding.AwayFromZero)
-            TextPneuInfoPressionAv.Text = CStr(Pression) & " PSI"
+            TextPneuInfoPressionAv.Text = Pression & " PSI"
             Pression = Math.Round(CDbl(GridPneuInfo.Rows(3).Cells(1).Value) + Ecart, 0, MidpointRounding.AwayFromZero)
-            TextPneuInfoPressionArr.Text = CStr(Pression) & " PSI"
+            TextPneuInfoPressionArr.Text = Pression & " PSI"
         Else
             Message = MessageBox.Show("Vérifiez les températures svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
@@ -229,9 +229,9 @@ Partial Public Class TechAssist
                         Dim Grammes() As Double = {CDbl(fl.Item(Ligne + 3)), CDbl(fl.Item(Ligne + 4)), (CDbl(fl.Item(Ligne + 3)) + CDbl(fl.Item(Ligne + 4))) / 2}
                         For Rangee = 0 To 2
                             ' 1 once = 28,3495 g et 1 livre = 453,592 g
-                            GridACGramme.Rows(Rangee).Cells(1).Value = CStr(Math.Round(Grammes(Rangee), 0, MidpointRounding.AwayFromZero)) & " g"
-                            GridACOnce.Rows(Rangee).Cells(1).Value = CStr(Math.Round(Grammes(Rangee) / 28.3495, 2, MidpointRounding.AwayFromZero)) & " oz"
-                            GridACLivre.Rows(Rangee).Cells(1).Value = CStr(Math.Round(Grammes(Rangee) / 453.592, 2, MidpointRounding.AwayFromZero)) & " lb"
+                            GridACGramme.Rows(Rangee).Cells(1).Value = Math.Round(Grammes(Rangee), 0, MidpointRounding.AwayFromZero) & " g"
+                            GridACOnce.Rows(Rangee).Cells(1).Value = Math.Round(Grammes(Rangee) / 28.3495, 2, MidpointRounding.AwayFromZero) & " oz"
+                            GridACLivre.Rows(Rangee).Cells(1).Value = Math.Round(Grammes(Rangee) / 453.592, 2, MidpointRounding.AwayFromZero) & " lb"
                         Next
                     End If
                     Exit For

@@ -112,33 +112,33 @@ Partial Public Class TechAssist
             PneuDRev = Math.Round(PneuDRev, 2, MidpointRounding.AwayFromZero)
             PneuDVit = Math.Round(PneuDVit, 2, MidpointRounding.AwayFromZero)
 
-            GridPneuConvert(1, 0).Value = CStr(PneuACir) & " mm"
-            GridPneuConvert(2, 0).Value = CStr(PneuBCir) & " mm"
-            GridPneuConvert(3, 0).Value = CStr(PneuDCir) & " mm"
-            GridPneuConvert(1, 1).Value = CStr(PneuAHau) & " mm"
-            GridPneuConvert(2, 1).Value = CStr(PneuBHau) & " mm"
-            GridPneuConvert(3, 1).Value = CStr(PneuDHau) & " mm"
-            GridPneuConvert(1, 2).Value = CStr(PneuAFlanc) & " mm"
-            GridPneuConvert(2, 2).Value = CStr(PneuBFlanc) & " mm"
-            GridPneuConvert(3, 2).Value = CStr(PneuDFlanc) & " mm"
-            GridPneuConvert(1, 3).Value = CStr(PneuARev) & " R/Km"
-            GridPneuConvert(2, 3).Value = CStr(PneuBRev) & " R/Km"
-            GridPneuConvert(3, 3).Value = CStr(PneuDRev) & " R/Km"
-            GridPneuConvert(1, 4).Value = CStr(PneuAVit) & " Km/h"
-            GridPneuConvert(2, 4).Value = CStr(PneuBVit) & " Km/h"
-            GridPneuConvert(3, 4).Value = CStr(PneuDVit) & " %"
+            GridPneuConvert(1, 0).Value = PneuACir & " mm"
+            GridPneuConvert(2, 0).Value = PneuBCir & " mm"
+            GridPneuConvert(3, 0).Value = PneuDCir & " mm"
+            GridPneuConvert(1, 1).Value = PneuAHau & " mm"
+            GridPneuConvert(2, 1).Value = PneuBHau & " mm"
+            GridPneuConvert(3, 1).Value = PneuDHau & " mm"
+            GridPneuConvert(1, 2).Value = PneuAFlanc & " mm"
+            GridPneuConvert(2, 2).Value = PneuBFlanc & " mm"
+            GridPneuConvert(3, 2).Value = PneuDFlanc & " mm"
+            GridPneuConvert(1, 3).Value = PneuARev & " R/Km"
+            GridPneuConvert(2, 3).Value = PneuBRev & " R/Km"
+            GridPneuConvert(3, 3).Value = PneuDRev & " R/Km"
+            GridPneuConvert(1, 4).Value = PneuAVit & " Km/h"
+            GridPneuConvert(2, 4).Value = PneuBVit & " Km/h"
+            GridPneuConvert(3, 4).Value = PneuDVit & " %"
 
             ' The bands use the rounded difference. Under 2 either way is green, under 3 is
             ' yellow, and anything else is red. Exactly 2 falls in the yellow band and exactly 3
             ' in the red band.
             If PneuDVit < 2 And PneuDVit > -2 Then
-                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & CStr(PneuBVit) & " km/h, une différence de moins de 2 km/h donc la conversion est parfaite!"
+                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & PneuBVit & " km/h, une différence de moins de 2 km/h donc la conversion est parfaite!"
                 LabelPneuResult.BackColor = Color.FromArgb(192, 255, 192)
             ElseIf PneuDVit < 3 And PneuDVit > -3 Then
-                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & CStr(PneuBVit) & " km/h, une différence de moins de 3 km/h mais supérieur à 2 km/h. La conversion est tolérable!"
+                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & PneuBVit & " km/h, une différence de moins de 3 km/h mais supérieur à 2 km/h. La conversion est tolérable!"
                 LabelPneuResult.BackColor = Color.FromArgb(255, 255, 192)
             Else
-                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & CStr(PneuBVit) & " km/h, une différence de plus de 3 km/h donc la conversion est inadéquate!"
+                LabelPneuResult.Text = "Au lieu de rouler 100 km/h, vous allez rouler " & PneuBVit & " km/h, une différence de plus de 3 km/h donc la conversion est inadéquate!"
                 LabelPneuResult.BackColor = Color.FromArgb(255, 192, 192)
             End If
 

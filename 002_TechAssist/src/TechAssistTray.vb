@@ -81,7 +81,7 @@ Public Class TechAssistTray
         Dim MESDIRAPPDATA As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\TechAssist\MESDIR.ta"
         If Not IO.File.Exists(MESDIRAPPDATA) OrElse IO.File.ReadAllText(MESDIRAPPDATA) <> IO.File.ReadAllText(Application.StartupPath & "\System\File\MESDIR.ta") Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath & "\System\File\MESDIR.ta", MESDIRAPPDATA, True)
-            NotifyIcon.ShowBalloonTip(CInt("30000"), "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
+            NotifyIcon.ShowBalloonTip(30000, "TechAssist", "Vous avez reçu un nouveau message !", ToolTipIcon.Info)
             TechAssist.TabMenu.SelectedTab = TechAssist.TabMenuAccueil
             Afficher = True
         End If
