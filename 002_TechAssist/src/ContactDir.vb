@@ -22,7 +22,6 @@ Public Class ContactDir
                 mailServer.Credentials = New System.Net.NetworkCredential("support@contact.example", "YOUR_SMTP_PASSWORD")
                 mailServer.Port = 26
                 mailServer.EnableSsl = True
-                mailMessage = New MailMessage()
                 mailMessage.From = New MailAddress("support@contact.example", "TechAssist - " & TextNom.Text)
                 ' An invalid contact address throws here and is reported below as a failed send.
                 mailMessage.To.Add(MessageDirEmailContact)
