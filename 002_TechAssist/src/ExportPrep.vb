@@ -64,29 +64,7 @@ Public Class ExportPrep
             BoutonAnnulerPreparation.Enabled = False
             BoutonExporter.Enabled = False
 
-            ' "0" means no database version is installed yet (Loading sets it). In that case the
-            ' application version is proposed as is, with no increment.
-            If VersionBD <> "0" Then
-                Dim S As String() = {"."}
-                Dim SS As String()
-
-                SS = VersionBD.Split(S, StringSplitOptions.None)
-
-                TextNVersion1.Text = SS(0)
-                TextNVersion2.Text = SS(1)
-                ' VB's + converts the string part to a number before adding, so a VersionBD of
-                ' "2.3.4" proposes 2.3.5. A third part that is not numeric throws here.
-                TextNVersion3.Text = SS(2) + 1
-            Else
-                Dim S As String() = {"."}
-                Dim SS As String()
-
-                SS = VersionTA.Split(S, StringSplitOptions.None)
-
-                TextNVersion1.Text = SS(0)
-                TextNVersion2.Text = SS(1)
-                TextNVersion3.Text = SS(2)
-            End If
+            ProposeLaVersion()
 
         Else
 
@@ -134,6 +112,36 @@ Public Class ExportPrep
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Proposes the next version of the installed database, or the application version when none is
+    ''' installed. Load and the cancelling of a preparation both use it.
+    ''' </summary>
+    Private Sub ProposeLaVersion()
+        ' "0" means no database version is installed yet (Loading sets it). In that case the
+        ' application version is proposed as is, with no increment.
+        If VersionBD <> "0" Then
+            Dim S As String() = {"."}
+            Dim SS As String()
+
+            SS = VersionBD.Split(S, StringSplitOptions.None)
+
+            TextNVersion1.Text = SS(0)
+            TextNVersion2.Text = SS(1)
+            ' VB's + converts the string part to a number before adding, so a VersionBD of
+            ' "2.3.4" proposes 2.3.5. A third part that is not numeric throws here.
+            TextNVersion3.Text = SS(2) + 1
+        Else
+            Dim S As String() = {"."}
+            Dim SS As String()
+
+            SS = VersionTA.Split(S, StringSplitOptions.None)
+
+            TextNVersion1.Text = SS(0)
+            TextNVersion2.Text = SS(1)
+            TextNVersion3.Text = SS(2)
+        End If
     End Sub
 
     Private Sub ExportPrep_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -456,7 +464,6 @@ Public Class ExportPrep
     ''' version again.
     ''' </summary>
     Private Sub BoutonAnnulerPreparation_Click(sender As System.Object, e As System.EventArgs) Handles BoutonAnnulerPreparation.Click
-        Dim Temp As String()
         Dim NEW1 As IO.StreamWriter
 
         Message = MessageBox.Show("Voulez-vous annuler la préparation et éditer la version en cours ?", "Exportation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -491,21 +498,7 @@ Public Class ExportPrep
             BoutonAnnulerPreparation.Enabled = False
             BoutonExporter.Enabled = False
 
-            ' VersionBD must have three dot-separated parts. For example, 2.3.4 gives 2.3.5.
-            ' "0" (no database version installed) proposes the application version as is, like Load.
-            If VersionBD <> "0" Then
-                Temp = VersionBD.Split(New [String]() {"."}, StringSplitOptions.None)
-
-                TextNVersion1.Text = Temp(0)
-                TextNVersion2.Text = Temp(1)
-                TextNVersion3.Text = Temp(2) + 1
-            Else
-                Temp = VersionTA.Split(New [String]() {"."}, StringSplitOptions.None)
-
-                TextNVersion1.Text = Temp(0)
-                TextNVersion2.Text = Temp(1)
-                TextNVersion3.Text = Temp(2)
-            End If
+            ProposeLaVersion()
 
             MessageBox.Show("Annulation de la préparation pour l'exportation effectué !", "Exportation", MessageBoxButtons.OK, MessageBoxIcon.Information)
             UnMoment.Close()
