@@ -293,12 +293,11 @@ Module Fonctions
             Loop
             'ferme et dispose l'objet Ecrire
             requestStream.Close()
-            requestStream.Dispose()
-            inputStream.Dispose()
         Catch ex As Exception
-            inputStream.Dispose()
-            If requestStream IsNot Nothing Then requestStream.Dispose()
             ErreurUP = "RETRY"
+        Finally
+            If requestStream IsNot Nothing Then requestStream.Dispose()
+            inputStream.Dispose()
         End Try
     End Sub
 
