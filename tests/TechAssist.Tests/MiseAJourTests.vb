@@ -143,13 +143,18 @@ Public Module MiseAJour
         Return TA.Fonctions.DecryptionFichier(Chemin("System\BD\SPEC\MARQUE.ta"))
     End Function
 
-    ''' <summary>Le programme démarre sans licence, l'utilisateur prend l'évaluation : la fenêtre principale s'ouvre.</summary>
-    Public Sub DemarreAvecEvaluation()
+    ''' <summary>Le programme démarre sans licence et l'utilisateur prend l'évaluation ; Loading poursuit.</summary>
+    Public Sub PrendLEvaluation()
         Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
         Assert.Equal("Aucune licence n'est installé. Veuillez activer TechAssist.", Ui.Answer(Secondes:=60))
         Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
         Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
         Assert.StartsWith("License d'évaluation accordé", Ui.Answer())
+    End Sub
+
+    ''' <summary>Le programme démarre sans licence, l'utilisateur prend l'évaluation : la fenêtre principale s'ouvre.</summary>
+    Public Sub DemarreAvecEvaluation()
+        PrendLEvaluation()
         Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing, 90))
     End Sub
 
@@ -303,11 +308,7 @@ Public Class MiseAJourTests
         Installe(Serie)
         Dim Avant = Marques()
         PublieVersion(Serie & ".1", "Absente", Archives:=False)
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
-        Ui.Answer(Secondes:=60)
-        Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
-        Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
-        Ui.Answer()
+        PrendLEvaluation()
         Assert.Equal("La mise à jour a échoué. Le fichier LOG va ouvrir !", Ui.Answer(Secondes:=120))
         Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing, 60))
         Assert.Equal(Serie & ".0", File.ReadAllLines(Chemin("System\BD\BDVER.ta"))(0))
@@ -326,11 +327,7 @@ Public Class MiseAJourTests
         Dim Avant = Marques()
         PublieVersion(Serie & ".1", "Absente", Archives:=False)
         File.Delete(Chemin("System\BD\BDVER.ta"))
-        Ui.Run(Sub() TA.My.MyProject.Forms.Loading.Show())
-        Ui.Answer(Secondes:=60)
-        Assert.True(Ui.WaitFor(Function() Ui.Shown("LicenseEnr") IsNot Nothing))
-        Ui.Post(Sub() TA.My.MyProject.Forms.LicenseEnr.BoutonÉvaluation.PerformClick())
-        Ui.Answer()
+        PrendLEvaluation()
         Assert.Equal("La mise à jour a échoué. Le fichier LOG va ouvrir !", Ui.Answer(Secondes:=120))
         Assert.True(Ui.WaitFor(Function() Ui.Shown("TechAssist") IsNot Nothing, 60))
         Assert.Equal(Avant, Marques())
