@@ -373,6 +373,9 @@ Module Fonctions
         For Each caractere In ResultDePart
             If Convert.ToString(Convert.ToInt32(caractere), 16) = "2019" Then
                 Resultat = Resultat & "27"
+            ElseIf AscW(caractere) > 255 Or (AscW(caractere) < 16 And caractere <> vbCr And caractere <> vbLf) Then
+                ' Hors de 0x10-0xFF : l'octet Windows-1252 que la lecture décode, en deux chiffres
+                Resultat = Resultat & Convert.ToString(System.Text.Encoding.GetEncoding(1252).GetBytes(caractere)(0), 16).PadLeft(2, "0"c)
             Else
                 Resultat = Resultat & Convert.ToString(Convert.ToInt32(caractere), 16)
             End If
@@ -450,11 +453,9 @@ Module Fonctions
 
             Resultat = System.Text.Encoding.ASCII.GetString(CaractereChaine.ToArray)
             For x = 0 To (Resultat.Length) - 1 Step 2
-                If Resultat(x) = "d" Then
-                    If Resultat(x + 1) = "a" Then
-                        ListePossibleAencrypter.Add(13)
-                        ListePossibleAencrypter.Add(10)
-                    End If
+                If Resultat(x) = "d" And Resultat(x + 1) = "a" Then
+                    ListePossibleAencrypter.Add(13)
+                    ListePossibleAencrypter.Add(10)
                 Else
                     ListePossibleAencrypter.Add(Convert.ToInt32(Resultat(x) & Resultat(x + 1), 16))
                 End If
@@ -502,6 +503,9 @@ Module Fonctions
             For Each caractere In ResultDePart
                 If Convert.ToString(Convert.ToInt32(caractere), 16) = "2019" Then
                     Resultat = Resultat & "27"
+                ElseIf AscW(caractere) > 255 Or (AscW(caractere) < 16 And caractere <> vbCr And caractere <> vbLf) Then
+                    ' Hors de 0x10-0xFF : l'octet Windows-1252 que la lecture décode, en deux chiffres
+                    Resultat = Resultat & Convert.ToString(System.Text.Encoding.GetEncoding(1252).GetBytes(caractere)(0), 16).PadLeft(2, "0"c)
                 Else
                     Resultat = Resultat & Convert.ToString(Convert.ToInt32(caractere), 16)
                 End If

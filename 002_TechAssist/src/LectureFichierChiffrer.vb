@@ -93,6 +93,9 @@ Public Class LectureFichierChiffrer
         For Each i As Char In text
             If Convert.ToString(Convert.ToInt32(i), 16) = "2019" Then
                 ligneText = ligneText + "27"
+            ElseIf AscW(i) > 255 Or (AscW(i) < 16 And i <> vbCr And i <> vbLf) Then
+                ' Hors de 0x10-0xFF : l'octet Windows-1252 que la lecture décode, en deux chiffres
+                ligneText = ligneText + Convert.ToString(System.Text.Encoding.GetEncoding(1252).GetBytes(i)(0), 16).PadLeft(2, "0"c)
             Else
                 ligneText = ligneText + Convert.ToString(Convert.ToInt32(i), 16)
             End If
@@ -156,11 +159,9 @@ Public Class LectureFichierChiffrer
 
             LigneComplete = System.Text.Encoding.ASCII.GetString(BytesHexa.ToArray())
             For n As Integer = 0 To LigneComplete.Length - 1 Step 2
-                If LigneComplete(n) = "d" Then
-                    If LigneComplete(n + 1) = "a" Then
-                        BytesFichier.Add(13)
-                        BytesFichier.Add(10)
-                    End If
+                If LigneComplete(n) = "d" And LigneComplete(n + 1) = "a" Then
+                    BytesFichier.Add(13)
+                    BytesFichier.Add(10)
                 Else
                     BytesFichier.Add(Convert.ToInt32(LigneComplete(n) & LigneComplete(n + 1), 16))
                 End If

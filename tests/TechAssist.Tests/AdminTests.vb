@@ -237,7 +237,7 @@ Public Class AdminTests
         Dim Fenetre = Ui.Run(Function()
                                  Dim F = TA.My.MyProject.Forms.LectureFichierChiffrer
                                  F.Show()
-                                 F.TextInput.Text = "Huile 0W-20" & Environment.NewLine & "Pression 35 PSI"
+                                 F.TextInput.Text = "Huile 0W-20" & vbTab & "4,4 L" & Environment.NewLine & "Pression 35 PSI" & Environment.NewLine & "CONTRÔLE DE L'ŒIL, OÙ"
                                  F.ChiffrerLeTexteToolStripMenuItem.PerformClick()
                                  Return F
                              End Function)
@@ -247,7 +247,7 @@ Public Class AdminTests
         Ui.Run(Sub() Fenetre.TextInput.Text = Chiffre)
         Ui.Post(Sub() Fenetre.DéchiffrerLeTexteToolStripMenuItem.PerformClick())
         Assert.True(Ui.NoMessage(1))
-        Assert.Equal({"Huile 0W-20", "Pression 35 PSI"}, Ui.Run(Function() Fenetre.TextInput.Lines))
+        Assert.Equal({"Huile 0W-20" & vbTab & "4,4 L", "Pression 35 PSI", "CONTRÔLE DE L'ŒIL, OÙ"}, Ui.Run(Function() Fenetre.TextInput.Lines))
     End Sub
 
     <Fact>

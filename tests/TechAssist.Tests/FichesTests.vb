@@ -338,13 +338,13 @@ Public Class FichesTests
     End Sub
 
     ''' <summary>
-    ''' Le format .ta garde les lettres accentuées (0x10-0xFF) : écrites par NewEncryption, elles
-    ''' reviennent telles quelles, comme sous Windows.
+    ''' Le format .ta garde les lettres accentuées, Œ et la tabulation : écrites par NewEncryption,
+    ''' elles reviennent telles quelles, comme sous Windows.
     ''' </summary>
     <Fact>
     Public Sub FormatTa_LesAccentsReviennentTelsQuels()
         Dim Fichier = Donnees.Chemin("System\BD\SPEC\MARQUE.ta")
-        Assert.Equal(1, TA.Fonctions.NewEncryption("Citroën" & vbCrLf & "Modèle à l'été", Fichier))
-        Assert.Equal({"Citroën", "Modèle à l'été"}, Lu("SPEC\MARQUE.ta").ToArray())
+        Assert.Equal(1, TA.Fonctions.NewEncryption("Citroën" & vbCrLf & "Modèle à l'été" & vbCrLf & "CONTRÔLE DE L'ŒIL" & vbTab & "OÙ", Fichier))
+        Assert.Equal({"Citroën", "Modèle à l'été", "CONTRÔLE DE L'ŒIL" & vbTab & "OÙ"}, Lu("SPEC\MARQUE.ta").ToArray())
     End Sub
 End Class
