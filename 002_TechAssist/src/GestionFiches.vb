@@ -114,6 +114,10 @@ Public Class GestionFiches
     Private Sub BoutonMarqueModif_Click(sender As Object, e As EventArgs) Handles BoutonMarqueModif.Click
         If ListMarque.SelectedItem <> Nothing Then 'Vérifier si on a sélectionner un élément
             If TextMarque.Text <> "" Then 'Vérifier si on a inscrit le nouveau nom de la marque
+                If ListMarque.Items.Contains(TextMarque.Text) Then
+                    MessageBox.Show(TextMarque.Text & " est déja une marque existante !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
+                End If
                 Marque = ListMarque.SelectedItem.ToString
                 Message = MessageBox.Show("Êtes-vous certain de vouloir modifier le nom " & Marque & " pour " & TextMarque.Text & " ?", "Renommer", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
@@ -284,6 +288,10 @@ Public Class GestionFiches
     Private Sub BoutonModeleModif_Click(sender As Object, e As EventArgs) Handles BoutonModeleModif.Click
         If ListModele.SelectedItem <> Nothing Then
             If TextModele.Text <> "" Then 'Vérifier si on a inscrit le nouveau nom du modèle
+                If ListModele.Items.Contains(TextModele.Text) Then
+                    MessageBox.Show(TextModele.Text & " est déja un modèle existant !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
+                End If
                 Modele = ListModele.SelectedItem.ToString
                 Message = MessageBox.Show("Êtes-vous certain de vouloir modifier le nom " & Modele & " pour " & TextModele.Text & " ?", "Renommer", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
@@ -481,6 +489,7 @@ Public Class GestionFiches
                     If File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\ANNEE.ta") Then
                         Dim i, Texte, Retour As Integer
                         Dim Txt As String
+                        Dim Ajoutees As New List(Of Integer)
                         ' The strings are converted to Integer for the loop. For example, 2010 to
                         ' 2012 makes three passes: 2010, 2011 and 2012.
                         For i = AnneeDepart To AnneeFin
@@ -501,6 +510,7 @@ Public Class GestionFiches
                             ' of the range is still added.
                             If Texte = 0 Then
                                 ListAnnee.Items.Add(i) 'Ajouter l'année à la liste boxe
+                                Ajoutees.Add(i)
                                 ' Each year's folder and its three empty files are created inside
                                 ' the loop, before ANNEE.ta is rewritten once at the end.
                                 CreeDossierIDE(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & i) 'Créer le dossier de l'année dans le dossier BD
@@ -519,9 +529,18 @@ Public Class GestionFiches
                             End If
                         Next
                         Retour = NewEncryption(Txt, Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\ANNEE.ta")
-                        Dim UpdateBD() As String = File.ReadAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta")
-                        UpdateBD(0) = "1"
-                        File.WriteAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta", UpdateBD)
+                        If Retour = 0 Then
+                            MessageBox.Show("Impossible d'éffectuer la modification", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            ' The years of this click leave the list box and their folders go.
+                            For Each a In Ajoutees
+                                ListAnnee.Items.Remove(a)
+                                SuppDossierIDE(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & a)
+                            Next
+                        ElseIf Retour = 1 Then
+                            Dim UpdateBD() As String = File.ReadAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta")
+                            UpdateBD(0) = "1"
+                            File.WriteAllLines(Application.StartupPath & "\System\BD\Update\BDTypeMod.ta", UpdateBD)
+                        End If
                         TextAnneeDepart.Text = ""
                         TextAnneeFin.Text = ""
                     Else
@@ -543,6 +562,11 @@ Public Class GestionFiches
     Private Sub BoutonAnneeModif_Click(sender As Object, e As EventArgs) Handles BoutonAnneeModif.Click
         If ListAnnee.SelectedItem <> Nothing Then
             If TextAnneeDepart.Text <> "" Then 'Vérifier si on a inscrit la nouvelle année
+                ' FindStringExact reads the years added as numbers by a range as well.
+                If ListAnnee.FindStringExact(TextAnneeDepart.Text) >= 0 Then
+                    MessageBox.Show(TextAnneeDepart.Text & " est déja inscrit !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
+                End If
                 Message = MessageBox.Show("Êtes-vous certain de vouloir modifier l'année " & Annee & " pour " & TextAnneeDepart.Text & " ?", "Renommer", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
                     ' Annee is taken from the selection only after the user confirms.
@@ -802,12 +826,14 @@ Public Class GestionFiches
                                 Next
                                 Possess = Nothing
                                 ' Every source file is checked before anything is deleted. If one
-                                ' version file or PNEUSLIST.ta is missing, the selected year's own
-                                ' versions are reloaded into the list box and the import stops
-                                ' with its folder untouched.
-                                For Each item In ListVersion.Items
+                                ' version file, PNEUSLIST.ta or ACSPEC.ta is missing, the selected
+                                ' year's own versions are reloaded into the list box and the import
+                                ' stops with its folder untouched. VERSION.ta, found above, is added
+                                ' to the names so that a year with no version is checked as well.
+                                For Each item In ListVersion.Items.Cast(Of Object).Append("VERSION")
                                     If Not File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & AnneeSource & "\" & item & ".ta") Or
-                                       Not File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & AnneeSource & "\\PNEUSLIST.ta") Then
+                                       Not File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & AnneeSource & "\\PNEUSLIST.ta") Or
+                                       Not File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & AnneeSource & "\ACSPEC.ta") Then
                                         MessageBox.Show("Erreur dans la Base de Données. Réinstaller la dernière Base de Données disponible svp ...", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                         ListVersion.Items.Clear() 'Vide les versions actuels
                                         Dim Possess3 As List(Of String) = DecryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta") 'Recharge les versions présents
@@ -905,6 +931,10 @@ Public Class GestionFiches
     Private Sub BoutonVersionModif_Click(sender As Object, e As EventArgs) Handles BoutonVersionModif.Click
         If ListVersion.SelectedItem <> Nothing Then
             If TextVersion.Text <> "" Then 'Vérifier si on a inscrit le nouveau nom de la version
+                If ListVersion.Items.Contains(TextVersion.Text) Then
+                    MessageBox.Show(TextVersion.Text & " est déja une version existante !", "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
+                End If
                 Message = MessageBox.Show("Êtes-vous certain de vouloir modifier le nom de la version " & Version & " pour " & TextVersion.Text & " ?", "Renommer", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If Message = vbYes Then
                     Version = ListVersion.SelectedItem.ToString

@@ -63,6 +63,18 @@ Public Class FichesTests
         Fait(Sub() L.SelectedIndex = L.Items.Cast(Of Object)().Select(Function(x) x.ToString()).ToList().IndexOf(Texte))
     End Sub
 
+    ''' <summary>La gestion des fiches ouverte sur cette marque, ce modèle et cette année, choisis comme l'utilisateur le fait.</summary>
+    Private Shared Function GestionSur(Marque As String, Modele As String, Annee As String) As TA.GestionFiches
+        Dim F = Gestion()
+        Fait(Sub() F.ListMarque.SelectedItem = Marque)
+        Fait(Sub() F.BoutonMarqueSelect.PerformClick())
+        Fait(Sub() F.ListModele.SelectedItem = Modele)
+        Fait(Sub() F.BoutonModeleSelect.PerformClick())
+        Choisir(F.ListAnnee, Annee)
+        Fait(Sub() F.BoutonAnneeSelect.PerformClick())
+        Return F
+    End Function
+
     ''' <summary>Une touche tapée dans la case : vrai si la case la garde.</summary>
     Private Shared Function Touche(Boite As TextBox, C As Char) As Boolean
         Return Ui.Run(Function()
@@ -136,13 +148,7 @@ Public Class FichesTests
         Dim P = Principale("Mazda", "Mazda3", "2019")
         Assert.Equal({"GT"}, Ui.Run(Function() P.ComboHuileVersion.Items.Cast(Of String)().ToArray()))
         Ui.CloseAll()
-        F = Gestion()
-        Fait(Sub() F.ListMarque.SelectedItem = "Mazda")
-        Fait(Sub() F.BoutonMarqueSelect.PerformClick())
-        Fait(Sub() F.ListModele.SelectedItem = "Mazda3")
-        Fait(Sub() F.BoutonModeleSelect.PerformClick())
-        Choisir(F.ListAnnee, "2019")
-        Fait(Sub() F.BoutonAnneeSelect.PerformClick())
+        F = GestionSur("Mazda", "Mazda3", "2019")
 
         ' Supprimer la seule version : VERSION.ta reste, vide
         Fait(Sub() F.ListVersion.SelectedItem = "GT")
@@ -193,17 +199,48 @@ Public Class FichesTests
     Public Sub GestionFiches_UneVersionEnDoubleEstRefuseeEtSaFicheGardee()
         Dim Fiche = Donnees.Chemin("System\BD\SPEC\Toyota\Corolla\2019\CE 1.8L.ta")
         Dim Avant = IO.File.ReadAllText(Fiche)
-        Dim F = Gestion()
-        Fait(Sub() F.ListMarque.SelectedItem = "Toyota")
-        Fait(Sub() F.BoutonMarqueSelect.PerformClick())
-        Fait(Sub() F.ListModele.SelectedItem = "Corolla")
-        Fait(Sub() F.BoutonModeleSelect.PerformClick())
-        Choisir(F.ListAnnee, "2019")
-        Fait(Sub() F.BoutonAnneeSelect.PerformClick())
+        Dim F = GestionSur("Toyota", "Corolla", "2019")
         Fait(Sub() F.TextVersion.Text = "CE 1.8L")
         Assert.Equal("CE 1.8L est déja une version existante !", Clic(F.BoutonVersionAjout))
         Assert.Equal({"CE 1.8L", "LE 1.8L CVT"}, Lu("SPEC\Toyota\Corolla\2019\VERSION.ta"))
         Assert.Equal(Avant, IO.File.ReadAllText(Fiche))
+    End Sub
+
+    ''' <summary>Renommer vers un nom déjà dans la liste est refusé à chaque niveau : listes et dossiers restent.</summary>
+    <Fact>
+    Public Sub GestionFiches_RenommerVersUnNomExistant_EstRefuse()
+        Dim F = Gestion()
+        Dim Refuse = Sub(Liste As ListBox, Choix As String, Boite As TextBox, Nom As String, Bouton As Button, Message As String)
+                         Choisir(Liste, Choix)
+                         Fait(Sub() Boite.Text = Nom)
+                         Assert.Equal(Message, Clic(Bouton, DialogResult.Yes))
+                     End Sub
+        Refuse(F.ListMarque, "Toyota", F.TextMarque, "Honda", F.BoutonMarqueModif, "Honda est déja une marque existante !")
+        Assert.Equal({"Toyota", "Honda"}, Lu("SPEC\MARQUE.ta"))
+        Assert.True(IO.Directory.Exists(Donnees.Chemin("System\BD\SPEC\Toyota")))
+        Fait(Sub() F.BoutonMarqueSelect.PerformClick())
+        Refuse(F.ListModele, "Corolla", F.TextModele, "RAV4", F.BoutonModeleModif, "RAV4 est déja un modèle existant !")
+        Assert.Equal({"Corolla", "RAV4"}, Lu("SPEC\Toyota\LIST.ta"))
+        Fait(Sub() F.BoutonModeleSelect.PerformClick())
+        Refuse(F.ListAnnee, "2018", F.TextAnneeDepart, "2019", F.BoutonAnneeModif, "2019 est déja inscrit !")
+        Assert.Equal({"2018", "2019"}, Lu("SPEC\Toyota\Corolla\ANNEE.ta"))
+        Choisir(F.ListAnnee, "2019")
+        Fait(Sub() F.BoutonAnneeSelect.PerformClick())
+        Refuse(F.ListVersion, "CE 1.8L", F.TextVersion, "LE 1.8L CVT", F.BoutonVersionModif, "LE 1.8L CVT est déja une version existante !")
+        Assert.Equal({"CE 1.8L", "LE 1.8L CVT"}, Lu("SPEC\Toyota\Corolla\2019\VERSION.ta"))
+        Assert.True(IO.File.Exists(Donnees.Chemin("System\BD\SPEC\Toyota\Corolla\2019\CE 1.8L.ta")))
+    End Sub
+
+    ''' <summary>Une année source sans ACSPEC.ta n'est pas chargée : l'année choisie garde ses fichiers.</summary>
+    <Fact>
+    Public Sub GestionFiches_ChargerUneAnneeSansACSPEC_EstRefuseEtLAnneeGardee()
+        IO.File.Delete(Donnees.Chemin("System\BD\SPEC\Toyota\Corolla\2018\ACSPEC.ta"))
+        Dim F = GestionSur("Toyota", "Corolla", "2019")
+        Fait(Sub() F.TextVersion.Text = "2018")
+        Assert.StartsWith("Êtes-vous certain de vouloir charger l'année 2018", Clic(F.BoutonVersionCharger, DialogResult.Yes))
+        Assert.StartsWith("Erreur dans la Base de Données.", Ui.Answer())
+        Assert.Equal({"CE 1.8L", "LE 1.8L CVT"}, Lu("SPEC\Toyota\Corolla\2019\VERSION.ta"))
+        Assert.True(IO.File.Exists(Donnees.Chemin("System\BD\SPEC\Toyota\Corolla\2019\ACSPEC.ta")))
     End Sub
 
     <Fact>
