@@ -49,13 +49,12 @@ Partial Public Class TechAssist
 
 
             PneuAL = ComboPneuLargOEM.Text
-            ' The ratio becomes a fraction by prefixing "0,", for example 55 gives "0,55" and so
-            ' 0.55. The implicit conversion of this string reads it with the current culture, so
-            ' the comma must be that culture's decimal separator.
-            PneuAF = "0," & ComboPneuRatioOEM.Text
+            ' The ratio becomes a fraction by dividing it by 100, for example 55 gives 0.55, under
+            ' any culture.
+            PneuAF = ComboPneuRatioOEM.Text / 100
             PneuAR = ComboPneuDimOEM.Text
             PneuBL = ComboPneuLargRemp.Text
-            PneuBF = "0," & ComboPneuRatioRemp.Text
+            PneuBF = ComboPneuRatioRemp.Text / 100
             PneuBR = ComboPneuDimRemp.Text
 
             ' Circumference in mm is the rim diameter (inches × 25.4) plus two sidewalls, times π

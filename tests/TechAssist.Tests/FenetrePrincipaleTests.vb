@@ -157,14 +157,21 @@ Public Class FenetrePrincipaleTests
     <Theory>
     <InlineData("205", "55", "16", "215", "50", "17", "1985,18 mm|2031,99 mm|46,81 mm", "503,73 R/Km|492,13 R/Km|-11,6 R/Km", "100 Km/h|102,36 Km/h|2,36 %", "102,36 km/h, une différence de moins de 3 km/h")>
     <InlineData("195", "65", "15", "205", "55", "16", "1993,35 mm|1985,18 mm|-8,17 mm", "501,67 R/Km|503,73 R/Km|2,06 R/Km", "100 Km/h|99,59 Km/h|-0,41 %", "99,59 km/h, une différence de moins de 2 km/h")>
-    Public Sub Pneus_ConvertisseurDeDimension(L1 As String, F1 As String, R1 As String, L2 As String, F2 As String, R2 As String, Circ As String, Rev As String, Vit As String, Resultat As String)
+    <InlineData("205", "55", "16", "215", "50", "17", "1985.18 mm|2031.99 mm|46.81 mm", "503.73 R/Km|492.13 R/Km|-11.6 R/Km", "100 Km/h|102.36 Km/h|2.36 %", "102.36 km/h, une différence de moins de 3 km/h", "en-US")>
+    Public Sub Pneus_ConvertisseurDeDimension(L1 As String, F1 As String, R1 As String, L2 As String, F2 As String, R2 As String, Circ As String, Rev As String, Vit As String, Resultat As String, Optional Culture As String = Nothing)
         Ouvre()
         Ui.Run(Sub()
                    Fenetre.TabMenu.SelectedTab = Fenetre.TabMenuPneus
                    Fenetre.TabPneu.SelectedTab = Fenetre.TabPneuConvert
                    Fenetre.ComboPneuLargOEM.Text = L1 : Fenetre.ComboPneuRatioOEM.Text = F1 : Fenetre.ComboPneuDimOEM.Text = R1
                    Fenetre.ComboPneuLargRemp.Text = L2 : Fenetre.ComboPneuRatioRemp.Text = F2 : Fenetre.ComboPneuDimRemp.Text = R2
-                   Fenetre.BoutPneuCalculer.PerformClick()
+                   Dim Avant = Threading.Thread.CurrentThread.CurrentCulture
+                   If Culture IsNot Nothing Then Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Culture)
+                   Try
+                       Fenetre.BoutPneuCalculer.PerformClick()
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = Avant
+                   End Try
                End Sub)
         Dim Ligne = Function(n As Integer) Ui.Run(Function() String.Join("|", {1, 2, 3}.Select(Function(c) CStr(Fenetre.GridPneuConvert(c, n).Value))))
         Assert.Equal(Circ, Ligne(0))
