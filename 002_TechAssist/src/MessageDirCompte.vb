@@ -7,6 +7,12 @@ Public Class MessageDirCompte
             If Textemail1Dir.Text = Textemail2Dir.Text Then
                 If TextPass1.Text = TextPass2.Text Then
 
+                    'Le nom devient un dossier du serveur : il ne peut en sortir
+                    If TextCompte.Text.IndexOfAny({"/"c, "\"c}) >= 0 Or TextCompte.Text.Trim("."c) = "" Then
+                        MessageBox.Show("Le nom du compte ne peut contenir / ou \, ni être . ou .. !", "TectAssist", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End If
+
                     'Fonction Verifier Serveur
                     ServeurStats = VerServeur("http://server.example")
 

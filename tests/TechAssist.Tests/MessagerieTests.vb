@@ -169,6 +169,12 @@ Public Class MessagerieTests
         Assert.Equal("Le compte est déjà existant !", Ui.Answer())
         Assert.True(Ui.Run(Function() Cpt.Enabled AndAlso Cpt.Visible))
         Assert.Equal(1, Lit("Messagerie/COMPTE.ta").Count(Function(l) l = Compte))
+
+        ' Un nom qui sortirait du dossier du compte est refusé avant tout envoi.
+        Ui.Run(Sub() Cpt.TextCompte.Text = "Garage/Nord")
+        Ui.Post(Sub() Cpt.Creation.PerformClick())
+        Assert.Equal("Le nom du compte ne peut contenir / ou \, ni être . ou .. !", Ui.Answer())
+        Assert.DoesNotContain("Garage/Nord", Lit("Messagerie/COMPTE.ta"))
     End Sub
 
     <Fact>
