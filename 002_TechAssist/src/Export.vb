@@ -213,6 +213,11 @@ Public Class Export
 
                 SuppFichier("ftp://updates.example/Update/BD/BDLIST.ta")
                 UpFichier(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta", "ftp://updates.example/Update/BD/BDLIST.ta")
+                If ErreurUP <> "OK" Then
+                    MessageBox.Show("Impossible d'envoyer un fichier ou créé un dossier sur le serveur ! Veuillez réessayer plus tard.", "Transfert", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ErreurUpload.Enabled = True
+                    Exit Sub
+                End If
                 IO.File.Delete(Application.StartupPath & "\System\BD\UPDATE\BDLIST.ta")
 
                 ' Resetting BDTypeMod.ta to two zero lines and BDStat to 0 marks the local
