@@ -118,14 +118,16 @@ Public Class PassLogin
                                             Dim LectureAnnee As String() = System.IO.File.ReadAllLines(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\ANNEE.ta")
                                             For CountAnnee = 0 To LectureAnnee.Count - 1
                                                 Annee = LectureAnnee(CountAnnee)
-                                                Dim LectureVersion As String() = System.IO.File.ReadAllLines(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
-                                                For CountVersion = 0 To LectureVersion.Count - 1
-                                                    Version = LectureVersion(CountVersion)
-                                                    Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & Version & ".ta")
-                                                Next
+                                                If System.IO.File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta") Then
+                                                    Dim LectureVersion As String() = System.IO.File.ReadAllLines(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
+                                                    For CountVersion = 0 To LectureVersion.Count - 1
+                                                        Version = LectureVersion(CountVersion)
+                                                        Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\" & Version & ".ta")
+                                                    Next
+                                                End If
                                                 Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\ACSPEC.ta")
                                                 Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\PNEUSLIST.ta")
-                                                Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
+                                                If System.IO.File.Exists(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta") Then Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\" & Annee & "\VERSION.ta")
                                             Next
                                             Fonctions.EncryptionFichier(Application.StartupPath & "\System\BD\SPEC\" & Marque & "\" & Modele & "\ANNEE.ta")
                                         End If
